@@ -1,0 +1,4 @@
+Partial Class frmBattle
+    Inherits System.Windows.Forms.Form
+
+End Class
