@@ -1433,4 +1433,34 @@ losterror:
 
     End Sub
 
+    ''' <summary>
+    ''' Uses one of Items(theItem) on roster slot theChicken, the same rule in battle and out of it:
+    ''' Seed, Berry and the yellow and green potions heal, Prozac and the blue and purple potions
+    ''' restore skill points, and the red potion restores both, each capped at the maximum. The
+    ''' trainer's Tonic makes every item heal half as much again. Returns False, doing nothing, when
+    ''' there is none of that item.
+    ''' </summary>
+    Public Function useItem(ByVal theItem As Integer, ByVal theChicken As Integer) As Boolean
+        Dim hpGain, mpGain As Integer
+        If Items(theItem) <= 0 Then Return False
+        Select Case theItem
+            Case 0 : hpGain = 10                                    'SEED
+            Case 1 : mpGain = 10                                    'PROZAC
+            Case 2 : hpGain = 25                                    'BERRY
+            Case 3 : mpGain = 25                                    'BLUE POTION
+            Case 4 : hpGain = 50                                    'YELLOW POTION
+            Case 5 : mpGain = 50                                    'PURPLE POTION
+            Case 6 : hpGain = ChickenHpMax(theChicken)              'GREEN POTION
+            Case 7 : hpGain = ChickenHpMax(theChicken) : mpGain = ChickenMpMax(theChicken)  'RED POTION
+        End Select
+        If Mid(TrainerAbilities(0), 1, 5) = "Tonic" Or Mid(TrainerAbilities(1), 1, 5) = "Tonic" Or Mid(TrainerAbilities(2), 1, 5) = "Tonic" Then
+            hpGain = CInt(hpGain * 1.5)
+            mpGain = CInt(mpGain * 1.5)
+        End If
+        ChickenHp(theChicken) = Math.Min(ChickenHpMax(theChicken), ChickenHp(theChicken) + hpGain)
+        ChickenMp(theChicken) = Math.Min(ChickenMpMax(theChicken), ChickenMp(theChicken) + mpGain)
+        Items(theItem) -= 1
+        Return True
+    End Function
+
 End Module

@@ -1,0 +1,54 @@
+''' <summary>
+''' The program's start: the splash screen, then whichever form the last one named in
+''' whatFormDoILoad. Each form ends itself with Dispose, or the whole program with End.
+''' </summary>
+Module Startup
+    Public Sub Main()
+        Application.EnableVisualStyles()
+        Application.Run(New frmSplashScreen)
+        Do
+            Select Case whatFormDoILoad
+                Case "Map"
+                    Application.Run(New frmMap)
+                Case "MapCreator"
+                    Application.Run(New frmMapCreator)
+                Case "New Game"
+                    NewGame()
+                    Application.Run(New frmMap)
+                Case Else
+                    Application.Run(New frmTitleScreen)
+            End Select
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Clears the last game and puts Frank at the starting point that frmSelectArea names,
+    ''' with TALK 0 so the map shows its welcome text.
+    ''' </summary>
+    Public Sub NewGame()
+        Dim z As Byte
+        CLEARMEMORY()
+        For z = 0 To 7
+            Items(z) = 0
+        Next
+        For z = 0 To 11
+            chickenWins(z) = 0
+            chickenLosses(z) = 0
+            chickenForfeits(z) = 0
+        Next
+        FORFIETS = 0
+        HEROID = 0
+        HERONAME = "Frank"
+        TrainerAbilities(0) = GetTrainerAbilityDescription(HEROID, 1)
+        TrainerAbilities(1) = GetTrainerAbilityDescription(HEROID, 2)
+        TrainerAbilities(2) = GetTrainerAbilityDescription(HEROID, 3)
+        LoadMap(1)
+        MapLayer = 1
+        HeroX = 395
+        HeroY = 297
+        AREA = 0
+        SONG = 20
+        doMusic(SONG)
+        TALK = 0
+    End Sub
+End Module
