@@ -5,6 +5,7 @@
 Module Startup
     Public Sub Main()
         Application.EnableVisualStyles()
+        AddHandler Application.Idle, AddressOf EnableTopForm
         Application.Run(New frmSplashScreen)
         Do
             Select Case whatFormDoILoad
@@ -19,6 +20,15 @@ Module Startup
                     Application.Run(New frmTitleScreen)
             End Select
         Loop
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a dialog that closes itself with Dispose leaves the form that opened it disabled,
+    ''' so once the program is idle the form on top is enabled again.
+    ''' </summary>
+    Private Sub EnableTopForm(ByVal sender As Object, ByVal e As EventArgs)
+        Dim topForm As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible)
+        If topForm IsNot Nothing AndAlso Not topForm.Enabled Then topForm.Enabled = True
     End Sub
 
     ''' <summary>

@@ -172,7 +172,7 @@ Public Class frmArcade
 
         ' Get our trainer and chickens
 
-        picBattleArena.Image = New Bitmap("Graphics\Backgrounds\1.bmp")
+        picBattleArena.Image = New Bitmap("Graphics/Backgrounds/1.bmp")
 
         picChicken.Image = GraphicsForm.ImageChicken.Images(0)
         picChicken2.Image = GraphicsForm.ImageChicken.Images(0)
@@ -326,7 +326,7 @@ errtrap:
         ' choices.
         picChicken.Image = GraphicsForm.ImageChicken.Images(CHICKEN)
         picChicken2.Image = GraphicsForm.ImageChicken.Images(CHICKEN2)
-        picBattleArena.Image = New Bitmap("Graphics\Backgrounds\" & ARENA.ToString & ".bmp")
+        picBattleArena.Image = New Bitmap("Graphics/Backgrounds/" & ARENA.ToString & ".bmp")
 
         HEROID = TRAINER
 
@@ -458,7 +458,7 @@ errtrap:
 
         If ARENA = 0 Then ARENA = 21
 
-        picBattleArena.Image = New Bitmap("Graphics\Backgrounds\" & ARENA.ToString & ".bmp")
+        picBattleArena.Image = New Bitmap("Graphics/Backgrounds/" & ARENA.ToString & ".bmp")
 
     End Sub
 
@@ -470,7 +470,7 @@ errtrap:
 
         If ARENA = 22 Then ARENA = 1
 
-        picBattleArena.Image = New Bitmap("Graphics\Backgrounds\" & ARENA.ToString & ".bmp")
+        picBattleArena.Image = New Bitmap("Graphics/Backgrounds/" & ARENA.ToString & ".bmp")
 
     End Sub
 
@@ -567,7 +567,7 @@ errtrap:
         ' This uses the same 1 to 21 range that the arrows wrap within.
         ARENA = RAND(1, 21)
 
-        picBattleArena.Image = New Bitmap("Graphics\Backgrounds\" & ARENA.ToString & ".bmp")
+        picBattleArena.Image = New Bitmap("Graphics/Backgrounds/" & ARENA.ToString & ".bmp")
 
     End Sub
 

@@ -463,7 +463,7 @@ TheError:
 
         ISCONNECTED = False
 
-        myListener.Stop()
+        If WHOAMI = 1 Then myListener.Stop()
         networkStream.Close()
         tcpClient.Close()
 

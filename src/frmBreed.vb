@@ -76,11 +76,11 @@ Public Class frmBreed
                     ChickenType(CHICKENC) = ChickenType(CHICKEN2)
                 End If
                 ChickenName(CHICKENC) = getRandomChickenName()
-                ChickenPower(CHICKENC) += getChickenStats(CHICKENC, 2)
-                ChickenHpMax(CHICKENC) += getChickenStats(CHICKENC, 0)
-                ChickenMpMax(CHICKENC) += getChickenStats(CHICKENC, 1)
-                ChickenDefense(CHICKENC) += getChickenStats(CHICKENC, 4)
-                ChickenSpeed(CHICKENC) += getChickenStats(CHICKENC, 3)
+                ChickenPower(CHICKENC) += getChickenStats(ChickenType(CHICKENC), 2)
+                ChickenHpMax(CHICKENC) += getChickenStats(ChickenType(CHICKENC), 0)
+                ChickenMpMax(CHICKENC) += getChickenStats(ChickenType(CHICKENC), 1)
+                ChickenDefense(CHICKENC) += getChickenStats(ChickenType(CHICKENC), 4)
+                ChickenSpeed(CHICKENC) += getChickenStats(ChickenType(CHICKENC), 3)
                 ' HP and MP start full, so these must follow the max values.
                 ChickenHp(CHICKENC) = ChickenHpMax(CHICKENC)
                 ChickenMp(CHICKENC) = ChickenMpMax(CHICKENC)

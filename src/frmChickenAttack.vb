@@ -99,21 +99,21 @@ Public Class frmChickenAttack
         'Check if the char should attack, determined by level.
 
         'set min enemy stats
-        Call setMinEnemyStats(CHICKEN)
+        Call setMinEnemyStats(ChickenTypeEnemy)
 
         'Get power and health with generation added
         For temp = 1 To ChickenRankEnemy - 1
             ' Adds ChickenRankEnemy - 1 growth steps, so a level 4 enemy gets three steps on top
             ' of its minimum stats.
-            ChickenPowerEnemy = ChickenPowerEnemy + getChickenStats(CHICKEN, 2)
-            ChickenHpMaxEnemy = ChickenHpMaxEnemy + getChickenStats(CHICKEN, 0)
-            ChickenMpMaxEnemy = ChickenMpMaxEnemy + getChickenStats(CHICKEN, 1)
-            ChickenDefenseEnemy = ChickenDefenseEnemy + getChickenStats(CHICKEN, 4)
-            ChickenSpeedEnemy = ChickenSpeedEnemy + getChickenStats(CHICKEN, 3)
+            ChickenPowerEnemy = ChickenPowerEnemy + getChickenStats(ChickenTypeEnemy, 2)
+            ChickenHpMaxEnemy = ChickenHpMaxEnemy + getChickenStats(ChickenTypeEnemy, 0)
+            ChickenMpMaxEnemy = ChickenMpMaxEnemy + getChickenStats(ChickenTypeEnemy, 1)
+            ChickenDefenseEnemy = ChickenDefenseEnemy + getChickenStats(ChickenTypeEnemy, 4)
+            ChickenSpeedEnemy = ChickenSpeedEnemy + getChickenStats(ChickenTypeEnemy, 3)
         Next
 
         'set max enemy stats
-        Call setMaxEnemyStats(CHICKEN)
+        Call setMaxEnemyStats(ChickenTypeEnemy)
 
         'set enemy stats to max
         ChickenHpEnemy = ChickenHpMaxEnemy
@@ -125,9 +125,9 @@ Public Class frmChickenAttack
             ChickenSpecial2Enemy = getRandomAbility(2)
             ChickenSpecial3Enemy = getRandomAbility(3)
         Else
-            ChickenSpecial1Enemy = GetChickenAbilityDescription(CHICKEN, 4)
-            ChickenSpecial2Enemy = GetChickenAbilityDescription(CHICKEN, 5)
-            ChickenSpecial3Enemy = GetChickenAbilityDescription(CHICKEN, 6)
+            ChickenSpecial1Enemy = GetChickenAbilityDescription(ChickenTypeEnemy, 4)
+            ChickenSpecial2Enemy = GetChickenAbilityDescription(ChickenTypeEnemy, 5)
+            ChickenSpecial3Enemy = GetChickenAbilityDescription(ChickenTypeEnemy, 6)
         End If
 
         Dim strAspect As String = ""

@@ -55,6 +55,7 @@ Public Class frmChickenStatus
         frm.ShowDialog()
         ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
         frm.Dispose()
+        doCaptions()
     End Sub
 
     Private Sub picTileArrowLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picTileArrowLeft.Click

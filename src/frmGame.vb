@@ -95,8 +95,11 @@ WorstHappen:
         Me.Refresh()
         On Error GoTo WorstHappen
         ' Globals are cleared before reading. If a read or conversion fails, the handler runs with
-        ' only the fields read so far filled in.
+        ' only the fields read so far filled in. The multiplayer lobby's pick (USEDABILITY 5) and
+        ' its role (WHOAMI) outlive the clearing.
+        Dim pickChicken As Boolean = (USEDABILITY = 5), keepWho As Byte = WHOAMI
         CLEARMEMORY()
+        If pickChicken Then WHOAMI = keepWho
         GETPATH()
         ' The slot number is appended directly, so slot 10 is "Game.sv10", not a zero-padded name.
         FILENAME = FILENAME & "Save\Game.sv" & SAVENUMBER.ToString
@@ -202,7 +205,7 @@ WorstHappen:
                     ChickenSpecial1(step1) = GetChickenAbilityDescription(1, 2)
                 Case "Glacr"
                     ChickenSpecial1(step1) = GetChickenAbilityDescription(1, 3)
-                Case "AWatr"
+                Case "Focus"
                     ChickenSpecial1(step1) = GetChickenAbilityDescription(2, 1)
                 Case "Flood"
                     ChickenSpecial1(step1) = GetChickenAbilityDescription(2, 2)
@@ -226,6 +229,8 @@ WorstHappen:
                     ChickenSpecial1(step1) = GetChickenAbilityDescription(5, 2)
                 Case "Flare"
                     ChickenSpecial1(step1) = GetChickenAbilityDescription(5, 3)
+                Case "Randm"
+                    ChickenSpecial1(step1) = GetChickenAbilityDescription(6, 1)
                 Case "Might"
                     ChickenSpecial1(step1) = GetChickenAbilityDescription(7, 1)
                 Case "Protc"
@@ -247,7 +252,7 @@ WorstHappen:
                     ChickenSpecial2(step1) = GetChickenAbilityDescription(1, 2)
                 Case "Glacr"
                     ChickenSpecial2(step1) = GetChickenAbilityDescription(1, 3)
-                Case "AWatr"
+                Case "Focus"
                     ChickenSpecial2(step1) = GetChickenAbilityDescription(2, 1)
                 Case "Flood"
                     ChickenSpecial2(step1) = GetChickenAbilityDescription(2, 2)
@@ -271,6 +276,8 @@ WorstHappen:
                     ChickenSpecial2(step1) = GetChickenAbilityDescription(5, 2)
                 Case "Flare"
                     ChickenSpecial2(step1) = GetChickenAbilityDescription(5, 3)
+                Case "Randm"
+                    ChickenSpecial2(step1) = GetChickenAbilityDescription(6, 2)
                 Case "Might"
                     ChickenSpecial2(step1) = GetChickenAbilityDescription(7, 1)
                 Case "Protc"
@@ -292,7 +299,7 @@ WorstHappen:
                     ChickenSpecial3(step1) = GetChickenAbilityDescription(1, 2)
                 Case "Glacr"
                     ChickenSpecial3(step1) = GetChickenAbilityDescription(1, 3)
-                Case "AWatr"
+                Case "Focus"
                     ChickenSpecial3(step1) = GetChickenAbilityDescription(2, 1)
                 Case "Flood"
                     ChickenSpecial3(step1) = GetChickenAbilityDescription(2, 2)
@@ -316,6 +323,8 @@ WorstHappen:
                     ChickenSpecial3(step1) = GetChickenAbilityDescription(5, 2)
                 Case "Flare"
                     ChickenSpecial3(step1) = GetChickenAbilityDescription(5, 3)
+                Case "Randm"
+                    ChickenSpecial3(step1) = GetChickenAbilityDescription(6, 3)
                 Case "Might"
                     ChickenSpecial3(step1) = GetChickenAbilityDescription(7, 1)
                 Case "Protc"
@@ -325,7 +334,7 @@ WorstHappen:
             End Select
         Next step1
         'SEE IF WE SHOULD GO TO THE 'SHOP A CHICKEN' FORM
-        If USEDABILITY = 5 Then
+        If pickChicken Then
             'DONT OFFER PREMIUM SERVICES IF YOU DONT HAVE ANY CHICKENS
             If getChickenCount() = 0 Then
                 MsgBox("There are no chickens on this saved game!")

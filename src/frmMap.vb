@@ -568,7 +568,7 @@ Public Class frmMap
 
         Subroutines.GETPATH()
         Variables.FILENAME = Variables.FILENAME & "Graphics\Wallpaper\W" & Variables.TilePaper.ToString + ".JPG"
-        Dim myImage As New Bitmap(Variables.FILENAME)
+        Dim myImage As New Bitmap(Variables.FILENAME.Replace("\", "/"))
         Dim i, j As Byte
 
         For j = 0 To 12

@@ -81,7 +81,7 @@ Public Class frmOptions
         ' The path is built by appending to Variables.FILENAME after GETPATH, e.g. TilePaper 3
         ' gives "...Graphics\Wallpaper\W3.JPG".
         Variables.FILENAME = Variables.FILENAME & "Graphics\Wallpaper\W" & Variables.TilePaper.ToString & ".JPG"
-        imgTilePaper.Image = Drawing.Image.FromFile(Variables.FILENAME)
+        imgTilePaper.Image = Drawing.Image.FromFile(Variables.FILENAME.Replace("\", "/"))
         ' scrollSelectTile runs 0 to 17, so a stored TilePaper outside that range makes this
         ' assignment throw.
         scrollSelectTile.Value = CInt(Variables.TilePaper)
@@ -139,7 +139,7 @@ Public Class frmOptions
         ' During Scroll the bar's Value still holds the old position, so NewValue is used to pick
         ' the file.
         Variables.FILENAME = Variables.FILENAME & "Graphics\Wallpaper\W" & e.NewValue.ToString & ".JPG"
-        imgTilePaper.Image = Drawing.Image.FromFile(Variables.FILENAME)
+        imgTilePaper.Image = Drawing.Image.FromFile(Variables.FILENAME.Replace("\", "/"))
 
     End Sub
 
@@ -161,6 +161,12 @@ Public Class frmOptions
         Variables.EnableSound = CByte(chkSound.CheckState)
         Variables.TilePaper = CByte(scrollSelectTile.Value)
         Variables.EnableWallpaper = CByte(chkDrawWallpaper.CheckState)
+        Variables.DialogColor(0) = CByte(scrollForeRed.Value)
+        Variables.DialogColor(1) = CByte(scrollForeGreen.Value)
+        Variables.DialogColor(2) = CByte(scrollForeBlue.Value)
+        Variables.DialogColor(3) = CByte(scrollBackRed.Value)
+        Variables.DialogColor(4) = CByte(scrollBackGreen.Value)
+        Variables.DialogColor(5) = CByte(scrollBackBlue.Value)
 
 
         'Set the keys
@@ -402,7 +408,7 @@ ErrHandle:
         'Loads an image into backdrop of panel
         GETPATH()
         Variables.FILENAME = Variables.FILENAME & "Graphics\Wallpaper\W0.JPG"
-        imgTilePaper.Image = Drawing.Image.FromFile(Variables.FILENAME)
+        imgTilePaper.Image = Drawing.Image.FromFile(Variables.FILENAME.Replace("\", "/"))
 
         'Default the key controls
         cboRight.SelectedIndex = 84

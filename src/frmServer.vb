@@ -71,7 +71,7 @@ Done:
         picTileArrowRight.Image = GraphicsForm.picTileArrowRight.Image
         picTileArrowRight3.Image = GraphicsForm.picTileArrowRight.Image
         picTileArrowRight5.Image = GraphicsForm.picTileArrowRight.Image
-        picBattleArena.Image = New Bitmap("Graphics\Backgrounds\1.bmp")
+        picBattleArena.Image = New Bitmap("Graphics/Backgrounds/1.bmp")
         picChicken.Image = GraphicsForm.ImageChicken.Images(0)
         picChicken2.Image = GraphicsForm.ImageChicken.Images(0)
         picTrainer.Image = GraphicsForm.ImageHeroFaces.Images(0)
@@ -152,7 +152,7 @@ Done:
 
         If ARENA = 0 Then ARENA = 22
 
-        picBattleArena.Image = New Bitmap("Graphics\Backgrounds\" + ARENA.ToString + ".bmp")
+        picBattleArena.Image = New Bitmap("Graphics/Backgrounds/" + ARENA.ToString + ".bmp")
 
         sendData("^2" + ARENA.ToString)
 
@@ -170,7 +170,7 @@ Done:
 
         If ARENA = 23 Then ARENA = 1
 
-        picBattleArena.Image = New Bitmap("Graphics\Backgrounds\" + ARENA.ToString + ".bmp")
+        picBattleArena.Image = New Bitmap("Graphics/Backgrounds/" + ARENA.ToString + ".bmp")
 
         sendData("^2" + ARENA.ToString)
 
@@ -222,6 +222,9 @@ Done:
         ' The trainer index wraps within 0 to 6.
         If TRAINER = 7 Then TRAINER = 0
 
+        HEROID = TRAINER
+        HERONAME = Choose(TRAINER + 1, "Frank", "Ryu", "Marlee", "Nina", "Jo", "Paula", "Kan")
+
         picTrainer.Image = GraphicsForm.ImageHeroFaces.Images(TRAINER)
 
         sendData("^4" + TRAINER.ToString)
@@ -238,6 +241,8 @@ Done:
         TRAINER = TRAINER - 1
 
         If TRAINER = -1 Then TRAINER = 6
+
+        HEROID = TRAINER
 
         ' The name picked here is the one sent to the other player as "^G".
         Select Case TRAINER
@@ -336,7 +341,7 @@ Done:
                     ' bitmap.
                     If index >= 1 AndAlso index <= 22 Then
                         ARENA = index
-                        picBattleArena.Image = New Bitmap("Graphics\Backgrounds\" + ARENA.ToString + ".bmp")
+                        picBattleArena.Image = New Bitmap("Graphics/Backgrounds/" + ARENA.ToString + ".bmp")
                     End If
 
 
@@ -803,7 +808,7 @@ Done:
 
         ISCONNECTED = False
 
-        myListener.Stop()
+        If WHOAMI = 1 Then myListener.Stop()
 
         networkStream.Close()
 

@@ -7,8 +7,11 @@ Public Class frmSplashScreen
         ClsClip.ScanBitmap("splash.bmp")
         Apply(ClsClip, Me)
 
-        ' Display the control panel
+        ' Display the control panel (under Mono a form shows only once it is made visible again
+        ' and its messages are handled)
+        Me.Visible = False
         Me.Visible = True
+        Application.DoEvents()
         ' Refresh paints the form now, because Sleep blocks the UI thread and the splash would not
         ' be drawn during the wait.
         Me.Refresh()

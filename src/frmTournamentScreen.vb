@@ -43,7 +43,7 @@ Public Class frmTournamentScreen
         picChicken.BackgroundImage = Panel1.BackgroundImage
 
         ' File name is the arena number, e.g. BATTLEARENA 3 loads Graphics\Backgrounds\3.bmp.
-        picArea.Image = New Bitmap("Graphics\Backgrounds\" & BATTLEARENA.ToString & ".bmp")
+        picArea.Image = New Bitmap("Graphics/Backgrounds/" & BATTLEARENA.ToString & ".bmp")
 
         ' load the icons for the tiles
         picTileArrowLeft.Image = GraphicsForm.picTileArrowLeft.Image
@@ -512,26 +512,26 @@ Public Class frmTournamentScreen
 
 
         ' set the enemy chickens minimum stats
-        setMinEnemyStats(CHICKEN)
+        setMinEnemyStats(ChickenTypeEnemy)
 
         ' set the enemy chicken stats according to their rank,
         ' loop through the enemy chicken's rank
         For i As Integer = 1 To ChickenRankEnemy - 1
 
             ' set the enemy chickens value
-            ChickenPowerEnemy += getChickenStats(CHICKEN, 2)
+            ChickenPowerEnemy += getChickenStats(ChickenTypeEnemy, 2)
             ' Rank r adds r - 1 increments on top of the minimum stats: rank 1 adds none, rank 20
             ' adds 19. Index 0 is HP, 1 MP, 2 power, 3 speed, 4 defense.
-            ChickenHpMaxEnemy += getChickenStats(CHICKEN, 0)
-            ChickenMpMaxEnemy += getChickenStats(CHICKEN, 1)
+            ChickenHpMaxEnemy += getChickenStats(ChickenTypeEnemy, 0)
+            ChickenMpMaxEnemy += getChickenStats(ChickenTypeEnemy, 1)
 
-            ChickenDefenseEnemy += getChickenStats(CHICKEN, 4)
-            ChickenSpeedEnemy += getChickenStats(CHICKEN, 3)
+            ChickenDefenseEnemy += getChickenStats(ChickenTypeEnemy, 4)
+            ChickenSpeedEnemy += getChickenStats(ChickenTypeEnemy, 3)
 
         Next
 
         ' set the enemy chicken's maximum stats
-        setMaxEnemyStats(CHICKEN)
+        setMaxEnemyStats(ChickenTypeEnemy)
 
         ' Copied only after setMaxEnemyStats so the enemy starts at its final maximums.
         ChickenHpEnemy = ChickenHpMaxEnemy
@@ -543,16 +543,16 @@ Public Class frmTournamentScreen
             ' set enemy chicken abilities
             ChickenSpecial1Enemy = getRandomAbility(1)
             ' Type 6 takes random abilities. Every other type uses ability slots 4 to 6 of the
-            ' chicken at index CHICKEN.
+            ' enemy's type.
             ChickenSpecial2Enemy = getRandomAbility(2)
             ChickenSpecial3Enemy = getRandomAbility(3)
 
         Else
 
             ' set enemy chicken abilities
-            ChickenSpecial1Enemy = GetChickenAbilityDescription(CHICKEN, 4)
-            ChickenSpecial2Enemy = GetChickenAbilityDescription(CHICKEN, 5)
-            ChickenSpecial3Enemy = GetChickenAbilityDescription(CHICKEN, 6)
+            ChickenSpecial1Enemy = GetChickenAbilityDescription(ChickenTypeEnemy, 4)
+            ChickenSpecial2Enemy = GetChickenAbilityDescription(ChickenTypeEnemy, 5)
+            ChickenSpecial3Enemy = GetChickenAbilityDescription(ChickenTypeEnemy, 6)
 
         End If
 
