@@ -24,11 +24,12 @@ Module Startup
 
     ''' <summary>
     ''' Under Mono a dialog that closes itself with Dispose leaves the form that opened it disabled,
-    ''' so once the program is idle the form on top is enabled again.
+    ''' and an input box leaves it without the keyboard, so once the program is idle the form on top is
+    ''' enabled and focused again.
     ''' </summary>
     Private Sub EnableTopForm(ByVal sender As Object, ByVal e As EventArgs)
         Dim topForm As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible)
-        If topForm IsNot Nothing AndAlso Not topForm.Enabled Then topForm.Enabled = True
+        If topForm IsNot Nothing AndAlso (Not topForm.Enabled OrElse Not topForm.ContainsFocus) Then topForm.Enabled = True : topForm.Focus()
     End Sub
 
     ''' <summary>

@@ -262,6 +262,8 @@ Partial Class frmBattle
         If KEY = KeyACTION Then
             If EnableAutoBattle = 1 Then EnableAutoBattle = 0 Else EnableAutoBattle = 1
             lblAutoBattle.Visible = (EnableAutoBattle = 1)
+            ' Turned on while the player's turn waits, it takes that turn.
+            If EnableAutoBattle = 1 And tmrSpeed1.Enabled = False Then selectType = 0 : doCommand(1)
             Exit Sub
         End If
 

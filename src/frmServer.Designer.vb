@@ -226,7 +226,7 @@ Partial Class frmServer
         Me.lblLoadAChicken.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblLoadAChicken.Location = New System.Drawing.Point(16, 320)
         Me.lblLoadAChicken.Name = "lblLoadAChicken"
-        Me.lblLoadAChicken.Size = New System.Drawing.Size(152, 16)
+        Me.lblLoadAChicken.Size = New System.Drawing.Size(152, 20)
         Me.lblLoadAChicken.TabIndex = 192
         Me.lblLoadAChicken.TabStop = True
         Me.lblLoadAChicken.Text = "Load a saved chicken"

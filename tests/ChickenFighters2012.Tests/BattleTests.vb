@@ -7,12 +7,14 @@ Imports System.Net.Sockets
 ''' from the globals.
 ''' </summary>
 Public Class BattleTests
+    Implements IDisposable
+
     Public Sub New()
         Environment.CurrentDirectory = Application.StartupPath
         CLEARMEMORY()
+        Dispose()
         For z As Integer = 0 To 7 : Items(z) = 0 : Next
-        FORFIETS = 0 : chickenWins(0) = 0 : chickenLosses(0) = 0 : chickenForfeits(0) = 0
-        EnableMidi = 0 : EnableSound = 0 : EnableAutoBattle = 0 : ISCONNECTED = False
+        EnableMidi = 0 : EnableSound = 0
         HEROID = 0 : HERONAME = "Frank" : PictureEnemy = 0 : EnemyName = "Joey" : BATTLEARENA = 1 : FightType = 30
 
         ' The player's Arctic chicken in slot 0 hits every time (power 500) for 1 (no claws).
@@ -27,6 +29,12 @@ Public Class BattleTests
         ChickenPowerEnemy = 500 : ChickenDefenseEnemy = 0 : ChickenSpeedEnemy = 10 : ChickenWeaponEnemy = 0
         ChickenSpecial1Enemy = "Bury" : ChickenSpecial2Enemy = "Drain" : ChickenSpecial3Enemy = "Wind"
         ChickenItemsEnemy(0) = 0 : ChickenItemsEnemy(1) = 0 : ChickenItemsEnemy(2) = 0
+    End Sub
+
+    ''' <summary>Puts back what CLEARMEMORY leaves, for the next test of any class.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        FORFIETS = 0 : chickenWins(0) = 0 : chickenLosses(0) = 0 : chickenForfeits(0) = 0
+        EnableAutoBattle = 0 : ISCONNECTED = False
     End Sub
 
     ''' <summary>Opens the battle as ShowDialog does (its Load) and fills the player's speed bar.</summary>
