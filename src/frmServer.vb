@@ -106,7 +106,7 @@ Done:
             Catch ex As Exception
                 MsgBox("Could not connect to the server.  Check to make sure the IP address and Port are correct.  Also ensure the person you are connecting to does not have a firewall blocking your connection.")
                 ' A failed connection closes the form before any network state is set.
-                Dispose()
+                Close()
                 Exit Sub
             End Try
 

@@ -84,7 +84,8 @@ Public Class frmZooMenu
                 " for " & ChickenRank(CHICKENSELECTED) * 3 & " rubies?", vbOKCancel, "Slaughter Chicken?")
                 If result = vbCancel Then Exit Sub
                 CASH += ChickenRank(CHICKENSELECTED) * 3
-                resetChicken(CHICKENSELECTED)
+                ' doSort takes the slot out itself; only a lone chicken, which it leaves, is reset here.
+                If getChickenCount() = 1 Then resetChicken(CHICKENSELECTED)
                 doSort()
                 ' Both indexes go back to slot 0 so the view never stays on the cleared slot.
                 CHICKEN = 0

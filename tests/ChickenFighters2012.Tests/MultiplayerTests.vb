@@ -58,6 +58,13 @@ Public Class MultiplayerTests
         Return CType(domain.CreateInstanceAndUnwrap(GetType(Player).Assembly.FullName, GetType(Player).FullName), Player)
     End Function
 
+    Private Shared Function FreePort() As String
+        Dim probe As New TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = CType(probe.LocalEndpoint, IPEndPoint).Port.ToString
+        probe.Stop()
+    End Function
+
     ''' <summary>Runs the lobby's receive timer until the condition holds (10 s at most).</summary>
     Private Shared Sub TickUntil(ByVal side As Player, ByVal done As Func(Of Boolean))
         Dim deadline As Date = Now.AddSeconds(10)
@@ -72,10 +79,7 @@ Public Class MultiplayerTests
     Public Sub HostAndClientConnectChatSeeChoicesAndDisconnectWithTheLogShowingIt()
         Dim logFile As String = Path.Combine(Application.StartupPath, "server.log")
         If File.Exists(logFile) Then File.Delete(logFile)
-        Dim probe As New TcpListener(IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port As String = CType(probe.LocalEndpoint, IPEndPoint).Port.ToString
-        probe.Stop()
+        Dim port As String = FreePort()
 
         Dim host As Player = StartPlayer("host")
         Dim client As Player = StartPlayer("client")
@@ -120,6 +124,18 @@ Public Class MultiplayerTests
             Click(menu, "lblClear_Click")
             Assert.False(File.Exists(logFile))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub AClientFindingNoServerIsToldSoAndTheLobbyCloses()
+        Environment.CurrentDirectory = Application.StartupPath
+        AnswerMessageBoxes()
+        theIP = "127.0.0.1" : thePORT = FreePort() : WHOAMI = 2 : ISCONNECTED = False
+        Using lobby As New frmServer
+            lobby.ShowDialog()
+        End Using
+        Assert.Contains(MessagesShown, Function(m) m.StartsWith("Could not connect to the server."))
+        Assert.False(ISCONNECTED)
     End Sub
 
     <Fact>

@@ -172,9 +172,10 @@ Public Class ScreensTests
     End Sub
 
     <Fact>
-    Public Sub ZooHospitalRevivesOnlyTheDeadAndTheSlaughterhousePaysAndPacksTheRoster()
+    Public Sub ZooHospitalRevivesOnlyTheDeadAndTheSlaughterhousePaysAndKeepsTheRosterPacked()
         GiveChicken(0, "Bobo", 3, 4)
         GiveChicken(1, "Kiki", 5, 6, hp:=0)
+        GiveChicken(2, "Poko", 0, 2)
         CASH = 10
         AnswerMessageBoxes()
         Using zoo As New frmZooMenu
@@ -185,16 +186,20 @@ Public Class ScreensTests
             CallMember(zoo, "MyButtonEvent", zoo.lblHospital, EventArgs.Empty)
             Assert.Equal({4, 1}, {CASH, ChickenHp(1)})
 
-            Click(zoo, "picTileArrowLeft_Click")
+            ' The last chicken goes alone; one before others closes the gap.
+            Click(zoo, "picTileArrowRight_Click")
             CallMember(zoo, "MyButtonEvent", zoo.lblSlaughter, EventArgs.Empty)
-            Assert.Equal(4 + 12, CASH)
+            Assert.Equal({"Bobo", "Kiki", ""}, {ChickenName(0), ChickenName(1), ChickenName(2)})
+            CallMember(zoo, "MyButtonEvent", zoo.lblSlaughter, EventArgs.Empty)
+            Assert.Equal(4 + 6 + 12, CASH)
             Assert.Equal({"Kiki", ""}, {ChickenName(0), ChickenName(1)})
-            Assert.Equal(1, getChickenCount())
             Assert.Equal("Kiki", zoo.lblName.Text)
 
-            ' Breeding needs two chickens.
+            ' Breeding needs two chickens; the lone one can still be sold.
             CallMember(zoo, "MyButtonEvent", zoo.lblBreed, EventArgs.Empty)
             Assert.Equal("You must have two chickens in order to breed.", MessagesShown.Last())
+            CallMember(zoo, "MyButtonEvent", zoo.lblSlaughter, EventArgs.Empty)
+            Assert.Equal({40, 0}, {CASH, CInt(getChickenCount())})
         End Using
     End Sub
 
