@@ -351,7 +351,7 @@ Public Class frmBuyEquipment
                     Exit Sub
                 End If
 
-                MSG = MsgBox("Buy wooden helmet for your chicken?", vbOKCancel)
+                MSG = MsgBox("Buy light helmet for your chicken?", vbOKCancel)
                 If MSG = vbCancel Then
                     Exit Sub
                 End If
@@ -376,7 +376,7 @@ Public Class frmBuyEquipment
                     Exit Sub
                 End If
 
-                MSG = MsgBox("Buy light helmet for your chicken?", vbOKCancel)
+                MSG = MsgBox("Buy mystic helmet for your chicken?", vbOKCancel)
                 If MSG = vbCancel Then
                     Exit Sub
                 End If
