@@ -34,8 +34,10 @@ Public Class MapTests
         Using map As frmMap = NewMap()
             Assert.Equal("Frank", HERONAME)
             Assert.Equal(New Integer() {395, 297, 1, 0, 20}, New Integer() {HeroX, HeroY, MapLayer, AREA, SONG})
-            Assert.Equal(New Integer() {0, 0, 0, 0, 0}, New Integer() {CASH, Items(3), FORFIETS, chickenWins(2), TALK - 1})
+            Assert.Equal(New Integer() {0, 0, 0, 0}, New Integer() {CASH, Items(3), FORFIETS, chickenWins(2)})
             Assert.Equal("", ChickenName(0))
+            ' TALK 0 made the map show the welcome text, once.
+            Assert.Equal(1, TALK)
             Assert.Equal(GetTrainerAbilityDescription(0, 3), TrainerAbilities(2))
             Assert.StartsWith("Welcome to Chicken Fighters 2012!", map.lblTalk.Text)
         End Using
