@@ -3,6 +3,8 @@
 ''' whatFormDoILoad. Each form ends itself with Dispose, or the whole program with End.
 ''' </summary>
 Module Startup
+    Private visibleFormCount As Integer
+
     Public Sub Main()
         Application.EnableVisualStyles()
         AddHandler Application.Idle, AddressOf EnableTopForm
@@ -24,12 +26,16 @@ Module Startup
 
     ''' <summary>
     ''' Under Mono a dialog that closes itself with Dispose leaves the form that opened it disabled,
-    ''' and an input box leaves it without the keyboard, so once the program is idle the form on top is
-    ''' enabled and focused again.
+    ''' and an input box leaves it without the keyboard, so once a dialog has closed and the program
+    ''' is idle the form on top is enabled and focused again.
     ''' </summary>
     Private Sub EnableTopForm(ByVal sender As Object, ByVal e As EventArgs)
-        Dim topForm As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible)
-        If topForm IsNot Nothing AndAlso (Not topForm.Enabled OrElse Not topForm.ContainsFocus) Then topForm.Enabled = True : topForm.Focus()
+        Dim visibleForms As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible).ToList()
+        If visibleForms.Count > 0 AndAlso visibleForms.Count < visibleFormCount Then
+            visibleForms.Last().Enabled = True
+            visibleForms.Last().Focus()
+        End If
+        visibleFormCount = visibleForms.Count
     End Sub
 
     ''' <summary>
