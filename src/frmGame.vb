@@ -182,6 +182,9 @@ WorstHappen:
             Next step2
         Next step1
         sr.Close()
+        ' LoadMap has pointed FILENAME at map.data, so the slot's path is built again.
+        GETPATH()
+        FILENAME = FILENAME & "Save\Game.sv" & SAVENUMBER.ToString
         System.IO.File.Delete(FILENAME & ".bak")
         'CONVERT THE SPECIAL ABILITIES
         Dim max As Integer

@@ -114,5 +114,6 @@ Public Class MapTests
         Assert.Equal(GetChickenAbilityDescription(6, 1), ChickenSpecial1(1))
         Assert.Equal(GetChickenAbilityDescription(6, 3), ChickenSpecial3(1))
         Assert.Equal("Map", whatFormDoILoad)
+        Assert.False(File.Exists(Path.Combine(Application.StartupPath, "Save", "Game.sv1.bak")))
     End Sub
 End Class
