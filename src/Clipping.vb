@@ -11,17 +11,16 @@ Public Class Clipping
 
     Public Sub ScanBitmap(ByVal fileName As String)
         Dim x, y, startX As Integer
-        Dim transparent As Color = Color.FromArgb(255, 0, 255)
         Dim path As New GraphicsPath
         scannedBitmap = New Bitmap(fileName)
         For y = 0 To scannedBitmap.Height - 1
             x = 0
             Do While x < scannedBitmap.Width
-                If scannedBitmap.GetPixel(x, y).ToArgb = transparent.ToArgb OrElse scannedBitmap.GetPixel(x, y).A = 0 Then
+                If Not IsOpaque(x, y) Then
                     x += 1
                 Else
                     startX = x
-                    Do While x < scannedBitmap.Width AndAlso scannedBitmap.GetPixel(x, y).ToArgb <> transparent.ToArgb AndAlso scannedBitmap.GetPixel(x, y).A <> 0
+                    Do While x < scannedBitmap.Width AndAlso IsOpaque(x, y)
                         x += 1
                     Loop
                     path.AddRectangle(New Rectangle(startX, y, x - startX, 1))
@@ -30,6 +29,11 @@ Public Class Clipping
         Next
         scannedRegion = New Region(path)
     End Sub
+
+    Private Function IsOpaque(ByVal x As Integer, ByVal y As Integer) As Boolean
+        Dim pixel As Color = scannedBitmap.GetPixel(x, y)
+        Return pixel.A <> 0 AndAlso pixel.ToArgb <> Color.FromArgb(255, 0, 255).ToArgb
+    End Function
 
     Public Sub ApplyScannedBitmapSize(ByVal form As Form)
         form.ClientSize = scannedBitmap.Size
