@@ -1434,15 +1434,13 @@ losterror:
     End Sub
 
     ''' <summary>
-    ''' Uses one of Items(theItem) on roster slot theChicken, the same rule in battle and out of it:
-    ''' Seed, Berry and the yellow and green potions heal, Prozac and the blue and purple potions
-    ''' restore skill points, and the red potion restores both, each capped at the maximum. The
-    ''' trainer's Tonic makes every item heal half as much again. Returns False, doing nothing, when
-    ''' there is none of that item.
+    ''' What one of Items(theItem) restores to a chicken with these maximums, for the player's
+    ''' chickens and the enemy's alike: Seed, Berry and the yellow and green potions heal, Prozac and
+    ''' the blue and purple potions restore skill points, and the red potion restores both.
     ''' </summary>
-    Public Function useItem(ByVal theItem As Integer, ByVal theChicken As Integer) As Boolean
-        Dim hpGain, mpGain As Integer
-        If Items(theItem) <= 0 Then Return False
+    Public Sub getItemGain(ByVal theItem As Integer, ByVal hpMax As Integer, ByVal mpMax As Integer, ByRef hpGain As Integer, ByRef mpGain As Integer)
+        hpGain = 0
+        mpGain = 0
         Select Case theItem
             Case 0 : hpGain = 10                                    'SEED
             Case 1 : mpGain = 10                                    'PROZAC
@@ -1450,9 +1448,21 @@ losterror:
             Case 3 : mpGain = 25                                    'BLUE POTION
             Case 4 : hpGain = 50                                    'YELLOW POTION
             Case 5 : mpGain = 50                                    'PURPLE POTION
-            Case 6 : hpGain = ChickenHpMax(theChicken)              'GREEN POTION
-            Case 7 : hpGain = ChickenHpMax(theChicken) : mpGain = ChickenMpMax(theChicken)  'RED POTION
+            Case 6 : hpGain = hpMax                                 'GREEN POTION
+            Case 7 : hpGain = hpMax : mpGain = mpMax                'RED POTION
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' Uses one of Items(theItem) on roster slot theChicken, the same rule in battle and out of it:
+    ''' getItemGain's health and skill points, each capped at the maximum. The trainer's Tonic makes
+    ''' every item heal half as much again. Returns False, doing nothing, when there is none of that
+    ''' item.
+    ''' </summary>
+    Public Function useItem(ByVal theItem As Integer, ByVal theChicken As Integer) As Boolean
+        Dim hpGain, mpGain As Integer
+        If Items(theItem) <= 0 Then Return False
+        getItemGain(theItem, ChickenHpMax(theChicken), ChickenMpMax(theChicken), hpGain, mpGain)
         If Mid(TrainerAbilities(0), 1, 5) = "Tonic" Or Mid(TrainerAbilities(1), 1, 5) = "Tonic" Or Mid(TrainerAbilities(2), 1, 5) = "Tonic" Then
             hpGain = CInt(hpGain * 1.5)
             mpGain = CInt(mpGain * 1.5)

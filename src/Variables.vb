@@ -71,6 +71,11 @@ Module Variables
     Public HEROID As Byte
 
     Public Items(7) As Integer
+    ''' <summary>
+    ''' The names of Items(0 to 7) and their icons in ImageItems (the order frmStatusScreen shows).
+    ''' </summary>
+    Public ItemNames() As String = {"Seed", "Prozac", "Berry", "Blue Potion", "Yellow Potion", "Purple Potion", "Green Potion", "Red Potion"}
+    Public ItemIcons() As Integer = {0, 1, 7, 2, 8, 6, 9, 10}
 
     Public WINS As Integer
     Public LOSSES As Integer

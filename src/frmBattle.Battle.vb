@@ -7,10 +7,6 @@
 ''' </summary>
 Partial Class frmBattle
 
-    ' Items(0 to 7) in order, and their icons in ImageItems (as frmItem and frmStatusScreen show them).
-    Private itemNames() As String = {"Seed", "Prozac", "Berry", "Blue Potion", "Yellow Potion", "Purple Potion", "Green Potion", "Red Potion"}
-    Private itemIcons() As Integer = {0, 1, 7, 2, 8, 6, 9, 10}
-
     Private Sub frmBattle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim weaponNames() As String = {"None", "Leather", "Wooden", "Iron", "Mystic"}
         Dim armorNames() As String = {"None", "Leather", "Light", "Full", "Mystic"}
@@ -201,16 +197,19 @@ Partial Class frmBattle
     Private Sub enemyTurn()
         Dim skill As String = Choose(RAND(1, 3), ChickenSpecial1Enemy, ChickenSpecial2Enemy, ChickenSpecial3Enemy)
         Dim increase As Byte
+        Dim hpGain, mpGain As Integer
 
         DEFENDENABLED2 = False
 
         If ChickenHpEnemy <= ChickenHpMaxEnemy \ 3 And ChickenItemsEnemy(2) > 0 Then
             ChickenItemsEnemy(2) -= 1
-            ChickenHpEnemy = Math.Min(ChickenHpMaxEnemy, ChickenHpEnemy + 25)
+            getItemGain(2, ChickenHpMaxEnemy, ChickenMpMaxEnemy, hpGain, mpGain)
+            ChickenHpEnemy = Math.Min(ChickenHpMaxEnemy, ChickenHpEnemy + hpGain)
             showTalking(ChickenEnemyName + " has used a Berry!")
         ElseIf ChickenHpEnemy <= ChickenHpMaxEnemy \ 3 And ChickenItemsEnemy(0) > 0 Then
             ChickenItemsEnemy(0) -= 1
-            ChickenHpEnemy = Math.Min(ChickenHpMaxEnemy, ChickenHpEnemy + 10)
+            getItemGain(0, ChickenHpMaxEnemy, ChickenMpMaxEnemy, hpGain, mpGain)
+            ChickenHpEnemy = Math.Min(ChickenHpMaxEnemy, ChickenHpEnemy + hpGain)
             showTalking(ChickenEnemyName + " has used a Seed!")
         ElseIf getSkillDamage(skill) > 0 And ChickenMpEnemy >= getSkillCost(skill) And RAND(1, 3) = 1 Then
             ChickenMpEnemy -= getSkillCost(skill)
@@ -379,7 +378,7 @@ Partial Class frmBattle
         Dim n As Integer
         selectType = page + 2
         For n = 1 To 4
-            setCommand(n, Split(itemNames(page * 4 + n - 1), " ")(0) + " " + CStr(Items(page * 4 + n - 1)), GraphicsForm.ImageItems.Images(itemIcons(page * 4 + n - 1)))
+            setCommand(n, Split(ItemNames(page * 4 + n - 1), " ")(0) + " " + CStr(Items(page * 4 + n - 1)), GraphicsForm.ImageItems.Images(ItemIcons(page * 4 + n - 1)))
         Next
         If page = 0 Then setCommand(5, "More", Nothing) Else setCommand(5, "Back", Nothing)
         highlightCommand(1)
@@ -391,12 +390,12 @@ Partial Class frmBattle
     ''' </summary>
     Private Sub useBattleItem(ByVal theItem As Integer)
         If useItem(theItem, CHICKENSELECTED) = False Then
-            showTalking("You do not have any " + itemNames(theItem) + "!")
+            showTalking("You do not have any " + ItemNames(theItem) + "!")
             Exit Sub
         End If
 
         PlayItemSound()
-        showTalking(ChickenName(CHICKENSELECTED) + " has used a " + itemNames(theItem) + "!")
+        showTalking(ChickenName(CHICKENSELECTED) + " has used a " + ItemNames(theItem) + "!")
 
         If ISCONNECTED = True Then
             sendData("^B" + CStr(ChickenHp(CHICKENSELECTED)))
@@ -405,7 +404,7 @@ Partial Class frmBattle
                 Case 0 : sendData("^W1")                                'SEED
                 Case 2 : sendData("^W2")                                'BERRY
                 Case 1 : sendData("^W3")                                'PROZAC
-                Case Else : sendData("^Y" + itemNames(theItem))
+                Case Else : sendData("^Y" + ItemNames(theItem))
             End Select
         End If
 
@@ -602,56 +601,7 @@ Partial Class frmBattle
             Exit Sub
         End If
 
-        Select Case animationTypeYou
-            Case "FBall"
-                Select Case animationYou
-                    Case 0 : imgAttackYou.Image = skill1.Image
-                    Case 1 : imgAttackYou.Image = skill2.Image
-                    Case 2 : imgAttackYou.Image = skill3.Image
-                End Select
-            Case "Glacr"
-                Select Case animationYou
-                    Case 0 : imgAttackYou.Image = skill4.Image
-                    Case 1 : imgAttackYou.Image = skill5.Image
-                    Case 2 : imgAttackYou.Image = skill6.Image
-                End Select
-            Case "SBall"
-                Select Case animationYou
-                    Case 0 : imgAttackYou.Image = skill7.Image
-                    Case 1 : imgAttackYou.Image = skill8.Image
-                    Case 2 : imgAttackYou.Image = skill9.Image
-                End Select
-            Case "Flood"
-                Select Case animationYou
-                    Case 0 : imgAttackYou.Image = skill10.Image
-                    Case 1 : imgAttackYou.Image = skill11.Image
-                    Case 2 : imgAttackYou.Image = skill12.Image
-                End Select
-            Case "Wind"
-                Select Case animationYou
-                    Case 0 : imgAttackYou.Image = skill13.Image
-                    Case 1 : imgAttackYou.Image = skill14.Image
-                    Case 2 : imgAttackYou.Image = skill15.Image
-                End Select
-            Case "Bury"
-                Select Case animationYou
-                    Case 0 : imgAttackYou.Image = skill16.Image
-                    Case 1 : imgAttackYou.Image = skill17.Image
-                    Case 2 : imgAttackYou.Image = skill18.Image
-                End Select
-            Case "Attack"
-                Select Case animationYou
-                    Case 0 : imgAttackYou.Image = skill19.Image
-                    Case 1 : imgAttackYou.Image = skill20.Image
-                    Case 2 : imgAttackYou.Image = skill21.Image
-                End Select
-            Case "Flare"
-                Select Case animationYou
-                    Case 0 : imgAttackYou.Image = skill22.Image
-                    Case 1 : imgAttackYou.Image = skill23.Image
-                    Case 2 : imgAttackYou.Image = skill24.Image
-                End Select
-        End Select
+        showAnimationFrame(animationTypeYou, animationYou, imgAttackYou)
 
         animationYou = animationYou + 1
     End Sub

@@ -87,58 +87,66 @@ Partial Public Class frmBattle
             Exit Sub
         End If
 
-        Select Case animationTypeMe
-            Case "FBall"
-                Select Case animationMe
-                    Case 0 : imgAttackMe.Image = skill1.Image
-                    Case 1 : imgAttackMe.Image = skill2.Image
-                    Case 2 : imgAttackMe.Image = skill3.Image
-                End Select
-            Case "Glacr"
-                Select Case animationMe
-                    Case 0 : imgAttackMe.Image = skill4.Image
-                    Case 1 : imgAttackMe.Image = skill5.Image
-                    Case 2 : imgAttackMe.Image = skill6.Image
-                End Select
-            Case "SBall"
-                Select Case animationMe
-                    Case 0 : imgAttackMe.Image = skill7.Image
-                    Case 1 : imgAttackMe.Image = skill8.Image
-                    Case 2 : imgAttackMe.Image = skill9.Image
-                End Select
-            Case "Flood"
-                Select Case animationMe
-                    Case 0 : imgAttackMe.Image = skill10.Image
-                    Case 1 : imgAttackMe.Image = skill11.Image
-                    Case 2 : imgAttackMe.Image = skill12.Image
-                End Select
-            Case "Wind"
-                Select Case animationMe
-                    Case 0 : imgAttackMe.Image = skill13.Image
-                    Case 1 : imgAttackMe.Image = skill14.Image
-                    Case 2 : imgAttackMe.Image = skill15.Image
-                End Select
-            Case "Bury"
-                Select Case animationMe
-                    Case 0 : imgAttackMe.Image = skill16.Image
-                    Case 1 : imgAttackMe.Image = skill17.Image
-                    Case 2 : imgAttackMe.Image = skill18.Image
-                End Select
-            Case "Attack"
-                Select Case animationMe
-                    Case 0 : imgAttackMe.Image = skill19.Image
-                    Case 1 : imgAttackMe.Image = skill20.Image
-                    Case 2 : imgAttackMe.Image = skill21.Image
-                End Select
-            Case "Flare"
-                Select Case animationMe
-                    Case 0 : imgAttackMe.Image = skill22.Image
-                    Case 1 : imgAttackMe.Image = skill23.Image
-                    Case 2 : imgAttackMe.Image = skill24.Image
-                End Select
-        End Select
+        showAnimationFrame(animationTypeMe, animationMe, imgAttackMe)
 
         animationMe = animationMe + 1
+    End Sub
+
+    ''' <summary>
+    ''' Shows frame 0 to 2 of a skill's animation (skill1 to skill24, three for each) in target,
+    ''' for either side.
+    ''' </summary>
+    Private Sub showAnimationFrame(ByVal animationType As String, ByVal frame As Integer, ByVal target As PictureBox)
+        Select Case animationType
+            Case "FBall"
+                Select Case frame
+                    Case 0 : target.Image = skill1.Image
+                    Case 1 : target.Image = skill2.Image
+                    Case 2 : target.Image = skill3.Image
+                End Select
+            Case "Glacr"
+                Select Case frame
+                    Case 0 : target.Image = skill4.Image
+                    Case 1 : target.Image = skill5.Image
+                    Case 2 : target.Image = skill6.Image
+                End Select
+            Case "SBall"
+                Select Case frame
+                    Case 0 : target.Image = skill7.Image
+                    Case 1 : target.Image = skill8.Image
+                    Case 2 : target.Image = skill9.Image
+                End Select
+            Case "Flood"
+                Select Case frame
+                    Case 0 : target.Image = skill10.Image
+                    Case 1 : target.Image = skill11.Image
+                    Case 2 : target.Image = skill12.Image
+                End Select
+            Case "Wind"
+                Select Case frame
+                    Case 0 : target.Image = skill13.Image
+                    Case 1 : target.Image = skill14.Image
+                    Case 2 : target.Image = skill15.Image
+                End Select
+            Case "Bury"
+                Select Case frame
+                    Case 0 : target.Image = skill16.Image
+                    Case 1 : target.Image = skill17.Image
+                    Case 2 : target.Image = skill18.Image
+                End Select
+            Case "Attack"
+                Select Case frame
+                    Case 0 : target.Image = skill19.Image
+                    Case 1 : target.Image = skill20.Image
+                    Case 2 : target.Image = skill21.Image
+                End Select
+            Case "Flare"
+                Select Case frame
+                    Case 0 : target.Image = skill22.Image
+                    Case 1 : target.Image = skill23.Image
+                    Case 2 : target.Image = skill24.Image
+                End Select
+        End Select
     End Sub
 
     Private Sub tmrSpecialAbility_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrSpecialAbility.Tick

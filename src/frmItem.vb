@@ -63,23 +63,8 @@ Public Class frmItem
     End Sub
 
     Private Sub doCaptions()
-        Dim tempString As String = ""
-        Dim tempImage As Integer
-
-        ' The icons are those frmStatusScreen shows beside the same items.
-        Select Case ITEM
-            Case 0 : tempString = "Seed" : tempImage = 0
-            Case 1 : tempString = "Prozac" : tempImage = 1
-            Case 2 : tempString = "Berry" : tempImage = 7
-            Case 3 : tempString = "Blue Potion" : tempImage = 2
-            Case 4 : tempString = "Yellow Potion" : tempImage = 8
-            Case 5 : tempString = "Purple Potion" : tempImage = 6
-            Case 6 : tempString = "Green Potion" : tempImage = 9
-            Case 7 : tempString = "Red Potion" : tempImage = 10
-        End Select
-
-        picItem.Image = GraphicsForm.ImageItems.Images(tempImage)
-        lblItemName.Text = tempString & ":  " & Items(ITEM).ToString
+        picItem.Image = GraphicsForm.ImageItems.Images(ItemIcons(ITEM))
+        lblItemName.Text = ItemNames(ITEM) & ":  " & Items(ITEM).ToString
 
         lblName.Text = ChickenName(CHICKENSELECTED)
         lblHealth.Text = "Health: " & ChickenHp(CHICKENSELECTED).ToString & " / " & ChickenHpMax(CHICKENSELECTED).ToString
