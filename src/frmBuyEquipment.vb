@@ -40,6 +40,7 @@ Public Class frmBuyEquipment
         ' image at that index.
         picChicken.Image = GraphicsForm.ImageChicken.Images(ChickenType(CHICKEN))
         lblName.Text = ChickenName(CHICKEN)
+        CHICKENSELECTED = CHICKEN
         lblCash.Text = "Cash On Hand:  " & CASH.ToString
     End Sub
 

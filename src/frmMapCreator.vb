@@ -257,23 +257,21 @@ Public Class frmMapCreator
                 lblChestsType.Text = "25 to 40 rubies"
             Case 4
                 lblChestsType.Text = "Seed"
-            Case 6
+            Case 5
                 lblChestsType.Text = "Prozac"
-            Case 7
+            Case 6
                 lblChestsType.Text = "Berry"
-            Case 8
-                lblChestsType.Text = "Cheese"
-            Case 9
+            Case 7
                 lblChestsType.Text = "Blue Potion"
-            Case 10
+            Case 8
                 lblChestsType.Text = "Yellow Potion"
-            Case 11
+            Case 9
                 lblChestsType.Text = "Purple Potion"
-            Case 12
+            Case 10
                 lblChestsType.Text = "Green Potion"
-            Case 13
+            Case 11
                 lblChestsType.Text = "Red Potion"
-            Case 14
+            Case 12
                 lblChestsType.Text = "Empty"
 
         End Select
@@ -339,8 +337,7 @@ Public Class frmMapCreator
         ' map box. The next Paint replaces this preview with the current page.
         For x = 0 To 399
             For Y = 0 To 299
-                NumTile = mapTiles(x, Y, MapLayer, 0)
-                Map.CreateGraphics.DrawImage(GraphicsForm.ImageTiles.Images.Item(NumTile), CSng(x * 1.8), CSng(Y * 1.8), 1.8F, 1.8F)
+                Map.CreateGraphics.DrawImage(GraphicsForm.ImageTiles.Images.Item(mapTiles(x, Y, MapLayer, 0)), CSng(x * 1.8), CSng(Y * 1.8), 1.8F, 1.8F)
             Next
         Next
 

@@ -75,7 +75,7 @@ Public Class frmZooMenu
                 " for " & ChickenRank(CHICKENSELECTED) & " rubies?", vbOKCancel, "Revive Chicken?")
                 If result = vbCancel Then Exit Sub
                 CASH -= ChickenRank(CHICKENSELECTED)
-                ChickenHp(CHICKEN) = 1
+                ChickenHp(CHICKENSELECTED) = 1
                 doCaptions()
                 PlayCashSound()
             Case "lblSlaughter"
@@ -120,6 +120,9 @@ Public Class frmZooMenu
         Dim frm As New frmChickenStatus
         frm.ShowDialog()
         frm.Dispose()
+        ' The status screen's arrows move CHICKENSELECTED: show the chicken the buttons act on.
+        CHICKEN = CHICKENSELECTED
+        doCaptions()
     End Sub
 
     Private Sub picTileArrowRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picTileArrowRight.Click

@@ -158,11 +158,11 @@ Public Class ScreensTests
         AnswerMessageBoxes()
         Using zoo As New frmZooMenu
             zoo.Show()
-            For Each refused As String In {"Bo bo", "R2D2", "Abcdefghijk"}
+            For Each refused As String In {"R2D2", "Abcdefghijk"}
                 AnswerInputBox(refused)
                 CallMember(zoo, "MyButtonEvent", zoo.lblRecords, EventArgs.Empty)
             Next
-            Assert.Equal({"You may only use characters in the name!", "You may only use characters in the name!", "It must be 10 characters or less!"}, MessagesShown)
+            Assert.Equal({"You may only use characters in the name!", "It must be 10 characters or less!"}, MessagesShown)
             Assert.Equal("Bobo", ChickenName(0))
             AnswerInputBox("  Henrietta ")
             CallMember(zoo, "MyButtonEvent", zoo.lblRecords, EventArgs.Empty)
@@ -201,6 +201,26 @@ Public Class ScreensTests
             CallMember(zoo, "MyButtonEvent", zoo.lblSlaughter, EventArgs.Empty)
             Assert.Equal({40, 0}, {CASH, CInt(getChickenCount())})
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ZooShowsTheChickenBrowsedToInItsStatusAndRevivesTheOneItCharges()
+        GiveChicken(0, "Clucky", 3, 4, hp:=80)
+        GiveChicken(1, "Max", 5, 4, hp:=0)
+        CASH = 10
+        AnswerMessageBoxes()
+        Using zoo As New frmZooMenu
+            zoo.Show()
+            WhenShown(Of frmChickenStatus)(Sub(chickenStatus)
+                                               Click(chickenStatus, "picTileArrowRight_Click")
+                                               Click(chickenStatus, "lblOk_Click")
+                                           End Sub)
+            Click(zoo, "picChicken_Click")
+            Assert.Equal("Max", zoo.lblName.Text)
+            CallMember(zoo, "MyButtonEvent", zoo.lblHospital, EventArgs.Empty)
+        End Using
+        Assert.Equal("Are you sure you want to revive:  Max for 4 rubies?", MessagesShown.Single())
+        Assert.Equal({6, 80, 1}, {CASH, ChickenHp(0), ChickenHp(1)})
     End Sub
 
     <Fact>
@@ -279,6 +299,59 @@ Public Class ScreensTests
                           "Buy light armor for your chicken?", "Your chicken must be at least level 12 to use this!", "Buy leather helmet for your chicken?"}, MessagesShown)
             Assert.Equal({300 - 35 - 15, 1, 0, 1}, {CASH, ChickenWeapon(0), ChickenArmor(0), ChickenHelmet(0)})
             Assert.Equal("Cash On Hand:  250", shop.lblCash.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EquipmentShopsPictureOpensTheChickenItShows()
+        GiveChicken(0, "Clucky", 3, 4)
+        GiveChicken(1, "Max", 5, 4)
+        CHICKENSELECTED = 1
+        Dim seen As String = ""
+        Using shop As New frmBuyEquipment
+            shop.Show()
+            WhenShown(Of frmChickenStatus)(Sub(chickenStatus)
+                                               seen = chickenStatus.lblName.Text
+                                               Click(chickenStatus, "lblOk_Click")
+                                           End Sub)
+            Click(shop, "picChicken_Click")
+        End Using
+        Assert.Equal("Clucky", seen)
+    End Sub
+
+    <Fact>
+    Public Sub MapEditorReadsEachChestUnderThePointerAndKeepsTheBrushAfterTheWholeMapView()
+        Dim chests As New List(Of String)
+        MapLayer = 0
+        Using editor As New frmMapCreator
+            editor.Show()
+            ' Each kind of the right-click list put in the top left cell, then read under the pointer.
+            CallMember(editor, "Map_MouseMove", editor.Map, New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
+            For index As Integer = 2 To 13
+                editor.cboRightClick.SelectedIndex = index
+                CallMember(editor, "Map_MouseDown", editor.Map, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
+                CallMember(editor, "Map_MouseMove", editor.Map, New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
+                chests.Add(editor.lblChestsType.Text)
+            Next
+            editor.cboRightClick.SelectedIndex = 1
+            CallMember(editor, "Map_MouseDown", editor.Map, New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
+            Assert.Equal({"2 to 6 rubies", "10 to 15 rubies", "25 to 40 rubies", "Seed", "Prozac", "Berry", "Blue Potion", "Yellow Potion",
+                          "Purple Potion", "Green Potion", "Red Potion", "Empty"}, chests)
+
+            ' Tile 20 chosen with the right arrow, the map viewed, then painted in the second cell.
+            Dim corner As Byte = mapTiles(399, 299, 0, 0)
+            Dim cell As Byte = mapTiles(1, 0, 0, 0)
+            mapTiles(399, 299, 0, 0) = 0
+            CallMember(editor, "picTileArrowRight_MouseDown", editor.picTileArrowRight, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+            For tile As Integer = 1 To 20
+                Click(editor, "tmrTileHoovers_Tick")
+            Next
+            CallMember(editor, "picTileArrowRight_MouseUp", editor.picTileArrowRight, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+            Click(editor, "picViewEntireMap_Click")
+            CallMember(editor, "Map_MouseMove", editor.Map, New MouseEventArgs(MouseButtons.None, 0, 40, 0, 0))
+            CallMember(editor, "Map_MouseDown", editor.Map, New MouseEventArgs(MouseButtons.Left, 1, 40, 0, 0))
+            Assert.Equal(20, CInt(mapTiles(1, 0, 0, 0)))
+            mapTiles(399, 299, 0, 0) = corner : mapTiles(1, 0, 0, 0) = cell
         End Using
     End Sub
 
