@@ -422,6 +422,14 @@ errs:
         End Select
         Return "ERROR"
     End Function
+
+    ''' <summary>
+    ''' Whether one of the trainer's TrainerAbilities is the one named, e.g. "Command" for
+    ''' "Command - This ability allows chickens to start with ...".
+    ''' </summary>
+    Public Function hasTrainerAbility(ByVal ability As String) As Boolean
+        Return InStr(TrainerAbilities(0), ability + " - ") = 1 Or InStr(TrainerAbilities(1), ability + " - ") = 1 Or InStr(TrainerAbilities(2), ability + " - ") = 1
+    End Function
     ''' <summary>
     ''' The Play*Sound helpers all rebuild FILENAME through GETPATH and play through playTheSound.
     ''' They make no sound when EnableSound is 0.
@@ -1463,7 +1471,7 @@ losterror:
         Dim hpGain, mpGain As Integer
         If Items(theItem) <= 0 Then Return False
         getItemGain(theItem, ChickenHpMax(theChicken), ChickenMpMax(theChicken), hpGain, mpGain)
-        If Mid(TrainerAbilities(0), 1, 5) = "Tonic" Or Mid(TrainerAbilities(1), 1, 5) = "Tonic" Or Mid(TrainerAbilities(2), 1, 5) = "Tonic" Then
+        If hasTrainerAbility("Tonic") Then
             hpGain = CInt(hpGain * 1.5)
             mpGain = CInt(mpGain * 1.5)
         End If

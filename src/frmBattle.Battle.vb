@@ -66,6 +66,7 @@ Partial Class frmBattle
         If ChickenArmorEnemy <> 0 Then picArmor2.Image = GraphicsForm.ImageArmor.Images(ChickenArmorEnemy - 1)
 
         barBehaviorME.Value = 50
+        If hasTrainerAbility("Command") Then barBehaviorME.Value = 60
         barBehaviorYOU.Value = 50
         barSpeedMe.Value = 0
         barSpeedYou.Value = 0
@@ -80,6 +81,8 @@ Partial Class frmBattle
         ' The faster the chicken, the faster its bar fills: speed 10 fills a step every 100 ms.
         tmrSpeed1.Interval = CInt(2000 / (10 + ChickenSpeed(CHICKENSELECTED)))
         tmrSpeed2.Interval = CInt(2000 / (10 + ChickenSpeedEnemy))
+        ' The trainer's Haste fills the bar 10% faster, as the Haste skill does.
+        If hasTrainerAbility("Haste") Then useSkillEffect("Haste", 1)
         tmrSpeed1.Enabled = True
         tmrSpeed2.Enabled = True
         tmrKeepAlive.Enabled = ISCONNECTED
@@ -191,13 +194,15 @@ Partial Class frmBattle
 
     ''' <summary>
     ''' The computer enemy's turn: a Berry or Seed when its health is down to a third, sometimes one
-    ''' of its damage skills when it has the points, otherwise an attack by chickenAttack's hit rule
-    ''' turned round.
+    ''' of its damage skills or of the skills useSkillEffect gives when it has the points, otherwise
+    ''' an attack by chickenAttack's hit rule turned round. The trainer's Nature takes 1 off each
+    ''' damage skill, Protect adds 1 to the defense of the hit roll.
     ''' </summary>
     Private Sub enemyTurn()
         Dim skill As String = Choose(RAND(1, 3), ChickenSpecial1Enemy, ChickenSpecial2Enemy, ChickenSpecial3Enemy)
         Dim increase As Byte
         Dim hpGain, mpGain As Integer
+        Dim defense As Integer = ChickenDefense(CHICKENSELECTED)
 
         DEFENDENABLED2 = False
 
@@ -216,13 +221,18 @@ Partial Class frmBattle
             animationTypeYou = skill
             doSpellAnimation2()
             showBlood(2)
-            If SPECIALABILITY1 <> 2 Then doDamage2(getSkillDamage(skill))
+            If SPECIALABILITY1 <> 2 Then doDamage2(getSkillDamage(skill) - If(hasTrainerAbility("Nature"), 1, 0))
+            showTalking(ChickenEnemyName + " has used " + Split(getSkillText(skill), " - ")(0) + "!")
+        ElseIf getSkillDamage(skill) = 0 And ChickenMpEnemy >= getSkillCost(skill) And RAND(1, 3) = 1 AndAlso useSkillEffect(skill, 2) Then
+            ChickenMpEnemy -= getSkillCost(skill)
+            numTurns2 = 0
             showTalking(ChickenEnemyName + " has used " + Split(getSkillText(skill), " - ")(0) + "!")
         Else
             If SPECIALABILITY1 = 1 Then increase = 15
             If SPECIALABILITY1 = 3 Then increase = 25       'DODGE
+            If hasTrainerAbility("Protect") Then defense += 1
 
-            If (50 + (Int(ChickenPowerEnemy / 5)) - (Int(ChickenDefense(CHICKENSELECTED) / 5))) >= RAND(1, 100) + increase Then
+            If (50 + (Int(ChickenPowerEnemy / 5)) - (Int(defense / 5))) >= RAND(1, 100) + increase Then
                 doAttack2()
                 PlayPunchSound()
 
@@ -385,10 +395,14 @@ Partial Class frmBattle
     End Sub
 
     ''' <summary>
-    ''' Uses Items(theItem) on the player's chicken by the one rule, useItem. With none left the
-    ''' turn is not used.
+    ''' Uses Items(theItem) on the player's chicken by the one rule, useItem. With none left, or
+    ''' for a Robotic chicken, the turn is not used.
     ''' </summary>
     Private Sub useBattleItem(ByVal theItem As Integer)
+        If ChickenType(CHICKENSELECTED) = 7 Then
+            showTalking("Robotic chickens cant use items!")
+            Exit Sub
+        End If
         If useItem(theItem, CHICKENSELECTED) = False Then
             showTalking("You do not have any " + ItemNames(theItem) + "!")
             Exit Sub
@@ -452,12 +466,13 @@ Partial Class frmBattle
     End Function
 
     ''' <summary>
-    ''' The player's chicken uses one of its skills, paying the skill points its text states. With
-    ''' too few points the turn is not used.
+    ''' The player's chicken uses one of its skills, paying the skill points its text states, 10%
+    ''' fewer with the trainer's Skill. With too few points the turn is not used.
     ''' </summary>
     Private Sub useSkill(ByVal skill As String)
         Dim skillName As String = Split(getSkillText(skill), " - ")(0)
         Dim cost As Integer = getSkillCost(skill)
+        If hasTrainerAbility("Skill") Then cost = CInt(cost * 0.9)
         Dim damage As Integer = getSkillDamage(skill)
         Dim hpBefore As Integer = ChickenHpEnemy
 
@@ -479,7 +494,7 @@ Partial Class frmBattle
                 showBlood(1)
                 PlayFireSound()
                 If ISCONNECTED = True Then sendData("^X" + skill) : sendData("^U" + CStr(damage)) : sendData("^T" + CStr(damage))
-                ChickenHpEnemy = Math.Max(0, ChickenHpEnemy - damage)
+                If SPECIALABILITY2 <> 2 Then ChickenHpEnemy = Math.Max(0, ChickenHpEnemy - damage)
             Case "Jump", "Sneak"                                ' always hit
                 doAttack1()
                 PlayPunchSound()
@@ -490,30 +505,55 @@ Partial Class frmBattle
                 doAttack1()
                 PlayPunchSound()
                 healChicken((hpBefore - ChickenHpEnemy) \ 4)
-            Case "Regen"
-                healChicken(RAND(3, 6))
-            Case "Focus"
-                barBehaviorME.Value = Math.Min(barBehaviorME.Maximum, barBehaviorME.Value + 10)
-                If ISCONNECTED = True Then sendData("^V" + CStr(barBehaviorME.Value))
-            Case "Dodge" : SPECIALABILITY1 = 3
-            Case "Cnter" : SPECIALABILITY1 = 6
-            Case "Might" : SPECIALABILITY1 = 4                  'POWER HOUR
-            Case "Protc" : SPECIALABILITY1 = 5                  'PRIDE
-            Case "Hide"
-                SPECIALABILITY1 = 2
-                picChicken1.Visible = False
-            Case "Mirror"
-                SPECIALABILITY1 = 2
-                picChicken3.Image = picChicken1.Image
-                picChicken3.Left = picChicken1.Left - 40
-                picChicken3.Top = picChicken1.Top
-                picChicken3.Visible = True
-            Case "Freez" : tmrSpeed2.Interval = CInt(tmrSpeed2.Interval * 1.1)
-            Case "Haste" : tmrSpeed1.Interval = Math.Max(1, CInt(tmrSpeed1.Interval / 1.1))
+            Case Else
+                useSkillEffect(skill, 1)
         End Select
 
         endTurn()
     End Sub
+
+    ''' <summary>
+    ''' The effect of a skill that does no damage, for the player's side (1) or the computer
+    ''' enemy's (2): the side's skill flag (SPECIALABILITY1 or SPECIALABILITY2, cleared by
+    ''' tmrSpecialAbility_Tick), its chicken hidden or its mirror image shown beside it, the speed
+    ''' bars, its behavior or its health. False, doing nothing, for a skill with another effect.
+    ''' </summary>
+    Private Function useSkillEffect(ByVal skill As String, ByVal side As Integer) As Boolean
+        Dim chicken As PictureBox = If(side = 1, picChicken1, picChicken2)
+        Dim mirror As PictureBox = If(side = 1, picChicken3, picChicken4)
+        Dim ownSpeed As Timer = If(side = 1, tmrSpeed1, tmrSpeed2)
+        Dim otherSpeed As Timer = If(side = 1, tmrSpeed2, tmrSpeed1)
+        Dim behavior As ProgressBar = If(side = 1, barBehaviorME, barBehaviorYOU)
+        Dim flag As Integer
+
+        Select Case skill
+            Case "Regen"
+                If side = 1 Then healChicken(RAND(3, 6)) Else ChickenHpEnemy = Math.Min(ChickenHpMaxEnemy, ChickenHpEnemy + RAND(3, 6))
+            Case "Focus"
+                behavior.Value = Math.Min(behavior.Maximum, behavior.Value + 10)
+                If ISCONNECTED = True Then sendData("^V" + CStr(behavior.Value))
+            Case "Dodge" : flag = 3
+            Case "Cnter" : flag = 6
+            Case "Might" : flag = 4                             'POWER HOUR
+            Case "Protc" : flag = 5                             'PRIDE
+            Case "Hide"
+                flag = 2
+                chicken.Visible = False
+            Case "Mirror"
+                flag = 2
+                mirror.Image = chicken.Image
+                mirror.Left = chicken.Left + If(side = 1, -40, 40)
+                mirror.Top = chicken.Top
+                mirror.Visible = True
+            Case "Freez" : otherSpeed.Interval = CInt(otherSpeed.Interval * 1.1)
+            Case "Haste" : ownSpeed.Interval = Math.Max(1, CInt(ownSpeed.Interval / 1.1))
+            Case Else : Return False
+        End Select
+
+        If flag <> 0 And side = 1 Then SPECIALABILITY1 = flag
+        If flag <> 0 And side = 2 Then SPECIALABILITY2 = flag
+        Return True
+    End Function
 
     Private Sub healChicken(ByVal amount As Integer)
         ChickenHp(CHICKENSELECTED) = Math.Min(ChickenHpMax(CHICKENSELECTED), ChickenHp(CHICKENSELECTED) + amount)
@@ -530,7 +570,7 @@ Partial Class frmBattle
         FORFIETS += 1
         chickenForfeits(CHICKENSELECTED) += 1
 
-        If ISCONNECTED = True Then sendData("^Z")
+        If ISCONNECTED = True Then sendData("^Z") : setServerLog("Forfeited the match against " + EnemyName + " - YOU LOSE!")
 
         MsgBox("You have forfeited the match!")
 
@@ -542,13 +582,15 @@ Partial Class frmBattle
 
         LOSSES += 1
         chickenLosses(CHICKENSELECTED) += 1
+        If ISCONNECTED = True Then setServerLog("Lost the match against " + EnemyName + " - YOU LOSE!")
 
         closeBattle()
     End Sub
 
     ''' <summary>
     ''' A win. Tournament fights (FightType 0 to 12) pay the experience and cash frmTournamentScreen
-    ''' shows for them, the medal fights 13 and 14 as 12; the level rises each time the experience
+    ''' shows for them, the medal fights 13 and 14 as 12 (10% more experience with the trainer's
+    ''' Training, 20% more cash with Bribe); the level rises each time the experience
     ''' reaches ChickenExperienceNext, with one rank's growth as the arcade gives it.
     ''' </summary>
     Private Sub tmrEnemyDead_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrEnemyDead.Tick
@@ -560,10 +602,11 @@ Partial Class frmBattle
 
         WINS += 1
         chickenWins(CHICKENSELECTED) += 1
+        If ISCONNECTED = True Then setServerLog("Won the match against " + EnemyName + " - YOU WIN!")
 
         If FightType <= 14 Then
-            ChickenExperience(CHICKENSELECTED) += expEarned(Math.Min(FightType, 12))
-            CASH += cashEarned(Math.Min(FightType, 12))
+            ChickenExperience(CHICKENSELECTED) += CInt(expEarned(Math.Min(FightType, 12)) * If(hasTrainerAbility("Training"), 1.1, 1))
+            CASH += CInt(cashEarned(Math.Min(FightType, 12)) * If(hasTrainerAbility("Bribe"), 1.2, 1))
             PlayCashSound()
 
             Do While ChickenExperienceNext(CHICKENSELECTED) > 0 And ChickenExperience(CHICKENSELECTED) >= ChickenExperienceNext(CHICKENSELECTED)

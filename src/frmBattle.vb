@@ -276,7 +276,7 @@ Partial Public Class frmBattle
 
         If DEFENDENABLED1 = True Then currentWeapon = currentWeapon - 4
         If SPECIALABILITY1 = 5 Then currentWeapon = currentWeapon - 2                                                       'PRIDE
-        If SPECIALABILITY1 = 4 Then currentWeapon = currentWeapon + RAND(1, 6)
+        If SPECIALABILITY2 = 4 Then currentWeapon = currentWeapon + RAND(1, 6)
 
         If currentWeapon < 1 Then currentWeapon = 1
 
@@ -323,6 +323,7 @@ Partial Public Class frmBattle
             PlayPunchSound()
 
             If SPECIALABILITY2 = 7 Then doAttack1()                                    'TWICE AS NICE
+            If SPECIALABILITY2 = 6 Then doAttack2()                                    'COUNTER
         Else
             PlayMissSound()
 
@@ -368,7 +369,7 @@ Partial Public Class frmBattle
 
         If ISCONNECTED = True Then sendData("^U" + CStr(currentWeapon)) : sendData("^T" + CStr(currentWeapon))
 
-        If SPECIALABILITY1 <> 2 Then
+        If SPECIALABILITY2 <> 2 Then
             If ChickenHpEnemy - currentWeapon < 0 Then
                 ChickenHpEnemy = 0
             Else

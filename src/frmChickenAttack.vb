@@ -119,6 +119,7 @@ Public Class frmChickenAttack
         ChickenHpEnemy = ChickenHpMaxEnemy
         ' The enemy starts the battle at full health and full magic.
         ChickenMpEnemy = ChickenMpMaxEnemy
+        ChickenEnemyName = getRandomChickenName()
 
         If ChickenTypeEnemy = 6 Then
             ChickenSpecial1Enemy = getRandomAbility(1)
@@ -291,7 +292,7 @@ Public Class frmChickenAttack
         ChickenSpecial4(getChickenCount) = GetChickenAbilityDescription(ChickenTypeEnemy, 4)
         ChickenSpecial5(getChickenCount) = GetChickenAbilityDescription(ChickenTypeEnemy, 5)
         ChickenSpecial6(getChickenCount) = GetChickenAbilityDescription(ChickenTypeEnemy, 6)
-        ChickenName(getChickenCount) = EnemyName
+        ChickenName(getChickenCount) = ChickenEnemyName
         ChickenType(getChickenCount) = ChickenTypeEnemy
         ' Experience starts at the threshold for its current level, with the next threshold at the
         ' level above.

@@ -37,6 +37,15 @@ Public Class frmItem
     End Sub
 
     Private Sub lblUse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblUse.Click
+        If ChickenType(CHICKENSELECTED) = 7 Then
+            MsgBox("Robotic chickens cant use items!", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        If ChickenHp(CHICKENSELECTED) = 0 Then
+            MsgBox("This chicken is dead!  You have to visit the zoo to revive it!", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+
         ' useItem is the one rule for items, the battle's too. It does nothing and returns False
         ' when there is none of the item left.
         If Not useItem(ITEM, CHICKENSELECTED) Then

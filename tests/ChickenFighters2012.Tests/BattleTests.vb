@@ -52,6 +52,103 @@ Public Class BattleTests
         Assert.False(battle.tmrSpeed1.Enabled)
     End Sub
 
+    ''' <summary>Fills the computer enemy's speed bar to its last step: one tick of tmrSpeed2 is its turn.</summary>
+    Private Shared Sub EnemyTurn(ByVal battle As frmBattle)
+        battle.barSpeedYou.Value = battle.barSpeedYou.Maximum - 1
+        Click(battle, "tmrSpeed2_Tick")
+    End Sub
+
+    <Fact>
+    Public Sub AfterThePlayersHideHisOwnHitsStillHurtTheEnemy()
+        ChickenSpecial5(0) = "Hide"
+        Dim battle As frmBattle = StartBattle()
+        Click(battle, "lbl3_Click")
+        Click(battle, "lbl2_Click")
+        Assert.Equal(22, ChickenMp(0))
+
+        PlayerTurn(battle)
+        Click(battle, "lbl1_Click")
+        Assert.Equal(99, ChickenHpEnemy)
+        battle.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub ThePlayersMightDoesNotRaiseTheEnemysHits()
+        ChickenSpecial5(0) = "Might"
+        Dim battle As frmBattle = StartBattle()
+        Click(battle, "lbl3_Click")
+        Click(battle, "lbl2_Click")
+
+        ' The enemy's bare claws hit for 1.
+        EnemyTurn(battle)
+        Assert.Equal(49, ChickenHp(0))
+        battle.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub TheEnemyHidesForItsPointsAndComesBackWhenTheSkillRunsOut()
+        ChickenSpecial1Enemy = "Hide" : ChickenSpecial2Enemy = "Hide" : ChickenSpecial3Enemy = "Hide" : ChickenMpEnemy = 10
+        Dim battle As New frmBattle
+        battle.Show()
+        Do Until battle.txtText.Text = "Kiki has used Hide!"
+            Assert.True(ChickenHp(0) > 1)
+            EnemyTurn(battle)
+        Loop
+        Assert.False(battle.picChicken2.Visible)
+        Assert.Equal(2, ChickenMpEnemy)
+
+        ' Hidden, the player's hit misses it; 30 seconds on it is back.
+        PlayerTurn(battle)
+        Click(battle, "lbl1_Click")
+        Assert.Equal(100, ChickenHpEnemy)
+        For second As Integer = 1 To 30
+            Click(battle, "tmrSpecialAbility_Tick")
+        Next
+        Assert.True(battle.picChicken2.Visible)
+        battle.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub TrainerAbilitiesChangeTheFiguresTheyName()
+        ' Kan (HEROID 0): Nature, Skill, Command.
+        For n As Integer = 0 To 2 : TrainerAbilities(n) = GetTrainerAbilityDescription(0, n + 1) : Next
+        ChickenHpMax(0) = 1000 : ChickenHp(0) = 1000 : ChickenMpMaxEnemy = 1000 : ChickenMpEnemy = 1000
+        ChickenSpecial1Enemy = "Bury" : ChickenSpecial2Enemy = "Bury" : ChickenSpecial3Enemy = "Bury"
+        Dim battle As frmBattle = StartBattle()
+        Assert.Equal(60, battle.barBehaviorME.Value)
+        Click(battle, "lbl3_Click")
+        Click(battle, "lbl3_Click")
+        Assert.Equal(21, ChickenMp(0))
+        ' Bury's 5 to 8 damage is 4 to 7.
+        Dim damages As New List(Of Integer)
+        Do Until damages.Count = 20
+            Dim hp As Integer = ChickenHp(0)
+            EnemyTurn(battle)
+            If battle.txtText.Text = "Kiki has used Bury!" Then damages.Add(hp - ChickenHp(0))
+        Loop
+        Assert.All(damages, Sub(damage) Assert.InRange(damage, 4, 7))
+        battle.Dispose()
+
+        ' Ryu (HEROID 1): Haste, Training, Bribe.
+        For n As Integer = 0 To 2 : TrainerAbilities(n) = GetTrainerAbilityDescription(1, n + 1) : Next
+        ChickenHpEnemy = 1 : FightType = 12
+        battle = StartBattle()
+        Assert.Equal(91, battle.tmrSpeed1.Interval)
+        Click(battle, "lbl1_Click")
+        Click(battle, "tmrEnemyDead_Tick")
+        Assert.Equal({330, 540}, {ChickenExperience(0), CASH})
+
+        ' Marlee (HEROID 2): Protect's +1 defense takes the enemy's 1% hit chance to none.
+        For n As Integer = 0 To 2 : TrainerAbilities(n) = GetTrainerAbilityDescription(2, n + 1) : Next
+        ChickenHp(0) = 1000 : ChickenHpEnemy = 100 : ChickenMpEnemy = 0 : ChickenDefense(0) = 4 : ChickenPowerEnemy = -245
+        battle = StartBattle()
+        For turn As Integer = 1 To 500
+            EnemyTurn(battle)
+        Next
+        Assert.Equal(1000, ChickenHp(0))
+        battle.Dispose()
+    End Sub
+
     <Fact>
     Public Sub MedalFightWonByAttackRecordsTheWinPaysAndRaisesTheLevels()
         ChickenHpEnemy = 1 : FightType = 12
@@ -118,14 +215,17 @@ Public Class BattleTests
     End Sub
 
     <Fact>
-    Public Sub WildChickenIsBuiltFromItsOwnType()
-        ' AREA 1 holds Earth chickens; the player's slot 0 is Arctic.
-        AREA = 1
+    Public Sub WildChickenIsBuiltFromItsOwnTypeAndCapturedUnderItsOwnName()
+        ' AREA 1 holds Earth chickens up to rank 4, tame to the player's rank 4 Arctic chicken.
+        AREA = 1 : ChickenRank(0) = 4 : ChickenEnemyName = ""
         Using attack As New frmChickenAttack
             CallMember(attack, "frmChickenAttack_Load", attack, EventArgs.Empty)
+            Assert.NotEqual("", ChickenEnemyName)
+            Click(attack, "lblCapture_Click")
         End Using
         Assert.Equal(3, CInt(ChickenTypeEnemy))
         Assert.Equal({"Bury", "Drain", "Wind"}, {ChickenSpecial1Enemy, ChickenSpecial2Enemy, ChickenSpecial3Enemy})
+        Assert.Equal(ChickenEnemyName, ChickenName(1))
     End Sub
 
     <Fact>
@@ -176,6 +276,15 @@ Public Class BattleTests
         Assert.Equal("Red 1", battle.lbl4.Text)
         Click(battle, "lbl4_Click")
         Assert.Equal({50, 30, 0}, {ChickenHp(0), ChickenMp(0), Items(7)})
+
+        ' A Robotic chicken cant use items: the turn stays.
+        PlayerTurn(battle)
+        ChickenType(0) = 7 : ChickenHp(0) = 10 : Items(0) = 1
+        Click(battle, "lbl4_Click")
+        Click(battle, "lbl1_Click")
+        Assert.Equal("Robotic chickens cant use items!", battle.txtText.Text)
+        Assert.Equal({10, 1}, {ChickenHp(0), Items(0)})
+        Assert.False(battle.tmrSpeed1.Enabled)
         battle.Dispose()
     End Sub
 
@@ -187,6 +296,7 @@ Public Class BattleTests
         Dim other As TcpClient = listener.AcceptTcpClient()
         Variables.networkStream = Variables.tcpClient.GetStream() : ISCONNECTED = True : WHOAMI = 0
         Items(0) = 1 : ChickenHp(0) = 30
+        If File.Exists(Path.Combine(Application.StartupPath, "server.log")) Then File.Delete(Path.Combine(Application.StartupPath, "server.log"))
         AnswerMessageBoxes()
         Try
             Dim battle As frmBattle = StartBattle()
@@ -204,7 +314,7 @@ Public Class BattleTests
             Click(battle, "tmrKeepAlive_Tick")
             Assert.Equal({37, 0}, {ChickenHp(0), ChickenHpEnemy})
             Assert.True(battle.tmrEnemyDead.Enabled)
-            battle.Dispose()
+            Click(battle, "tmrEnemyDead_Tick")
 
             ' A forfeit sends ^Z.
             ChickenHpEnemy = 100
@@ -212,6 +322,21 @@ Public Class BattleTests
             Received(other)
             Click(battle, "lbl5_Click")
             Assert.Equal("^Z", Received(other))
+
+            ' Knocked out by the other side.
+            battle = StartBattle()
+            other.GetStream().Write(System.Text.Encoding.ASCII.GetBytes("^T99"), 0, 4)
+            Threading.Thread.Sleep(200)
+            Click(battle, "tmrKeepAlive_Tick")
+            Click(battle, "tmrHeroDead_Tick")
+
+            ' Each result is in the log the Log viewer shows, naming the opponent.
+            Using menu As New frmMultiplayer
+                Click(menu, "lblLog_Click")
+                For Each line As String In {"Opponent has forfieted the match - YOU WIN!", "Won the match against Joey - YOU WIN!", "Forfeited the match against Joey - YOU LOSE!", "Lost the match against Joey - YOU LOSE!"}
+                    Assert.Contains(line, menu.txtLog.Text)
+                Next
+            End Using
         Finally
             ISCONNECTED = False
             other.Close() : Variables.tcpClient.Close() : listener.Stop()

@@ -48,6 +48,22 @@ Public Class FormsTests
     End Sub
 
     <Fact>
+    Public Sub AnItemIsRefusedToARoboticChickenAndToADeadOne()
+        ChickenRank(0) = 1 : ChickenHpMax(0) = 20 : ChickenHp(0) = 5 : ChickenType(0) = 7
+        CHICKENSELECTED = 0
+        Items(0) = 2
+        AnswerMessageBoxes()
+        Using frm As New frmItem
+            CallMember(frm, "frmItem_Load", frm, EventArgs.Empty)
+            Click(frm, "lblUse_Click")
+            ChickenType(0) = 3 : ChickenHp(0) = 0
+            Click(frm, "lblUse_Click")
+        End Using
+        Assert.Equal({"Robotic chickens cant use items!", "This chicken is dead!  You have to visit the zoo to revive it!"}, MessagesShown)
+        Assert.Equal({0, 2}, {ChickenHp(0), Items(0)})
+    End Sub
+
+    <Fact>
     Public Sub ThePCDialogPlaysAndClosesOnCancel()
         Dim frm As New frmAnime
         CallMember(frm, "frmAnime_Load", frm, EventArgs.Empty)
