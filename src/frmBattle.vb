@@ -354,9 +354,7 @@ Partial Public Class frmBattle
             Case 4 : currentWeapon -= 8
         End Select
 
-        If Mid(TrainerAbilities(0), 1, 5) = "Might" Then currentWeapon = currentWeapon + RAND(0, 2)
-        If Mid(TrainerAbilities(1), 1, 5) = "Might" Then currentWeapon = currentWeapon + RAND(0, 2)
-        If Mid(TrainerAbilities(2), 1, 5) = "Might" Then currentWeapon = currentWeapon + RAND(0, 2)
+        If hasTrainerAbility("Might") Then currentWeapon = currentWeapon + RAND(0, 2)
 
         If SPECIALABILITY1 = 4 Then currentWeapon = currentWeapon + RAND(1, 6)              'POWER HOUR
         If DEFENDENABLED2 = True Then currentWeapon = currentWeapon - 4                     'DEFEND
