@@ -110,6 +110,7 @@ End Class
 ' Tiles read before the failure keep their new values, and the rest keep whatever they held
 ' before.
 errs:
+        If INPUTFILE IsNot Nothing Then INPUTFILE.Close()
         MsgBox("An error has occured loading the map in function LoadMap() in Subroutines!  The exact error was:  " & Err.Description, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, "An error has occured!")
 End Sub
     ''' <summary>
@@ -161,6 +162,7 @@ End Sub
 ' Settings read before the failing line keep their new values, and the ones after it keep what
 ' they held before.
 errs:
+        If INPUTFILE IsNot Nothing Then INPUTFILE.Close()
         MsgBox("An error has occured loading the configuration file in function LoadConfig() in Subroutines!  To fix this problem try deleting the config.ini file from the installed directory.  The exact error was:  " & Err.Description, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, "An error has occured!")
 End Sub
     ''' <summary>
@@ -579,6 +581,7 @@ errs:
             backgroundMusic.Stop()
             backgroundMusic.Open(FILENAME)
         End If
+        RemoveHandler backgroundMusic.Ending, New EventHandler(AddressOf MusicEnds)
         AddHandler backgroundMusic.Ending, New EventHandler(AddressOf MusicEnds)
         backgroundMusic.Play()
     End Sub

@@ -9,6 +9,8 @@ Partial Class frmBattle
     Private ChickenWalk1Direction As Byte
     Private ChickenWalk2Direction As Byte
     Private bloodCounter As Integer
+    ' A read can end inside a message, so its last message waits here for the next tick.
+    Private lastMessage As String = ""
     Private DEFENDENABLED1 As Boolean
     Private DEFENDENABLED2 As Boolean
     Private animationMe As Integer

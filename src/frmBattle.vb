@@ -4,7 +4,7 @@ Partial Public Class frmBattle
 
     Private Sub showBlood(ByVal whichOne As Byte)
         bloodCounter = bloodCounter + 1
-        If bloodCounter = 20 Then bloodCounter = 20
+        If bloodCounter > 20 Then bloodCounter = 0
 
         If whichOne = 2 Then
             Select Case bloodCounter
@@ -393,18 +393,23 @@ Partial Public Class frmBattle
         If ISCONNECTED = False Then disconnectClient() : Me.Dispose() : Exit Sub
 
         If networkStream.CanRead = False Or networkStream.CanWrite = False Then disconnectClient(1) : Me.Dispose() : Exit Sub
-        If networkStream.DataAvailable = False Then Exit Sub
+        If networkStream.DataAvailable = False AndAlso lastMessage = "" Then Exit Sub
 
         On Error GoTo TheError
 
         Dim bytes(tcpClient.ReceiveBufferSize) As Byte
-        networkStream.Read(bytes, 0, CInt(tcpClient.ReceiveBufferSize))
+        Dim count As Integer
+        If networkStream.DataAvailable Then count = networkStream.Read(bytes, 0, CInt(tcpClient.ReceiveBufferSize))
 
         Dim returnData As String
         Dim arrInformation() As String
 
-        returnData = System.Text.Encoding.ASCII.GetString(bytes)
+        ' A message kept from the last read is finished by this one.
+        returnData = lastMessage & System.Text.Encoding.ASCII.GetString(bytes, 0, count)
+        lastMessage = ""
         arrInformation = Split(returnData, "^", , CompareMethod.Binary)
+        ' The last message of a read may still be cut off, so it is run on the next tick instead.
+        If count > 0 Then lastMessage = "^" & arrInformation(arrInformation.Length - 1) : arrInformation(arrInformation.Length - 1) = ""
 
         Dim X As Integer
         Dim tCheck As Integer

@@ -29,6 +29,7 @@ Public Class frmBreed
 
         'Button Arrows
         Panel1.BackgroundImage = New Bitmap("background.jpg")
+        AddHandler Disposed, AddressOf Panel1.BackgroundImage.Dispose
         picTileArrowLeft.Image = GraphicsForm.picTileArrowLeft.Image
         picTileArrowRight.Image = GraphicsForm.picTileArrowRight.Image
         picTileArrowLeft2.Image = GraphicsForm.picTileArrowLeft.Image

@@ -19,6 +19,7 @@ Public Class frmBuyEquipment
         ' The path is relative to the working directory. New Bitmap throws if the file is missing,
         ' and the form then fails to load.
         Panel1.BackgroundImage = New Bitmap("background.jpg")
+        AddHandler Disposed, AddressOf Panel1.BackgroundImage.Dispose
         picHelmet1.Image = GraphicsForm.ImageHelmet.Images(0)
         picHelmet2.Image = GraphicsForm.ImageHelmet.Images(1)
         picHelmet3.Image = GraphicsForm.ImageHelmet.Images(2)

@@ -14,6 +14,7 @@ Partial Public Class frmBuyItems
         Me.UpdateStyles()
 
         Me.Panel1.BackgroundImage = New Bitmap("background.jpg")
+        AddHandler Disposed, AddressOf Me.Panel1.BackgroundImage.Dispose
         ' pic2 sits beside the Prozac row and pic3 beside the Berry row, so these image indexes do
         ' not follow the Items indexes.
         pic1.Image = GraphicsForm.ImageItems.Images(0)

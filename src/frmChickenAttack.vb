@@ -39,6 +39,7 @@ Public Class frmChickenAttack
         ' The file path is resolved against the working directory, and Bitmap throws if the file
         ' is missing.
         Panel1.BackgroundImage = New Bitmap("background.jpg")
+        AddHandler Disposed, AddressOf Panel1.BackgroundImage.Dispose
         picChicken.BackgroundImage = Panel1.BackgroundImage
         picTileArrowLeft.Image = GraphicsForm.picTileArrowLeft.Image
         picTileArrowRight.Image = GraphicsForm.picTileArrowRight.Image

@@ -29,13 +29,14 @@ Public Class frmChickenStatus
         Me.SetStyle(ControlStyles.CacheText, True)
         Me.UpdateStyles()
         Panel1.BackgroundImage = New Bitmap("statusbackground.jpg")
+        AddHandler Disposed, AddressOf Panel1.BackgroundImage.Dispose
 
         doCaptions()
         ' The arrows step from the fighter that was selected when the screen opened.
         CHICKEN = CHICKENSELECTED
-        lblWins.Text = "This chicken has " & chickenWins(CHICKENSELECTED) & " wins, " & chickenForfeits(CHICKENSELECTED) & " forfiets, " & chickenLosses(CHICKENSELECTED) & " losses."
 
         Me.BackgroundImage = New Bitmap("background.jpg")
+        AddHandler Disposed, AddressOf Me.BackgroundImage.Dispose
         ' The equipment and chicken pictures reuse the form background behind their stretched
         ' images.
         picArmor.BackgroundImage = Me.BackgroundImage
@@ -98,6 +99,7 @@ Public Class frmChickenStatus
         lblAbility2.Text = ChickenSpecial2(CHICKENSELECTED).ToString
         lblAbility3.Text = ChickenSpecial3(CHICKENSELECTED).ToString
         lblExperience.Text = "Exp: " & ChickenExperience(CHICKENSELECTED).ToString
+        lblWins.Text = "This chicken has " & chickenWins(CHICKENSELECTED) & " wins, " & chickenForfeits(CHICKENSELECTED) & " forfiets, " & chickenLosses(CHICKENSELECTED) & " losses."
 
         Select Case ChickenWeapon(CHICKENSELECTED)
             Case 0

@@ -40,6 +40,7 @@ Public Class frmGame
         End If
         ' A relative path, so the file is looked up in the process's current directory.
         Panel1.BackgroundImage = New System.Drawing.Bitmap("background.jpg")
+        AddHandler Disposed, AddressOf Panel1.BackgroundImage.Dispose
         'DO A SAVE / LOAD CHECK
         On Error GoTo WorstHappen
         GETPATH()
@@ -341,6 +342,7 @@ WorstHappen:
             'DONT OFFER PREMIUM SERVICES IF YOU DONT HAVE ANY CHICKENS
             If getChickenCount() = 0 Then
                 MsgBox("There are no chickens on this saved game!")
+                Me.Cursor = Cursors.Default
                 Exit Sub
             End If
             'OFFER PREMIUM SHOP A CHICKEN SERVICES
@@ -364,6 +366,10 @@ WorstHappen:
         Me.Dispose()
         Exit Sub
 WorstHappen:
+        ' The reader is closed and the plain copy of the slot deleted, as after a whole read.
+        If sr IsNot Nothing Then sr.Close()
+        GETPATH()
+        System.IO.File.Delete(FILENAME & "Save\Game.sv" & SAVENUMBER.ToString & ".bak")
         MsgBox("An error has occured saving the game in function LOAD_GAME in frmGame!  The exact error was:  " & Err.Description, MsgBoxStyle.Critical, "An error has occured!")
         Me.Cursor = Cursors.Default
     End Sub

@@ -398,7 +398,8 @@ Public Class frmMap
                     MsgBox("WARNING!  You have pressed the debug key!  The following screens will allow you to modify 'in game' variables to whatever you want.  Do not modify anything unless you know what you are doing!  This is only for testing purposes, you CAN break the game!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Debug Mode")
                     ' Each answer is written straight into the game state in this order. The
                     ' chicken index is set before its stats are asked for. The map is not redrawn
-                    ' until the next step.
+                    ' until the next step. A cancelled or unreadable answer keeps the old value.
+                    On Error Resume Next
                     Variables.HeroX = Convert.ToInt32(InputBox("What do you want the new HeroX variable to become?", "Debug Mode", Variables.HeroX.ToString))
                     Variables.HeroY = Convert.ToInt32(InputBox("What do you want the new HeroY variable to become?", "Debug Mode", Variables.HeroY.ToString))
                     Variables.MapLayer = Convert.ToInt32(InputBox("What do you want the new MapLayer variable to become?", "Debug Mode", Variables.MapLayer.ToString))

@@ -47,7 +47,9 @@ Public Class frmMapCreator
         Dim targetTile As Integer = mapTiles(MapX + PageX * 20, MapY + PageY * 15, MapLayer, 0)
         ' CreateGraphics output is not kept by the control, so Map_Paint has to be able to rebuild
         ' the same picture from mapTiles alone.
-        Map.CreateGraphics.DrawImage(GraphicsForm.ImageTiles.Images.Item(targetTile), MapX * 36, MapY * 36, 36, 36)
+        Dim cellGraphics As Graphics = Map.CreateGraphics
+        cellGraphics.DrawImage(GraphicsForm.ImageTiles.Images.Item(targetTile), MapX * 36, MapY * 36, 36, 36)
+        cellGraphics.Dispose()
 
     End Sub
 
@@ -93,12 +95,14 @@ Public Class frmMapCreator
         End Select
     End Sub
     ''' <summary>
-    ''' Walks every cell of the 20 by 15 page and moves MapX/MapY as it goes, so they end at 19/14.
-    ''' Anything that relies on the hovered cell must wait for the next MouseMove.
+    ''' Walks every cell of the 20 by 15 page and moves MapX/MapY as it goes, then puts them back on
+    ''' the hovered cell, so a click without a MouseMove still edits that cell.
     ''' </summary>
     Private Sub DrawMap()
         Dim x As Integer
         Dim y As Integer
+        Dim hoveredX As Byte = MapX
+        Dim hoveredY As Byte = MapY
 
         For x = 0 To 19
             For y = 0 To 14
@@ -108,8 +112,10 @@ Public Class frmMapCreator
                 Call drawChest()
             Next
         Next
-        lblCoordinates.Text = "Current (x/y):  " & x & "/19  --- " & y & "/14"
-        lblCurrent.Text = "World (x/y):  " & y + (PageX * 20) & "/400  ---  " & y + (PageY * 15) & "/300"
+        MapX = hoveredX
+        MapY = hoveredY
+        lblCoordinates.Text = "Current (x/y):  " & MapX & "/19  --- " & MapY & "/14"
+        lblCurrent.Text = "World (x/y):  " & MapX + (PageX * 20) & "/399  ---  " & MapY + (PageY * 15) & "/299"
     End Sub
 
     ''' <summary>
@@ -123,7 +129,10 @@ Public Class frmMapCreator
 
             TileImage.MakeTransparent(Color.Black)
 
-            Map.CreateGraphics.DrawImage(TileImage, MapX * 36, MapY * 36, 36, 36)
+            Dim cellGraphics As Graphics = Map.CreateGraphics
+            cellGraphics.DrawImage(TileImage, MapX * 36, MapY * 36, 36, 36)
+            cellGraphics.Dispose()
+            TileImage.Dispose()
         End If
     End Sub
 
@@ -198,6 +207,7 @@ Public Class frmMapCreator
                     TileImage.MakeTransparent(Color.Black)
 
                     e.Graphics.DrawImage(TileImage, x * 36, y * 36, 36, 36)
+                    TileImage.Dispose()
                 End If
             Next
         Next
@@ -215,7 +225,7 @@ Public Class frmMapCreator
         If e.Y < 36 Then
             MapY = 0
         End If
-        If e.X > 36 Then
+        If e.X >= 36 Then
             MapX = Int(e.X / 36)
         End If
 
@@ -226,7 +236,7 @@ Public Class frmMapCreator
             MapX = 0
         End If
 
-        If e.Y > 36 Then
+        If e.Y >= 36 Then
             MapY = Int(e.Y / 36)
         End If
 
@@ -288,7 +298,7 @@ Public Class frmMapCreator
             Call DrawTile()
 
             'If one of the fountain peices are selected then place the entire fountain down.
-            If NumTile = 37 OrElse NumTile = 38 OrElse NumTile = 40 Then
+            If (NumTile = 37 OrElse NumTile = 38 OrElse NumTile = 40) AndAlso MapY + 2 + PageY * 15 <= 299 Then
                 mapTiles(MapX + PageX * 20, MapY + PageY * 15, MapLayer, 0) = 37
                 mapTiles(MapX + PageX * 20, MapY + 1 + PageY * 15, MapLayer, 0) = 38
                 mapTiles(MapX + PageX * 20, MapY + 2 + PageY * 15, MapLayer, 0) = 40
@@ -335,11 +345,13 @@ Public Class frmMapCreator
 
         ' Each world cell is drawn 1.8 pixels wide, so 400 * 1.8 = 720 and 300 * 1.8 = 540 fit the
         ' map box. The next Paint replaces this preview with the current page.
+        Dim mapGraphics As Graphics = Map.CreateGraphics
         For x = 0 To 399
             For Y = 0 To 299
-                Map.CreateGraphics.DrawImage(GraphicsForm.ImageTiles.Images.Item(mapTiles(x, Y, MapLayer, 0)), CSng(x * 1.8), CSng(Y * 1.8), 1.8F, 1.8F)
+                mapGraphics.DrawImage(GraphicsForm.ImageTiles.Images.Item(mapTiles(x, Y, MapLayer, 0)), CSng(x * 1.8), CSng(Y * 1.8), 1.8F, 1.8F)
             Next
         Next
+        mapGraphics.Dispose()
 
         Call getPath()
         filename = filename & MapLayer.ToString & ".bmp"

@@ -98,6 +98,7 @@ Public Class frmMenu
 
         ' The path is relative to the working directory, and a missing file throws here.
         Panel1.BackgroundImage = New Bitmap(B1)
+        AddHandler Disposed, AddressOf Panel1.BackgroundImage.Dispose
     End Sub
 
     Private Sub frmMenu_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown

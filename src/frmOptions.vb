@@ -139,6 +139,7 @@ Public Class frmOptions
         ' During Scroll the bar's Value still holds the old position, so NewValue is used to pick
         ' the file.
         Variables.FILENAME = Variables.FILENAME & "Graphics\Wallpaper\W" & e.NewValue.ToString & ".JPG"
+        imgTilePaper.Image.Dispose()
         imgTilePaper.Image = Drawing.Image.FromFile(Variables.FILENAME.Replace("\", "/"))
 
     End Sub
@@ -149,9 +150,8 @@ Public Class frmOptions
     ''' </summary>
     Private Sub lblOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblOK.Click
 
-        'Click sound and close frmOptions
+        'Click sound
         PlayClickSound()
-        Me.Dispose()
 
         ' An unchecked box gives 0 and a checked one gives 1. These boxes are not three-state, so
         ' 2 never occurs.
@@ -179,6 +179,9 @@ Public Class frmOptions
         Variables.KeySELECT = Convert.ToInt32(Mid$(cboSelect.SelectedItem.ToString, InStr(cboSelect.SelectedItem.ToString, "{") + 1, InStr(cboSelect.SelectedItem.ToString, "}") - InStr(cboSelect.SelectedItem.ToString, "{") - 1))
         Variables.KeyACTION = Convert.ToInt32(Mid$(cboAction.SelectedItem.ToString, InStr(cboAction.SelectedItem.ToString, "{") + 1, InStr(cboAction.SelectedItem.ToString, "}") - InStr(cboAction.SelectedItem.ToString, "{") - 1))
         Variables.KeyCANCEL = Convert.ToInt32(Mid$(cboCancel.SelectedItem.ToString, InStr(cboCancel.SelectedItem.ToString, "{") + 1, InStr(cboCancel.SelectedItem.ToString, "}") - InStr(cboCancel.SelectedItem.ToString, "{") - 1))
+
+        'Close frmOptions once every control has been read
+        Me.Dispose()
 
         'Rewrite CONFIGURATION FILE
         'DO NOT MODIFY THIS FILE SINCE IT WILL BE RE-WRITTEN ANYWAY

@@ -18,6 +18,8 @@ Public Class frmSelectArea
         ' current working directory.
         Panel1.BackgroundImage = New System.Drawing.Bitmap("statusbackground.jpg")
         Me.BackgroundImage = New System.Drawing.Bitmap("background.jpg")
+        AddHandler Disposed, AddressOf Panel1.BackgroundImage.Dispose
+        AddHandler Disposed, AddressOf Me.BackgroundImage.Dispose
 
         ' Starting at 0 means the details panel opens on Crossroads. Pressing Ok without clicking
         ' a thumbnail travels there.
@@ -99,9 +101,9 @@ Public Class frmSelectArea
             Exit Sub
         End If
 
-        ' Each case sets the layer, the song and the spawn point for the hero on that map. The
-        ' song is always assigned before doMusic is called with it. Any value outside 0 to 11
-        ' matches no case, so nothing is moved, but USEDABILITY still becomes 1.
+        ' Each case sets the layer, the song, the area and the spawn point for the hero on that
+        ' map. The song is always assigned before doMusic is called with it. Any value outside 0 to
+        ' 11 matches no case, so nothing is moved, but USEDABILITY still becomes 1.
         Select Case theAreaType
             Case 0
                 MapLayer = 1
@@ -123,60 +125,70 @@ Public Class frmSelectArea
                 Call doMusic(SONG)
                 HeroX = 385
                 HeroY = 154
+                AREA = 2
             Case 3
                 MapLayer = 1
                 SONG = 20
                 Call doMusic(SONG)
                 HeroX = 301
                 HeroY = 258
+                AREA = 3
             Case 4
                 MapLayer = 1
                 SONG = 20
                 Call doMusic(SONG)
                 HeroX = 229
                 HeroY = 69
+                AREA = 4
             Case 5
                 MapLayer = 1
                 SONG = 20
                 Call doMusic(SONG)
                 HeroX = 327
                 HeroY = 72
+                AREA = 5
             Case 6
                 MapLayer = 1
                 SONG = 20
                 Call doMusic(SONG)
                 HeroX = 125
                 HeroY = 258
+                AREA = 6
             Case 7
                 MapLayer = 3
                 SONG = 20
                 Call doMusic(SONG)
                 HeroX = 206
                 HeroY = 200
+                AREA = 7
             Case 8
                 MapLayer = 1
                 SONG = 20
                 Call doMusic(SONG)
                 HeroX = 206
                 HeroY = 200
+                AREA = 8
             Case 9
                 MapLayer = 1
                 SONG = 20
                 Call doMusic(SONG)
                 HeroX = 114
                 HeroY = 75
+                AREA = 9
             Case 10
                 MapLayer = 3
                 SONG = 20
                 Call doMusic(SONG)
                 HeroX = 352
                 HeroY = 258
+                AREA = 10
             Case 11
                 MapLayer = 0
                 SONG = 20
                 Call doMusic(SONG)
                 HeroX = 230
                 HeroY = 118
+                AREA = 11
         End Select
 
         USEDABILITY = 1

@@ -6,6 +6,8 @@ Public Class frmServer
     Private ARENA As Integer = 1
     Private TRAINER As Integer
     Private CHICKEN As Integer
+    ' A read can end inside a message, so its last message waits here for the next tick.
+    Private lastMessage As String = ""
 
     '*** This is for the connect thread
     Public Sub doConnect()
@@ -38,10 +40,10 @@ Public Class frmServer
 
             PlayConnectionSound()
 
+            networkStream = tcpClient.GetStream()
+
             ' Until this is set, tmrKeepAlive_Tick returns at once without touching networkStream.
             ISCONNECTED = True
-
-            networkStream = tcpClient.GetStream()
 
 Done:
         End Sub
@@ -288,21 +290,25 @@ Done:
 
         End If
 
-        If networkStream.DataAvailable = False Then Exit Sub
+        If networkStream.DataAvailable = False AndAlso lastMessage = "" Then Exit Sub
 
         ' A VB array declared with upper bound n has n + 1 elements.
         Dim buff(tcpClient.ReceiveBufferSize) As Byte
+        Dim count As Integer
 
-        networkStream.Read(buff, 0, CInt(tcpClient.ReceiveBufferSize))
+        If networkStream.DataAvailable Then count = networkStream.Read(buff, 0, CInt(tcpClient.ReceiveBufferSize))
 
         Dim s As String
 
-        ' Bytes above 127 decode as "?".
-        s = System.Text.Encoding.ASCII.GetString(buff)
+        ' Bytes above 127 decode as "?". A message kept from the last read is finished by this one.
+        s = lastMessage & System.Text.Encoding.ASCII.GetString(buff, 0, count)
+        lastMessage = ""
 
         Dim sc() As String
 
         sc = Split(s, "^")
+        ' The last message of a read may still be cut off, so it is run on the next tick instead.
+        If count > 0 Then lastMessage = "^" & sc(sc.Length - 1) : sc(sc.Length - 1) = ""
 
         Dim loop1 As Integer
         Dim index As Integer
@@ -633,7 +639,8 @@ Done:
 
         PlayClickSound()
 
-        sendData("^1" + txtSend.Text)
+        ' "^" starts a message, so it is left out of the line sent.
+        sendData("^1" + txtSend.Text.Replace("^", ""))
 
         txtChatBox.Text += "You said:  " + txtSend.Text + vbCrLf
 
@@ -672,7 +679,7 @@ Done:
 
             PlayClickSound()
 
-            sendData("^1" + txtSend.Text)
+            sendData("^1" + txtSend.Text.Replace("^", ""))
 
             txtChatBox.Text += "You said:  " + txtSend.Text + vbCrLf
 

@@ -2,6 +2,8 @@ Public Class frmSplashScreen
     Dim ClsClip As New Clipping
 
     Private Sub frmSplashScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Every form loads its pictures by a path relative to the game's own folder.
+        Environment.CurrentDirectory = Application.StartupPath
         ' This is some new code that creates
         ' transparent forms. It's cool, huh?
         ClsClip.ScanBitmap("splash.bmp")

@@ -26,8 +26,10 @@ Public Class frmStatusScreen
         ' The path is relative to the current directory, and constructing the Bitmap throws if the
         ' file is missing.
         Panel1.BackgroundImage = New Bitmap("statusbackground.jpg")
+        AddHandler Disposed, AddressOf Panel1.BackgroundImage.Dispose
 
         Me.BackgroundImage = New Bitmap("background.jpg")
+        AddHandler Disposed, AddressOf Me.BackgroundImage.Dispose
         ' All 13 portraits share this one bitmap. It shows around the centred creature image.
         picChicken1.BackgroundImage = Me.BackgroundImage
         picChicken2.BackgroundImage = Me.BackgroundImage
@@ -365,8 +367,8 @@ Public Class frmStatusScreen
             tw.WriteLine("</br>")
         Next
 
-        tw.WriteLine("</html>")
         tw.WriteLine("</body>")
+        tw.WriteLine("</html>")
 
         ' Closing flushes the buffered text to disk, so the message box must come after it.
         tw.Close()

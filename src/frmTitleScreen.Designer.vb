@@ -113,7 +113,7 @@ Partial Class frmTitleScreen
         '
         'lblLoad
         '
-        Me.lblLoad.AccessibleRole = System.Windows.Forms.AccessibleRole.IpAddress
+        Me.lblLoad.AccessibleRole = System.Windows.Forms.AccessibleRole.MenuItem
         Me.lblLoad.Anchor = System.Windows.Forms.AnchorStyles.None
         Me.lblLoad.BackColor = System.Drawing.Color.Black
         Me.lblLoad.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D

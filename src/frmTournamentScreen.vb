@@ -39,11 +39,13 @@ Public Class frmTournamentScreen
         ' Relative path, so it resolves against the current working directory and throws if the
         ' file is absent there.
         Panel1.BackgroundImage = New Bitmap("background.jpg")
+        AddHandler Disposed, AddressOf Panel1.BackgroundImage.Dispose
         ' Both controls get the same Bitmap instance, not a copy.
         picChicken.BackgroundImage = Panel1.BackgroundImage
 
         ' File name is the arena number, e.g. BATTLEARENA 3 loads Graphics\Backgrounds\3.bmp.
         picArea.Image = New Bitmap("Graphics/Backgrounds/" & BATTLEARENA.ToString & ".bmp")
+        AddHandler Disposed, AddressOf picArea.Image.Dispose
 
         ' load the icons for the tiles
         picTileArrowLeft.Image = GraphicsForm.picTileArrowLeft.Image

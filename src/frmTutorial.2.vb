@@ -18,6 +18,7 @@ Partial Public Class frmTutorial
 
         'load background image
         Me.BackgroundImage = New Bitmap("background.jpg")
+        AddHandler Disposed, AddressOf Me.BackgroundImage.Dispose
 
         ' Every index below must exist in its GraphicsForm image list, or loading the form throws.
         ' The index, not the line order, picks the picture, so reordering an image list changes

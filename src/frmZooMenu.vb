@@ -13,6 +13,7 @@ Public Class frmZooMenu
         Me.UpdateStyles()
 
         Panel1.BackgroundImage = New Bitmap("background.jpg")
+        AddHandler Disposed, AddressOf Panel1.BackgroundImage.Dispose
 
         picTileArrowLeft.Image = GraphicsForm.picTileArrowLeft.Image
         picTileArrowRight.Image = GraphicsForm.picTileArrowRight.Image
@@ -67,6 +68,10 @@ Public Class frmZooMenu
                 ' Only HP of exactly 0 counts as dead.
                 If ChickenHp(CHICKENSELECTED) <> 0 Then
                     MsgBox("How can you revive a chicken that even isnt dead?")
+                    Exit Sub
+                End If
+                If CASH < ChickenRank(CHICKENSELECTED) Then
+                    MsgBox("You do not have enough money!")
                     Exit Sub
                 End If
                 ' Reviving costs the rank in rubies while selling pays three times the rank, so a

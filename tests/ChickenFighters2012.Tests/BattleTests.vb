@@ -311,6 +311,8 @@ Public Class BattleTests
             ' The other side hits for 3 and then forfeits: this side wins.
             other.GetStream().Write(System.Text.Encoding.ASCII.GetBytes("^T3^Z"), 0, 5)
             Threading.Thread.Sleep(200)
+            ' The last message of a read is run on the next tick.
+            Click(battle, "tmrKeepAlive_Tick")
             Click(battle, "tmrKeepAlive_Tick")
             Assert.Equal({37, 0}, {ChickenHp(0), ChickenHpEnemy})
             Assert.True(battle.tmrEnemyDead.Enabled)
@@ -327,6 +329,7 @@ Public Class BattleTests
             battle = StartBattle()
             other.GetStream().Write(System.Text.Encoding.ASCII.GetBytes("^T99"), 0, 4)
             Threading.Thread.Sleep(200)
+            Click(battle, "tmrKeepAlive_Tick")
             Click(battle, "tmrKeepAlive_Tick")
             Click(battle, "tmrHeroDead_Tick")
 

@@ -108,6 +108,13 @@ Public Class MultiplayerTests
         TickUntil(host, Function() host.Shown("ChickenTypeEnemy") = "1")
         host.Send("^B57")
         TickUntil(client, Function() client.Shown("ChickenHpEnemy") = "57")
+        ' A message cut in two by the reads is still read whole.
+        host.Send("^B1")
+        Threading.Thread.Sleep(100)
+        client.Press("tmrKeepAlive_Tick")
+        host.Send("23^C5")
+        TickUntil(client, Function() client.Shown("ChickenMpEnemy") = "5")
+        Assert.Equal("123", client.Shown("ChickenHpEnemy"))
 
         ' Leaving closes the client's own connection and tells the host with "^Z".
         client.Press("lblCancel_Click")

@@ -127,6 +127,7 @@ Public Class ScreensTests
     Public Sub StatusScreenOpensAChickenBrowsesItAndWritesTheReport()
         GiveChicken(0, "Bobo", 3, 4)
         GiveChicken(1, "Kiki", 5, 2)
+        chickenWins(1) = 3
         HERONAME = "Frank" : CASH = 77
         AnswerMessageBoxes()
         Using status As New frmStatusScreen
@@ -136,13 +137,13 @@ Public Class ScreensTests
             WhenShown(Of frmChickenStatus)(Sub(chickenStatus)
                                                seen.Add(chickenStatus.lblName.Text)
                                                Click(chickenStatus, "picTileArrowRight_Click")
-                                               seen.Add(chickenStatus.lblName.Text & " " & chickenStatus.lblType.Text)
+                                               seen.Add(chickenStatus.lblName.Text & " " & chickenStatus.lblType.Text & " " & chickenStatus.lblWins.Text)
                                                Click(chickenStatus, "picTileArrowRight_Click")
                                                seen.Add(chickenStatus.lblName.Text)
                                                Click(chickenStatus, "lblOk_Click")
                                            End Sub)
             Click(status, "picChicken1_Click")
-            Assert.Equal({"Bobo", "Kiki Type:  Demon", "Bobo"}, seen)
+            Assert.Equal({"Bobo", "Kiki Type:  Demon This chicken has 3 wins, 0 forfiets, 0 losses.", "Bobo"}, seen)
             CallMember(status, "lblReport_LinkClicked", status, New LinkLabelLinkClickedEventArgs(Nothing))
         End Using
         Dim report As String = File.ReadAllText(Path.Combine(Application.StartupPath, "report.html"))
@@ -183,6 +184,11 @@ Public Class ScreensTests
             CallMember(zoo, "MyButtonEvent", zoo.lblHospital, EventArgs.Empty)
             Assert.Equal("How can you revive a chicken that even isnt dead?", MessagesShown.Last())
             Click(zoo, "picTileArrowRight_Click")
+            CASH = 5
+            CallMember(zoo, "MyButtonEvent", zoo.lblHospital, EventArgs.Empty)
+            Assert.Equal("You do not have enough money!", MessagesShown.Last())
+            Assert.Equal({5, 0}, {CASH, ChickenHp(1)})
+            CASH = 10
             CallMember(zoo, "MyButtonEvent", zoo.lblHospital, EventArgs.Empty)
             Assert.Equal({4, 1}, {CASH, ChickenHp(1)})
 
@@ -351,7 +357,23 @@ Public Class ScreensTests
             CallMember(editor, "Map_MouseMove", editor.Map, New MouseEventArgs(MouseButtons.None, 0, 40, 0, 0))
             CallMember(editor, "Map_MouseDown", editor.Map, New MouseEventArgs(MouseButtons.Left, 1, 40, 0, 0))
             Assert.Equal(20, CInt(mapTiles(1, 0, 0, 0)))
-            mapTiles(399, 299, 0, 0) = corner : mapTiles(1, 0, 0, 0) = cell
+            ' A second click without a move paints the same cell again.
+            Dim lastCell As Byte = mapTiles(19, 14, 0, 0)
+            mapTiles(19, 14, 0, 0) = 0
+            CallMember(editor, "Map_MouseDown", editor.Map, New MouseEventArgs(MouseButtons.Left, 1, 40, 0, 0))
+            Assert.Equal({20, 0}, {CInt(mapTiles(1, 0, 0, 0)), CInt(mapTiles(19, 14, 0, 0))})
+            mapTiles(399, 299, 0, 0) = corner : mapTiles(1, 0, 0, 0) = cell : mapTiles(19, 14, 0, 0) = lastCell
+
+            ' A fountain piece picked up and put on the last page's row 13 has no room below for the rest.
+            Dim fountainCell As Byte = mapTiles(0, 298, 0, 0)
+            mapTiles(0, 298, 0, 0) = 37
+            Click(editor, "picPageUp_Click")
+            CallMember(editor, "Map_MouseMove", editor.Map, New MouseEventArgs(MouseButtons.None, 0, 0, 13 * 36, 0))
+            editor.cboRightClick.SelectedIndex = 0
+            CallMember(editor, "Map_MouseDown", editor.Map, New MouseEventArgs(MouseButtons.Right, 1, 0, 13 * 36, 0))
+            CallMember(editor, "Map_MouseDown", editor.Map, New MouseEventArgs(MouseButtons.Left, 1, 0, 13 * 36, 0))
+            Assert.Equal(37, CInt(mapTiles(0, 298, 0, 0)))
+            mapTiles(0, 298, 0, 0) = fountainCell
         End Using
     End Sub
 
@@ -386,7 +408,7 @@ Public Class ScreensTests
             Click(area, "lblOk_Click")
             Assert.True(area.IsDisposed)
         End Using
-        Assert.Equal({1, 301, 258, 1}, {MapLayer, HeroX, HeroY, CInt(USEDABILITY)})
+        Assert.Equal({1, 301, 258, 1, 3}, {MapLayer, HeroX, HeroY, CInt(USEDABILITY), CInt(AREA)})
     End Sub
 
     <Fact>

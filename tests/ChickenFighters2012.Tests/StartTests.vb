@@ -2,7 +2,8 @@ Public Class StartTests
     <Fact>
     Public Sub SplashWritesTheDefaultConfigurationWhenMissingAndLoadConfigReadsIt()
         Dim configFile As String = Path.Combine(Application.StartupPath, "Configuration", "config.ini")
-        Environment.CurrentDirectory = Application.StartupPath
+        ' Started from another folder, as from a shortcut.
+        Environment.CurrentDirectory = Path.GetTempPath()
         If File.Exists(configFile) Then File.Delete(configFile)
         KeyMoveRIGHT = 0 : KeyCANCEL = 0 : DialogColor(3) = 0 : EnableWallpaper = 0
 
