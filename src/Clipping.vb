@@ -32,7 +32,7 @@ Public Class Clipping
 
     Private Function IsOpaque(ByVal x As Integer, ByVal y As Integer) As Boolean
         Dim pixel As Color = scannedBitmap.GetPixel(x, y)
-        Return pixel.A <> 0 AndAlso pixel.ToArgb <> Color.FromArgb(255, 0, 255).ToArgb
+        Return pixel.A <> 0 AndAlso pixel.ToArgb <> Color.Magenta.ToArgb
     End Function
 
     Public Sub ApplyScannedBitmapSize(ByVal form As Form)

@@ -48,41 +48,41 @@ End Class
     End If
     End Sub
     ''' <summary>
-    ''' Empties one roster slot. A rank of 0 is what getChickenCount and doSort read as an empty
+    ''' Empties one roster slot. A rank of 0 is what getChickenCount and removeChicken read as an empty
     ''' slot.
     ''' </summary>
-    Public Sub resetChicken(ByVal CHICKENSELECTED As Integer)
-        ChickenRank(CHICKENSELECTED) = 0
-        ChickenPower(CHICKENSELECTED) = 0
-        ChickenDefense(CHICKENSELECTED) = 0
-        ChickenSpeed(CHICKENSELECTED) = 0
-        ChickenHp(CHICKENSELECTED) = 0
-        ChickenHpMax(CHICKENSELECTED) = 0
-        ChickenMp(CHICKENSELECTED) = 0
-        ChickenMpMax(CHICKENSELECTED) = 0
-        ChickenName(CHICKENSELECTED) = ""
-        ChickenWeapon(CHICKENSELECTED) = 0
-        ChickenArmor(CHICKENSELECTED) = 0
-        ChickenHelmet(CHICKENSELECTED) = 0
+    Public Sub resetChicken(ByVal theChicken As Integer)
+        ChickenRank(theChicken) = 0
+        ChickenPower(theChicken) = 0
+        ChickenDefense(theChicken) = 0
+        ChickenSpeed(theChicken) = 0
+        ChickenHp(theChicken) = 0
+        ChickenHpMax(theChicken) = 0
+        ChickenMp(theChicken) = 0
+        ChickenMpMax(theChicken) = 0
+        ChickenName(theChicken) = ""
+        ChickenWeapon(theChicken) = 0
+        ChickenArmor(theChicken) = 0
+        ChickenHelmet(theChicken) = 0
 
-        ChickenSpecial1(CHICKENSELECTED) = "0"
-        ChickenSpecial2(CHICKENSELECTED) = "0"
-        ChickenSpecial3(CHICKENSELECTED) = "0"
-        ChickenSpecial4(CHICKENSELECTED) = "0"
-        ChickenSpecial5(CHICKENSELECTED) = "0"
-        ChickenSpecial6(CHICKENSELECTED) = "0"
+        ChickenSpecial1(theChicken) = "0"
+        ChickenSpecial2(theChicken) = "0"
+        ChickenSpecial3(theChicken) = "0"
+        ChickenSpecial4(theChicken) = "0"
+        ChickenSpecial5(theChicken) = "0"
+        ChickenSpecial6(theChicken) = "0"
 
-        ChickenExperience(CHICKENSELECTED) = 0
-        ChickenType(CHICKENSELECTED) = 0
-        ChickenExperienceNext(CHICKENSELECTED) = 0
+        ChickenExperience(theChicken) = 0
+        ChickenType(theChicken) = 0
+        ChickenExperienceNext(theChicken) = 0
     End Sub
     ''' <summary>
-    ''' map.data holds two lines for every tile layer, nested as row r 0 to 399, then column i 0 to
+    ''' map.data holds two lines for every tile layer, nested as column r 0 to 399, then row i 0 to
     ''' 299, then layer z 0 to 3. That makes 400 * 300 * 4 * 2 = 960,000 lines, and the file must
     ''' follow exactly this order.
     ''' </summary>
     Public Sub LoadMap(Optional ByVal loadALL As Byte = 0)
-        Dim z, Y As Byte
+        Dim z, skipped As Byte
         Dim i, r As Short
         Dim INPUTFILE As StreamReader
         ' Only a full load returns to layer 0 and keeps the second line of each pair in
@@ -98,10 +98,10 @@ End Class
             For i = 0 To 299
                 For z = 0 To 3
                     mapTiles(r, i, z, 0) = INPUTFILE.ReadLine
-                    ' On a partial load the second line is still read, into Y, so the reader stays
-                    ' lined up with the next pair. Y is a Byte, so that line must convert to a
+                    ' On a partial load the second line is still read, into skipped, so the reader stays
+                    ' lined up with the next pair. skipped is a Byte, so that line must convert to a
                     ' number from 0 to 255, or the load jumps to the error handler.
-                    If (loadALL = 1) Then mapTiles(r, i, z, 1) = INPUTFILE.ReadLine Else Y = INPUTFILE.ReadLine
+                    If (loadALL = 1) Then mapTiles(r, i, z, 1) = INPUTFILE.ReadLine Else skipped = INPUTFILE.ReadLine
                 Next z
             Next i
         Next r
@@ -124,7 +124,6 @@ End Sub
         GETPATH()
         FILENAME = FILENAME + "Configuration\config.ini"
         INPUTFILE = New StreamReader(FILENAME)
-        dummy = ""
         ' Header
         dummy = INPUTFILE.ReadLine
         ' Keyboard Controls
@@ -177,7 +176,6 @@ End Sub
         GETPATH()
         FILENAME = FILENAME + "Configuration\taunts.ini"
         INPUTFILE = New StreamReader(FILENAME)
-        dummy = ""
         dummy = INPUTFILE.ReadLine
         ' If the file is short, ReadLine returns Nothing past the end. The missing taunts become
         ' Nothing instead of raising an error.
@@ -265,7 +263,7 @@ errs:
                     Case 6
                         Return "Wind"
                 End Select
-            Case 4  ' Death
+            Case 4  ' Dark
                 Select Case AbilityNumber
                     Case 0
                         Return "Dark chickens are killers on the battlefield and scare even the best trainers.  Agile and powerful, they defeat their foes by outsmarting them."
@@ -283,7 +281,7 @@ errs:
                         Return "Mirror"
                 End Select
 
-            Case 5  ' Fire
+            Case 5  ' Demon
                 Select Case AbilityNumber
                     Case 0
                         Return "Demon chickens are very agressive creatures that are also powerful in battle.  Although they have low defense, they can deflect fire based attacks and have incredible speed."
@@ -300,7 +298,7 @@ errs:
                     Case 6
                         Return "Flare"
                 End Select
-            Case 6  ' Normal
+            Case 6  ' Rainbow
                 Select Case AbilityNumber
                     Case 0
                         Return "These mysterious Rainbow chickens are a mix of all chickens in the world.  They may use any of their random abilities, although unpredictable, during battle."
@@ -678,7 +676,7 @@ errs:
     ''' <summary>
     ''' Counts by finding the highest slot whose rank is not zero and returning that slot number
     ''' plus one. Gaps are not skipped: if ranks are set only in slots 0 and 3, the result is 4.
-    ''' Callers therefore rely on the roster being packed, which doSort keeps true.
+    ''' Callers therefore rely on the roster being packed, which removeChicken keeps true.
     ''' </summary>
     Public Function getChickenCount() As Byte
         ' Get last rank
@@ -699,114 +697,114 @@ errs:
 
     End Function
     ''' <summary>
-    ''' Returns a random stat for ChickenTypeID 0 to 7. StatTypeId 0 is strength, 1 defense, 2
-    ''' magic, 3 health and 4 speed. An unknown type or stat returns -1.
+    ''' Returns a random stat gain for ChickenTypeID 0 to 7. StatTypeId 0 is health, 1 skill
+    ''' points, 2 power, 3 speed and 4 defense. An unknown type or stat returns -1.
     ''' </summary>
     Public Function getChickenStats(ByVal ChickenTypeID As Integer, ByVal StatTypeId As Byte) As Integer
         Select Case ChickenTypeID
             Case 0 ' sky
                 Select Case StatTypeId
                     Case 0
-                        Return RAND(3, 5) ' strength
+                        Return RAND(3, 5) ' health
                     Case 1
-                        Return RAND(2, 3) ' defense
+                        Return RAND(2, 3) ' skill points
                     Case 2
-                        Return RAND(0, 1) ' magic
+                        Return RAND(0, 1) ' power
                     Case 3
-                        Return RAND(0, 1) ' health
+                        Return RAND(0, 1) ' speed
                     Case 4
-                        Return RAND(1, 3) ' speed
+                        Return RAND(1, 3) ' defense
                 End Select
             Case 1  ' arctic
                 Select Case StatTypeId
                     Case 0
-                        Return RAND(3, 5) ' strength
+                        Return RAND(3, 5) ' health
                     Case 1
-                        Return RAND(2, 3) ' defense
+                        Return RAND(2, 3) ' skill points
                     Case 2
-                        Return RAND(1, 2) ' magic
+                        Return RAND(1, 2) ' power
                     Case 3
-                        Return RAND(1, 2) ' health
+                        Return RAND(1, 2) ' speed
                     Case 4
-                        Return RAND(0, 2) ' speed
+                        Return RAND(0, 2) ' defense
                 End Select
             Case 2 ' aqua
                 Select Case StatTypeId
                     Case 0
-                        Return RAND(3, 5) ' strength
+                        Return RAND(3, 5) ' health
                     Case 1
-                        Return RAND(2, 3) ' defense
+                        Return RAND(2, 3) ' skill points
                     Case 2
-                        Return RAND(0, 2) ' magic
+                        Return RAND(0, 2) ' power
                     Case 3
-                        Return RAND(1, 2) ' health
+                        Return RAND(1, 2) ' speed
                     Case 4
-                        Return RAND(0, 2) ' speed
+                        Return RAND(0, 2) ' defense
                 End Select
             Case 3  ' earth
                 Select Case StatTypeId
                     Case 0
-                        Return RAND(4, 6) ' strength
+                        Return RAND(4, 6) ' health
                     Case 1
-                        Return RAND(2, 3) ' defense
+                        Return RAND(2, 3) ' skill points
                     Case 2
-                        Return RAND(1, 2) ' magic
+                        Return RAND(1, 2) ' power
                     Case 3
-                        Return RAND(1, 2) ' health
+                        Return RAND(1, 2) ' speed
                     Case 4
+                        Return RAND(0, 1) ' defense
+                End Select
+            Case 4 'dark
+                Select Case StatTypeId
+                    Case 0
+                        Return RAND(3, 5) ' health
+                    Case 1
+                        Return RAND(2, 3) ' skill points
+                    Case 2
+                        Return RAND(1, 2) ' power
+                    Case 3
+                        Return RAND(1, 2) ' speed
+                    Case 4
+                        Return RAND(1, 2) ' defense
+                End Select
+            Case 5  ' demon
+                Select Case StatTypeId
+                    Case 0
+                        Return RAND(3, 5) ' health
+                    Case 1
+                        Return RAND(2, 3) ' skill points
+                    Case 2
+                        Return RAND(1, 3) ' power
+                    Case 3
                         Return RAND(0, 1) ' speed
+                    Case 4
+                        Return RAND(1, 3) ' defense
                 End Select
-            Case 4 'death
+            Case 6  ' rainbow
                 Select Case StatTypeId
                     Case 0
-                        Return RAND(3, 5) ' strength
+                        Return RAND(3, 5) ' health
                     Case 1
-                        Return RAND(2, 3) ' defense
+                        Return RAND(2, 3) ' skill points
                     Case 2
-                        Return RAND(1, 2) ' magic
+                        Return RAND(1, 2) ' power
                     Case 3
-                        Return RAND(1, 2) ' health
-                    Case 4
                         Return RAND(1, 2) ' speed
-                End Select
-            Case 5  ' fire
-                Select Case StatTypeId
-                    Case 0
-                        Return RAND(3, 5) ' strength
-                    Case 1
-                        Return RAND(2, 3) ' defense
-                    Case 2
-                        Return RAND(1, 3) ' magic
-                    Case 3
-                        Return RAND(0, 1) ' health
                     Case 4
-                        Return RAND(1, 3) ' speed
-                End Select
-            Case 6  ' normal
-                Select Case StatTypeId
-                    Case 0
-                        Return RAND(3, 5) ' strength
-                    Case 1
-                        Return RAND(2, 3) ' defense
-                    Case 2
-                        Return RAND(1, 2) ' magic
-                    Case 3
-                        Return RAND(1, 2) ' health
-                    Case 4
-                        Return RAND(1, 2) ' speed
+                        Return RAND(1, 2) ' defense
                 End Select
             Case 7  ' robotic
                 Select Case StatTypeId
                     Case 0
-                        Return RAND(5, 6) ' strength
+                        Return RAND(5, 6) ' health
                     Case 1
-                        Return RAND(0, 2) ' defense
+                        Return RAND(0, 2) ' skill points
                     Case 2
-                        Return RAND(2, 5) ' magic
+                        Return RAND(2, 5) ' power
                     Case 3
-                        Return RAND(2, 5) ' health
+                        Return RAND(2, 5) ' speed
                     Case 4
-                        Return RAND(0, 1) ' speed
+                        Return RAND(0, 1) ' defense
                 End Select
         End Select
         Return -1
@@ -1091,15 +1089,15 @@ errs:
 
     End Function
     ''' <summary>
-    ''' Despite its name this does not sort. It removes the chicken in slot CHICKENSELECTED by
-    ''' moving every later slot down by one, then clearing the last occupied slot. CHICKENSELECTED
-    ''' must already hold the slot to remove, and the roster must be packed from slot 0. Example:
-    ''' with 5 chickens and CHICKENSELECTED = 1, slots 2 to 4 move into 1 to 3 and slot 4 is reset.
+    ''' Removes the chicken in slot CHICKENSELECTED by moving every later slot down by one, then
+    ''' clearing the last occupied slot. CHICKENSELECTED must already hold the slot to remove, and
+    ''' the roster must be packed from slot 0. Example: with 5 chickens and CHICKENSELECTED = 1,
+    ''' slots 2 to 4 move into 1 to 3 and slot 4 is reset.
     ''' </summary>
-    Public Sub doSort()
+    Public Sub removeChicken()
         Dim tempX As Integer
         Dim lastChicken As Integer
-        ' Dont sort if you have 1 chicken or less
+        ' Dont remove if you have 1 chicken or less
         If ChickenRank(0) = 0 AndAlso ChickenRank(1) = 0 AndAlso ChickenRank(2) = 0 AndAlso ChickenRank(3) = 0 AndAlso ChickenRank(4) = 0 AndAlso ChickenRank(5) = 0 AndAlso ChickenRank(6) = 0 AndAlso ChickenRank(7) = 0 AndAlso ChickenRank(8) = 0 AndAlso ChickenRank(9) = 0 AndAlso ChickenRank(10) = 0 AndAlso ChickenRank(11) = 0 Then Exit Sub
         ' The all-zero check above has to come first. With no chickens getChickenCount returns 0,
         ' so lastChicken would be -1 and resetChicken(-1) would index outside the arrays. With
@@ -1145,8 +1143,8 @@ errs:
     ''' </summary>
     Public Sub playTheSound(ByVal theFile As String)
         If EnableSound = 0 Then Exit Sub
-        Dim song As Microsoft.DirectX.AudioVideoPlayback.Audio = New Microsoft.DirectX.AudioVideoPlayback.Audio(theFile)
-        song.Play()
+        Dim sound As Microsoft.DirectX.AudioVideoPlayback.Audio = New Microsoft.DirectX.AudioVideoPlayback.Audio(theFile)
+        sound.Play()
     End Sub
     ''' <summary>
     ''' Sets the enemy's starting stats by type, 0 to 7. An unknown type leaves them unchanged. The
@@ -1386,7 +1384,7 @@ errs:
         ' send data
         On Error GoTo losterror
         If ISCONNECTED = False Then Exit Sub
-        Dim sendBytes As [Byte]() = [System].Text.Encoding.ASCII.GetBytes(theData)
+        Dim sendBytes As Byte() = System.Text.Encoding.ASCII.GetBytes(theData)
 
         networkStream.Write(sendBytes, 0, sendBytes.Length)
         Exit Sub
@@ -1439,7 +1437,7 @@ losterror:
         MLog.Close()
         ' Encrypt the log file
         Encrypt((FILENAME & ".bak"), FILENAME)
-        ' Delete the log file
+        ' Delete the decrypted copy
         IO.File.Delete(FILENAME & ".bak")
 
     End Sub

@@ -42,7 +42,7 @@ Module Variables
     Public EnableAutoBattle As Byte
     Public canceledFight As Boolean
 
-    Public WHOAMI As Byte 'client
+    Public WHOAMI As Byte '1 server, 2 client
     Public thePORT As String
     Public theIP As String
 

@@ -89,9 +89,9 @@ Public Class frmZooMenu
                 " for " & ChickenRank(CHICKENSELECTED) * 3 & " rubies?", vbOKCancel, "Slaughter Chicken?")
                 If result = vbCancel Then Exit Sub
                 CASH += ChickenRank(CHICKENSELECTED) * 3
-                ' doSort takes the slot out itself; only a lone chicken, which it leaves, is reset here.
+                ' removeChicken takes the slot out itself; only a lone chicken, which it leaves, is reset here.
                 If getChickenCount() = 1 Then resetChicken(CHICKENSELECTED)
-                doSort()
+                removeChicken()
                 ' Both indexes go back to slot 0 so the view never stays on the cleared slot.
                 CHICKEN = 0
                 CHICKENSELECTED = 0
