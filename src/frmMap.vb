@@ -37,10 +37,8 @@ Public Class frmMap
             ' keys that reach the common step path; keys that exit early never arm it.
             If STOPKEYDOWN = True Then Exit Sub
 
-            ' The configurable keys are tested before the literal cases, and the first match wins.
-            ' The literal numbers are System.Windows.Forms.Keys values: 112 = F1, 113 = F2, 114 =
-            ' F3, 115 = F4, 116 = F5, 118 = F7, 119 = F8, 122 = F11. A configurable key set to one
-            ' of these hides that screen.
+            ' The configurable keys are tested before the function keys (F1 to F5, F7, F8, F11),
+            ' and the first match wins. A configurable key set to one of these hides that screen.
             Select Case Convert.ToInt32(e.KeyCode)
                 Case Variables.KeyMoveLEFT
                     Variables.HeroX -= 1
@@ -343,34 +341,34 @@ Public Class frmMap
                     ' the hero's own tile, and can roll a wild encounter even though the hero did
                     ' not move.
                     getTreasureChest()
-                Case 112 'tutorial
+                Case Keys.F1 'tutorial
                     Dim myTutorial As New frmTutorial
                     myTutorial.ShowDialog()
                     myTutorial.Dispose()
                     Exit Sub
-                Case 113 'status
+                Case Keys.F2 'status
                     Dim myStatus As New frmStatusScreen
                     myStatus.ShowDialog()
                     myStatus.Dispose()
                     Exit Sub
-                Case 114 'select area
+                Case Keys.F3 'select area
                     Dim myArea As New frmSelectArea
                     myArea.ShowDialog()
                     myArea.Dispose()
                     Exit Sub
-                Case 115 'world map
+                Case Keys.F4 'world map
                     Dim myWorld As New frmWorldMap
                     myWorld.ShowDialog()
                     myWorld.Dispose()
                     Exit Sub
                 ' frmGame is opened in save mode by setting DOSAVE to True first.
-                Case 116 'Save
+                Case Keys.F5 'Save
                     Variables.DOSAVE = True
                     Dim testGame As New frmGame
                     testGame.ShowDialog()
                     testGame.Dispose()
                     Exit Sub
-                Case 118 'Load
+                Case Keys.F7 'Load
                     Variables.DOSAVE = False
                     Dim testGame As New frmGame
                     testGame.ShowDialog()
@@ -383,7 +381,7 @@ Public Class frmMap
                     Exit Sub
                 ' Unlike the other screens, this case does not exit. It continues into the step
                 ' path below and arms the throttle like an action.
-                Case 119 'Option screen
+                Case Keys.F8 'Option screen
                     Dim testOption As New frmOptions
                     testOption.ShowDialog()
                     testOption.Dispose()
@@ -394,7 +392,7 @@ Public Class frmMap
                     If Variables.USEDABILITY = 1 Then
                         Draw_Map()
                     End If
-                Case 122 'Debug Mode
+                Case Keys.F11 'Debug Mode
                     MsgBox("WARNING!  You have pressed the debug key!  The following screens will allow you to modify 'in game' variables to whatever you want.  Do not modify anything unless you know what you are doing!  This is only for testing purposes, you CAN break the game!", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Debug Mode")
                     ' Each answer is written straight into the game state in this order. The
                     ' chicken index is set before its stats are asked for. The map is not redrawn
@@ -943,7 +941,7 @@ Public Class frmMap
             Next
         Next
 
-        Dim chickenDirection As Byte
+        Dim heroSprite As Byte
 
 
         ' Every call advances the walk frame through moveHero, including redraws after a blocked
@@ -956,76 +954,76 @@ Public Class frmMap
                     ' left +6..8, down +9..11. The block starts are HEROID 3 -> 0, 2 -> 12, 5 ->
                     ' 24, 4 -> 36, 6 -> 48, 1 -> 60 and 0 -> 72. For example, HEROID 2 facing
                     ' right with moveHero 1 gives 12 + 3 + 1 = 16. A HEROID outside 0..6 leaves
-                    ' chickenDirection at 0.
+                    ' heroSprite at 0.
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 3
+                            heroSprite = 3
                         Case 2
-                            chickenDirection = 15
+                            heroSprite = 15
                         Case 0
-                            chickenDirection = 75
+                            heroSprite = 75
                         Case 1
-                            chickenDirection = 63
+                            heroSprite = 63
                         Case 4
-                            chickenDirection = 39
+                            heroSprite = 39
                         Case 6
-                            chickenDirection = 51
+                            heroSprite = 51
                         Case 5
-                            chickenDirection = 27
+                            heroSprite = 27
                     End Select
                     Variables.moveHero = 1
                 ElseIf Variables.moveHero = 1 Then
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 4
+                            heroSprite = 4
                         Case 2
-                            chickenDirection = 16
+                            heroSprite = 16
                         Case 0
-                            chickenDirection = 76
+                            heroSprite = 76
                         Case 1
-                            chickenDirection = 64
+                            heroSprite = 64
                         Case 4
-                            chickenDirection = 40
+                            heroSprite = 40
                         Case 6
-                            chickenDirection = 52
+                            heroSprite = 52
                         Case 5
-                            chickenDirection = 28
+                            heroSprite = 28
                     End Select
                     Variables.moveHero = 2
                 ElseIf Variables.moveHero = 2 Then
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 5
+                            heroSprite = 5
                         Case 2
-                            chickenDirection = 17
+                            heroSprite = 17
                         Case 0
-                            chickenDirection = 77
+                            heroSprite = 77
                         Case 1
-                            chickenDirection = 65
+                            heroSprite = 65
                         Case 4
-                            chickenDirection = 41
+                            heroSprite = 41
                         Case 6
-                            chickenDirection = 53
+                            heroSprite = 53
                         Case 5
-                            chickenDirection = 29
+                            heroSprite = 29
                     End Select
                     Variables.moveHero = 3
                 Else
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 3
+                            heroSprite = 3
                         Case 2
-                            chickenDirection = 15
+                            heroSprite = 15
                         Case 0
-                            chickenDirection = 75
+                            heroSprite = 75
                         Case 1
-                            chickenDirection = 63
+                            heroSprite = 63
                         Case 4
-                            chickenDirection = 39
+                            heroSprite = 39
                         Case 6
-                            chickenDirection = 51
+                            heroSprite = 51
                         Case 5
-                            chickenDirection = 27
+                            heroSprite = 27
                     End Select
                     Variables.moveHero = 1
                 End If
@@ -1034,73 +1032,73 @@ Public Class frmMap
                 If Variables.moveHero = 0 Then
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 9
+                            heroSprite = 9
                         Case 2
-                            chickenDirection = 21
+                            heroSprite = 21
                         Case 0
-                            chickenDirection = 81
+                            heroSprite = 81
                         Case 1
-                            chickenDirection = 69
+                            heroSprite = 69
                         Case 4
-                            chickenDirection = 45
+                            heroSprite = 45
                         Case 6
-                            chickenDirection = 57
+                            heroSprite = 57
                         Case 5
-                            chickenDirection = 33
+                            heroSprite = 33
                     End Select
                     Variables.moveHero = 1
                 ElseIf Variables.moveHero = 1 Then
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 10
+                            heroSprite = 10
                         Case 2
-                            chickenDirection = 22
+                            heroSprite = 22
                         Case 0
-                            chickenDirection = 82
+                            heroSprite = 82
                         Case 1
-                            chickenDirection = 70
+                            heroSprite = 70
                         Case 4
-                            chickenDirection = 46
+                            heroSprite = 46
                         Case 6
-                            chickenDirection = 58
+                            heroSprite = 58
                         Case 5
-                            chickenDirection = 34
+                            heroSprite = 34
                     End Select
                     Variables.moveHero = 2
                 ElseIf Variables.moveHero = 2 Then
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 11
+                            heroSprite = 11
                         Case 2
-                            chickenDirection = 23
+                            heroSprite = 23
                         Case 0
-                            chickenDirection = 83
+                            heroSprite = 83
                         Case 1
-                            chickenDirection = 71
+                            heroSprite = 71
                         Case 4
-                            chickenDirection = 47
+                            heroSprite = 47
                         Case 6
-                            chickenDirection = 59
+                            heroSprite = 59
                         Case 5
-                            chickenDirection = 35
+                            heroSprite = 35
                     End Select
                     Variables.moveHero = 3
                 Else
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 9
+                            heroSprite = 9
                         Case 2
-                            chickenDirection = 21
+                            heroSprite = 21
                         Case 0
-                            chickenDirection = 81
+                            heroSprite = 81
                         Case 1
-                            chickenDirection = 69
+                            heroSprite = 69
                         Case 4
-                            chickenDirection = 45
+                            heroSprite = 45
                         Case 6
-                            chickenDirection = 57
+                            heroSprite = 57
                         Case 5
-                            chickenDirection = 33
+                            heroSprite = 33
                     End Select
                     Variables.moveHero = 1
                 End If
@@ -1108,73 +1106,73 @@ Public Class frmMap
                 If Variables.moveHero = 0 Then
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 0
+                            heroSprite = 0
                         Case 2
-                            chickenDirection = 12
+                            heroSprite = 12
                         Case 0
-                            chickenDirection = 72
+                            heroSprite = 72
                         Case 1
-                            chickenDirection = 60
+                            heroSprite = 60
                         Case 4
-                            chickenDirection = 36
+                            heroSprite = 36
                         Case 6
-                            chickenDirection = 48
+                            heroSprite = 48
                         Case 5
-                            chickenDirection = 24
+                            heroSprite = 24
                     End Select
                     Variables.moveHero = 1
                 ElseIf Variables.moveHero = 1 Then
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 1
+                            heroSprite = 1
                         Case 2
-                            chickenDirection = 13
+                            heroSprite = 13
                         Case 0
-                            chickenDirection = 73
+                            heroSprite = 73
                         Case 1
-                            chickenDirection = 61
+                            heroSprite = 61
                         Case 4
-                            chickenDirection = 37
+                            heroSprite = 37
                         Case 6
-                            chickenDirection = 49
+                            heroSprite = 49
                         Case 5
-                            chickenDirection = 25
+                            heroSprite = 25
                     End Select
                     Variables.moveHero = 2
                 ElseIf Variables.moveHero = 2 Then
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 2
+                            heroSprite = 2
                         Case 2
-                            chickenDirection = 14
+                            heroSprite = 14
                         Case 0
-                            chickenDirection = 74
+                            heroSprite = 74
                         Case 1
-                            chickenDirection = 62
+                            heroSprite = 62
                         Case 4
-                            chickenDirection = 38
+                            heroSprite = 38
                         Case 6
-                            chickenDirection = 50
+                            heroSprite = 50
                         Case 5
-                            chickenDirection = 26
+                            heroSprite = 26
                     End Select
                     Variables.moveHero = 3
                 Else
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 0
+                            heroSprite = 0
                         Case 2
-                            chickenDirection = 12
+                            heroSprite = 12
                         Case 0
-                            chickenDirection = 72
+                            heroSprite = 72
                         Case 1
-                            chickenDirection = 60
+                            heroSprite = 60
                         Case 4
-                            chickenDirection = 36
+                            heroSprite = 36
                         Case 6
-                            chickenDirection = 48
+                            heroSprite = 48
                         Case 5
-                            chickenDirection = 24
+                            heroSprite = 24
                     End Select
                     Variables.moveHero = 1
                 End If
@@ -1182,79 +1180,79 @@ Public Class frmMap
                 If Variables.moveHero = 0 Then
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 6
+                            heroSprite = 6
                         Case 2
-                            chickenDirection = 18
+                            heroSprite = 18
                         Case 0
-                            chickenDirection = 78
+                            heroSprite = 78
                         Case 1
-                            chickenDirection = 66
+                            heroSprite = 66
                         Case 4
-                            chickenDirection = 42
+                            heroSprite = 42
                         Case 6
-                            chickenDirection = 54
+                            heroSprite = 54
                         Case 5
-                            chickenDirection = 30
+                            heroSprite = 30
                     End Select
                     Variables.moveHero = 1
                 ElseIf Variables.moveHero = 1 Then
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 7
+                            heroSprite = 7
                         Case 2
-                            chickenDirection = 19
+                            heroSprite = 19
                         Case 0
-                            chickenDirection = 79
+                            heroSprite = 79
                         Case 1
-                            chickenDirection = 67
+                            heroSprite = 67
                         Case 4
-                            chickenDirection = 43
+                            heroSprite = 43
                         Case 6
-                            chickenDirection = 55
+                            heroSprite = 55
                         Case 5
-                            chickenDirection = 31
+                            heroSprite = 31
                     End Select
                     Variables.moveHero = 2
                 ElseIf Variables.moveHero = 2 Then
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 8
+                            heroSprite = 8
                         Case 2
-                            chickenDirection = 20
+                            heroSprite = 20
                         Case 0
-                            chickenDirection = 80
+                            heroSprite = 80
                         Case 1
-                            chickenDirection = 68
+                            heroSprite = 68
                         Case 4
-                            chickenDirection = 44
+                            heroSprite = 44
                         Case 6
-                            chickenDirection = 56
+                            heroSprite = 56
                         Case 5
-                            chickenDirection = 32
+                            heroSprite = 32
                     End Select
                     Variables.moveHero = 3
                 Else
                     Select Case Variables.HEROID
                         Case 3
-                            chickenDirection = 6
+                            heroSprite = 6
                         Case 2
-                            chickenDirection = 18
+                            heroSprite = 18
                         Case 0
-                            chickenDirection = 78
+                            heroSprite = 78
                         Case 1
-                            chickenDirection = 66
+                            heroSprite = 66
                         Case 4
-                            chickenDirection = 42
+                            heroSprite = 42
                         Case 6
-                            chickenDirection = 54
+                            heroSprite = 54
                         Case 5
-                            chickenDirection = 30
+                            heroSprite = 30
                     End Select
                     Variables.moveHero = 1
                 End If
         End Select
 
-        myMap.DrawImage(Variables.GraphicsForm.ImageWalking.Images(chickenDirection), 360, 252, 36, 36)
+        myMap.DrawImage(Variables.GraphicsForm.ImageWalking.Images(heroSprite), 360, 252, 36, 36)
         Map.Refresh()
 
     End Sub

@@ -8,10 +8,10 @@ Public Class frmMenu
 
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
         PlayClickSound()
-        Dim MapC As New frmOptions
+        Dim myOptions As New frmOptions
         ' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
-        MapC.ShowDialog()
-        MapC.Dispose()
+        myOptions.ShowDialog()
+        myOptions.Dispose()
 
     End Sub
 
@@ -29,15 +29,14 @@ Public Class frmMenu
             ' flicker over the background picture.
             cp.ExStyle = cp.ExStyle Or &H2000000
             Return cp
-            ' WS_EX_COMPOSITED is &H2000000
         End Get
     End Property
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
         PlayClickSound()
-        Dim MapC As New frmSelectArea
-        MapC.ShowDialog()
-        MapC.Dispose()
+        Dim myArea As New frmSelectArea
+        myArea.ShowDialog()
+        myArea.Dispose()
 
         ' The menu closes after area selection only when USEDABILITY is 1.
         If USEDABILITY = 1 Then
@@ -49,9 +48,8 @@ Public Class frmMenu
         PlayClickSound()
         Dim ANSWER As Integer = MsgBox("Are you sure?  You will lose all progress unless you have saved!", MsgBoxStyle.OkCancel)
 
-        ' MsgBoxResult.Cancel is 2, and closing the box with Esc also returns Cancel, so only OK
-        ' goes on to quit.
-        If ANSWER = 2 Then Exit Sub
+        ' Closing the box with Esc also returns Cancel, so only OK goes on to quit.
+        If ANSWER = MsgBoxResult.Cancel Then Exit Sub
         ' Set before Dispose so the value is in place once the menu has closed.
         whatFormDoILoad = "Title"
 
@@ -69,9 +67,9 @@ Public Class frmMenu
     Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click
         PlayClickSound()
         DOSAVE = False
-        Dim WM As New frmGame
-        WM.ShowDialog()
-        WM.Dispose()
+        Dim myGame As New frmGame
+        myGame.ShowDialog()
+        myGame.Dispose()
         ' frmGame is opened in load mode, and the menu closes only if DOSAVE is True once it
         ' returns.
         If DOSAVE Then Me.Dispose()
@@ -81,14 +79,12 @@ Public Class frmMenu
     Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
         PlayClickSound()
         DOSAVE = True
-        Dim WM As New frmGame
-        WM.ShowDialog()
-        WM.Dispose()
+        Dim myGame As New frmGame
+        myGame.ShowDialog()
+        myGame.Dispose()
     End Sub
 
     Private Sub frmMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim B1 As String = "background.jpg"
-
         SetStyle(ControlStyles.UserPaint, True)
         SetStyle(ControlStyles.AllPaintingInWmPaint, True)
         SetStyle(ControlStyles.OptimizedDoubleBuffer, True)
@@ -97,15 +93,14 @@ Public Class frmMenu
 
 
         ' The path is relative to the working directory, and a missing file throws here.
-        Panel1.BackgroundImage = New Bitmap(B1)
+        Panel1.BackgroundImage = New Bitmap("background.jpg")
         AddHandler Disposed, AddressOf Panel1.BackgroundImage.Dispose
     End Sub
 
     Private Sub frmMenu_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' Every key plays the click sound, not just the cancel key.
         PlayClickSound()
-        Dim cancel As Integer = Convert.ToInt32(e.KeyCode)
-        If cancel = KeyCANCEL Then
+        If Convert.ToInt32(e.KeyCode) = KeyCANCEL Then
             Me.Dispose()
 
         End If
@@ -113,9 +108,9 @@ Public Class frmMenu
 
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
         PlayClickSound()
-        Dim MapC As New frmTutorial
-        MapC.ShowDialog()
-        MapC.Dispose()
+        Dim myTutorial As New frmTutorial
+        myTutorial.ShowDialog()
+        myTutorial.Dispose()
     End Sub
 
 End Class

@@ -9,7 +9,7 @@ Public Class frmSplashScreen
         ClsClip.ScanBitmap("splash.bmp")
         Apply(ClsClip, Me)
 
-        ' Display the control panel (under Mono a form shows only once it is made visible again
+        ' Display the splash screen (under Mono a form shows only once it is made visible again
         ' and its messages are handled)
         Me.Visible = False
         Me.Visible = True
@@ -68,17 +68,17 @@ Public Class frmSplashScreen
         ' not exist.
         objWriter = System.IO.File.CreateText(FILENAME)
 
-        ' NOTE: WE DIVIDE IThE VARIOUS SECTIONS WITH
-        '       BLANK LINES. THIS IS IMPORTANT!
+        ' NOTE: EACH SECTION STARTS WITH A [HEADER] LINE, WHICH LoadConfig SKIPS.
+        '       THE ORDER OF THE LINES IS IMPORTANT!
         objWriter.WriteLine("[KEYS]")
         ' These are Windows key codes: the arrow keys, then Enter, Escape and Space.
         objWriter.WriteLine("39")           ' Right
         objWriter.WriteLine("37")           ' Left
         objWriter.WriteLine("38")           ' Up
         objWriter.WriteLine("40")           ' Down
-        objWriter.WriteLine("13")           ' Partial Shoot
-        objWriter.WriteLine("27")           ' Full Shoot/Throw!
-        objWriter.WriteLine("32")           ' Taunt
+        objWriter.WriteLine("13")           ' Select
+        objWriter.WriteLine("27")           ' Cancel
+        objWriter.WriteLine("32")           ' Action
 
         objWriter.WriteLine("[BACKTILE]")
         objWriter.WriteLine("0")

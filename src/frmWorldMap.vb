@@ -25,7 +25,7 @@ Public Class frmWorldMap
         ' Path resolves against the working directory; GDI+ keeps the file locked while this
         ' bitmap lives.
         picMap.BackgroundImage = New Bitmap("map.bmp")
-        lblCaption.Text = "OverWorld Map - Coordinates " & HeroX.ToString & "  /  " & HeroY.ToString & ""
+        lblCaption.Text = "OverWorld Map - Coordinates " & HeroX.ToString & "  /  " & HeroY.ToString
     End Sub
 
     Private Sub frmWorldMap_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
