@@ -140,10 +140,10 @@ Public Class frmArcade
 
         SONG = RAND(5, 11)
         doMusic(SONG)
-        Dim fmrBattle As New frmBattle
+        Dim frm As New frmBattle
         ' ShowDialog blocks until the battle form closes, so the music is only reset afterward.
-        fmrBattle.ShowDialog()
-        fmrBattle.Dispose()
+        frm.ShowDialog()
+        frm.Dispose()
         SONG = 0
         doMusic(SONG)
     End Sub
@@ -302,8 +302,6 @@ errtrap:
         On Error GoTo errtrap
 
         ' Let's get it in!
-
-        tempstr = ""
 
         tempstr = FILE.ReadLine
 

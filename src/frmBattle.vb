@@ -257,33 +257,33 @@ Partial Public Class frmBattle
         animationTypeYou = "Attack"
         doSpellAnimation2()
 
-        Dim currentWeapon As Integer
+        Dim damage As Integer
         Select Case ChickenWeaponEnemy
-            Case 0 : currentWeapon = 1
-            Case 1 : currentWeapon = RAND(1, 4)
-            Case 2 : currentWeapon = RAND(4, 8)
-            Case 3 : currentWeapon = RAND(6, 12)
-            Case 4 : currentWeapon = RAND(8, 15)
+            Case 0 : damage = 1
+            Case 1 : damage = RAND(1, 4)
+            Case 2 : damage = RAND(4, 8)
+            Case 3 : damage = RAND(6, 12)
+            Case 4 : damage = RAND(8, 15)
         End Select
 
         Select Case ChickenArmor(CHICKENSELECTED)
-            Case 0 : currentWeapon -= 0
-            Case 1 : currentWeapon -= 1
-            Case 2 : currentWeapon -= 2
-            Case 3 : currentWeapon -= 5
-            Case 4 : currentWeapon -= 8
+            Case 0 : damage -= 0
+            Case 1 : damage -= 1
+            Case 2 : damage -= 2
+            Case 3 : damage -= 5
+            Case 4 : damage -= 8
         End Select
 
-        If DEFENDENABLED1 = True Then currentWeapon = currentWeapon - 4
-        If SPECIALABILITY1 = 5 Then currentWeapon = currentWeapon - 2                                                       'PRIDE
-        If SPECIALABILITY2 = 4 Then currentWeapon = currentWeapon + RAND(1, 6)
+        If DEFENDENABLED1 = True Then damage = damage - 4
+        If SPECIALABILITY1 = 5 Then damage = damage - 2                                                       'PRIDE
+        If SPECIALABILITY2 = 4 Then damage = damage + RAND(1, 6)
 
-        If currentWeapon < 1 Then currentWeapon = 1
+        If damage < 1 Then damage = 1
 
         showBlood(2)
 
         If SPECIALABILITY1 <> 2 Then
-            doDamage2(currentWeapon)
+            doDamage2(damage)
 
             Select Case RAND(1, 5)
                 Case 1 : showTalking("Wham!")
@@ -295,10 +295,10 @@ Partial Public Class frmBattle
         End If
 
         If SPECIALABILITY2 = 9 Then       'FOOD CHAIN
-            If ChickenHpEnemy + CInt(currentWeapon * 1.25) > ChickenHpMaxEnemy Then
+            If ChickenHpEnemy + CInt(damage * 1.25) > ChickenHpMaxEnemy Then
                 ChickenHpEnemy = ChickenHpMaxEnemy
             Else
-                ChickenHpEnemy = ChickenHpEnemy + CInt(currentWeapon * 1.25)
+                ChickenHpEnemy = ChickenHpEnemy + CInt(damage * 1.25)
             End If
         End If
     End Sub
@@ -307,7 +307,7 @@ Partial Public Class frmBattle
         Dim increase As Byte
 
         If SPECIALABILITY2 = 1 Then increase = 15       'FOCUSED
-        If SPECIALABILITY2 = 3 Then increase = 25       'STRIKE FIRST
+        If SPECIALABILITY2 = 3 Then increase = 25       'DODGE
 
         If (50 + (Int(ChickenPower(CHICKENSELECTED) / 5)) - (Int(ChickenDefenseEnemy / 5))) >= RAND(1, 100) + increase Then
             doAttack1()
@@ -337,49 +337,49 @@ Partial Public Class frmBattle
         animationTypeMe = "Attack"
         doSpellAnimation()
 
-        Dim currentWeapon As Integer
+        Dim damage As Integer
         Select Case ChickenWeapon(CHICKENSELECTED)
-            Case 0 : currentWeapon = 1
-            Case 1 : currentWeapon = RAND(1, 4)
-            Case 2 : currentWeapon = RAND(4, 8)
-            Case 3 : currentWeapon = RAND(6, 12)
-            Case 4 : currentWeapon = RAND(8, 15)
+            Case 0 : damage = 1
+            Case 1 : damage = RAND(1, 4)
+            Case 2 : damage = RAND(4, 8)
+            Case 3 : damage = RAND(6, 12)
+            Case 4 : damage = RAND(8, 15)
         End Select
 
         Select Case ChickenArmorEnemy
-            Case 0 : currentWeapon -= 0
-            Case 1 : currentWeapon -= 1
-            Case 2 : currentWeapon -= 2
-            Case 3 : currentWeapon -= 5
-            Case 4 : currentWeapon -= 8
+            Case 0 : damage -= 0
+            Case 1 : damage -= 1
+            Case 2 : damage -= 2
+            Case 3 : damage -= 5
+            Case 4 : damage -= 8
         End Select
 
-        If hasTrainerAbility("Might") Then currentWeapon = currentWeapon + RAND(0, 2)
+        If hasTrainerAbility("Might") Then damage = damage + RAND(0, 2)
 
-        If SPECIALABILITY1 = 4 Then currentWeapon = currentWeapon + RAND(1, 6)              'POWER HOUR
-        If DEFENDENABLED2 = True Then currentWeapon = currentWeapon - 4                     'DEFEND
-        If SPECIALABILITY2 = 5 Then currentWeapon = currentWeapon - 2                       'PRIDE
-        If currentWeapon < 1 Then currentWeapon = 1
+        If SPECIALABILITY1 = 4 Then damage = damage + RAND(1, 6)              'POWER HOUR
+        If DEFENDENABLED2 = True Then damage = damage - 4                     'DEFEND
+        If SPECIALABILITY2 = 5 Then damage = damage - 2                       'PRIDE
+        If damage < 1 Then damage = 1
 
-        showDamage2(currentWeapon)
+        showDamage2(damage)
 
         showBlood(1)
 
-        If ISCONNECTED = True Then sendData("^U" + CStr(currentWeapon)) : sendData("^T" + CStr(currentWeapon))
+        If ISCONNECTED = True Then sendData("^U" + CStr(damage)) : sendData("^T" + CStr(damage))
 
         If SPECIALABILITY2 <> 2 Then
-            If ChickenHpEnemy - currentWeapon < 0 Then
+            If ChickenHpEnemy - damage < 0 Then
                 ChickenHpEnemy = 0
             Else
-                ChickenHpEnemy = ChickenHpEnemy - currentWeapon
+                ChickenHpEnemy = ChickenHpEnemy - damage
             End If
         End If
 
         If SPECIALABILITY1 = 9 Then     'FOOD CHAIN
-            If ChickenHp(CHICKENSELECTED) + CInt(currentWeapon * 1.25) > ChickenHpMax(CHICKENSELECTED) Then
+            If ChickenHp(CHICKENSELECTED) + CInt(damage * 1.25) > ChickenHpMax(CHICKENSELECTED) Then
                 ChickenHp(CHICKENSELECTED) = ChickenHpMax(CHICKENSELECTED)
             Else
-                ChickenHp(CHICKENSELECTED) = ChickenHp(CHICKENSELECTED) + CInt(currentWeapon * 1.25)
+                ChickenHp(CHICKENSELECTED) = ChickenHp(CHICKENSELECTED) + CInt(damage * 1.25)
             End If
 
             If ISCONNECTED = True Then sendData("^B" + CStr(ChickenHp(CHICKENSELECTED)))
@@ -399,7 +399,7 @@ Partial Public Class frmBattle
 
         Dim bytes(tcpClient.ReceiveBufferSize) As Byte
         Dim count As Integer
-        If networkStream.DataAvailable Then count = networkStream.Read(bytes, 0, CInt(tcpClient.ReceiveBufferSize))
+        If networkStream.DataAvailable Then count = networkStream.Read(bytes, 0, tcpClient.ReceiveBufferSize)
 
         Dim returnData As String
         Dim arrInformation() As String
@@ -412,8 +412,7 @@ Partial Public Class frmBattle
         If count > 0 Then lastMessage = "^" & arrInformation(arrInformation.Length - 1) : arrInformation(arrInformation.Length - 1) = ""
 
         Dim X As Integer
-        Dim tCheck As Integer
-        Dim tFound As Integer
+        Dim damage As Integer
 
         For X = 1 To arrInformation.Length - 1
             Select Case Mid(arrInformation(X), 1, 1)
@@ -428,19 +427,17 @@ Partial Public Class frmBattle
                 Case "Q"                                                                    '^Q - My speed value
                     barSpeedYou.Value = Math.Max(barSpeedYou.Minimum, Math.Min(barSpeedYou.Maximum, CInt(Mid(arrInformation(X), 2))))
                 Case "T"                                                                    '^T - My damage =^T1
-                    tCheck = CInt(Mid(arrInformation(X), 2))
-                    If tCheck < 0 Then tCheck = 0
-                    If ChickenHp(CHICKENSELECTED) - tCheck < 0 Then
+                    damage = CInt(Mid(arrInformation(X), 2))
+                    If damage < 0 Then damage = 0
+                    If ChickenHp(CHICKENSELECTED) - damage < 0 Then
                         ChickenHp(CHICKENSELECTED) = 0
                     Else
-                        ChickenHp(CHICKENSELECTED) = ChickenHp(CHICKENSELECTED) - tCheck
+                        ChickenHp(CHICKENSELECTED) = ChickenHp(CHICKENSELECTED) - damage
                     End If
 
                     doLabelCaptions()
                 Case "U"                                                                    '^U - Show your damage =^U1
-                    tFound = CInt(Mid(arrInformation(X), 2))
-
-                    showDamage2(tFound)
+                    showDamage2(CInt(Mid(arrInformation(X), 2)))
                     showBlood(2)
                 Case "V"                                                                    '^V - Show your behavoir meter
                     barBehaviorYOU.Value = Math.Max(barBehaviorYOU.Minimum, Math.Min(barBehaviorYOU.Maximum, CInt(Mid(arrInformation(X), 2))))
@@ -448,7 +445,7 @@ Partial Public Class frmBattle
                     Select Case CInt(Mid(arrInformation(X), 2))
                         Case 1 : showTalking("Your opponent has used a Seed!")               'SEED
                         Case 2 : showTalking("Your opponent has used a Berry!")              'BERRY
-                        Case 3 : showTalking("Your opponent has used a Prozac!")             'CHICKEN SOUP
+                        Case 3 : showTalking("Your opponent has used a Prozac!")             'PROZAC
                     End Select
                 Case "X"
                     animationTypeYou = Mid(arrInformation(X), 2)

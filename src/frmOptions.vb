@@ -134,7 +134,7 @@ Public Class frmOptions
         'Click sound
         PlayClickSound()
 
-        'Display new image in imgPictureBox
+        'Display new image in imgTilePaper
         GETPATH()
         ' During Scroll the bar's Value still holds the old position, so NewValue is used to pick
         ' the file.
@@ -263,7 +263,7 @@ ErrHandle:
 
         ' Setting Value does not raise Scroll, so this does not loop back through the scroll
         ' handler.
-        scrollForeRed.Value = CInt(txtForeRed.Text.ToString)
+        scrollForeRed.Value = CInt(txtForeRed.Text)
         ' Both colours are rebuilt from all six bars, so the preview reflects every channel, not
         ' only this one.
         lblSampleColor.ForeColor = Color.FromArgb(scrollForeRed.Value, scrollForeGreen.Value, scrollForeBlue.Value)
@@ -284,7 +284,7 @@ ErrHandle:
         If CInt(txtForeGreen.Text) > 255 Then txtForeGreen.Text = "255" 'Keep at 255 MAX
         If CInt(txtForeGreen.Text) < 0 Then txtForeGreen.Text = "0" 'Keep at 0 MIN
 
-        scrollForeGreen.Value = CInt(txtForeGreen.Text.ToString)
+        scrollForeGreen.Value = CInt(txtForeGreen.Text)
         lblSampleColor.ForeColor = Color.FromArgb(scrollForeRed.Value, scrollForeGreen.Value, scrollForeBlue.Value)
         lblSampleColor.BackColor = Color.FromArgb(scrollBackRed.Value, scrollBackGreen.Value, scrollBackBlue.Value)
     End Sub
@@ -300,7 +300,7 @@ ErrHandle:
         If CInt(txtForeBlue.Text) > 255 Then txtForeBlue.Text = "255" 'Keep at 255 MAX
         If CInt(txtForeBlue.Text) < 0 Then txtForeBlue.Text = "0" 'Keep at 0 MIN
 
-        scrollForeBlue.Value = CInt(txtForeBlue.Text.ToString)
+        scrollForeBlue.Value = CInt(txtForeBlue.Text)
         lblSampleColor.ForeColor = Color.FromArgb(scrollForeRed.Value, scrollForeGreen.Value, scrollForeBlue.Value)
         lblSampleColor.BackColor = Color.FromArgb(scrollBackRed.Value, scrollBackGreen.Value, scrollBackBlue.Value)
     End Sub
@@ -316,7 +316,7 @@ ErrHandle:
         If CInt(txtBackRed.Text) > 255 Then txtBackRed.Text = "255" 'Keep at 255 MAX
         If CInt(txtBackRed.Text) < 0 Then txtBackRed.Text = "0" 'Keep at 0 MIN
 
-        scrollBackRed.Value = CInt(txtBackRed.Text.ToString)
+        scrollBackRed.Value = CInt(txtBackRed.Text)
         lblSampleColor.ForeColor = Color.FromArgb(scrollForeRed.Value, scrollForeGreen.Value, scrollForeBlue.Value)
         lblSampleColor.BackColor = Color.FromArgb(scrollBackRed.Value, scrollBackGreen.Value, scrollBackBlue.Value)
     End Sub
@@ -348,7 +348,7 @@ ErrHandle:
         If CInt(txtBackBlue.Text) > 255 Then txtBackBlue.Text = "255" 'Keep at 255 MAX
         If CInt(txtBackBlue.Text) < 0 Then txtBackBlue.Text = "0" 'Keep at 0 MIN
 
-        scrollBackBlue.Value = CInt(txtBackBlue.Text.ToString)
+        scrollBackBlue.Value = CInt(txtBackBlue.Text)
         lblSampleColor.ForeColor = Color.FromArgb(scrollForeRed.Value, scrollForeGreen.Value, scrollForeBlue.Value)
         lblSampleColor.BackColor = Color.FromArgb(scrollBackRed.Value, scrollBackGreen.Value, scrollBackBlue.Value)
     End Sub

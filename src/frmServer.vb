@@ -296,7 +296,7 @@ Done:
         Dim buff(tcpClient.ReceiveBufferSize) As Byte
         Dim count As Integer
 
-        If networkStream.DataAvailable Then count = networkStream.Read(buff, 0, CInt(tcpClient.ReceiveBufferSize))
+        If networkStream.DataAvailable Then count = networkStream.Read(buff, 0, tcpClient.ReceiveBufferSize)
 
         Dim s As String
 
