@@ -48,7 +48,6 @@ Public Class frmGame
         Dim x As Byte
         Dim STxtOnLine As String
         Dim sr As System.IO.StreamReader = New System.IO.StreamReader(FILENAME)
-        STxtOnLine = ""
         ' The first line is the "[SAVE DATA]" header that SAVE_GAME writes. Slot names follow, one
         ' per line, slot 1 first.
         STxtOnLine = sr.ReadLine
@@ -189,11 +188,10 @@ WorstHappen:
         System.IO.File.Delete(FILENAME & ".bak")
         'CONVERT THE SPECIAL ABILITIES
         Dim max As Integer
-        Dim g As Integer = 0
         max = getChickenCount() - 1
         ' Only slots 0 to count - 1 are converted. When the count is 0, max is -1 and the loop
         ' body never runs.
-        For step1 = g To max
+        For step1 = 0 To max
             If getChickenCount() = 0 Then Exit For
             'CONVERT SPECIAL ABILITY #4
             Select Case ChickenSpecial4(step1)
@@ -362,7 +360,7 @@ WorstHappen:
             doMusic(SONG)
         End If
         Me.Cursor = Cursors.Default
-        ' Disposing closes this screen, which hands control back to the map.
+        ' Disposing closes this screen, which hands control back to the form that opened it.
         Me.Dispose()
         Exit Sub
 WorstHappen:
@@ -484,7 +482,7 @@ WorstHappen:
                 minuteString = currentTime.Minute.ToString
         End Select
         'SAVE INI IS AN ARRAY !!!  NO PROBLEM !!!
-        SaveINI(SAVENUMBER - 1) = HERONAME & " - " & CStr(currentTime.Month).ToString & "/" & CStr(currentTime.Day).ToString & "/" & CStr(currentTime.Year).ToString & " at " & hourString & ":" & minuteString
+        SaveINI(SAVENUMBER - 1) = HERONAME & " - " & CStr(currentTime.Month) & "/" & CStr(currentTime.Day) & "/" & CStr(currentTime.Year) & " at " & hourString & ":" & minuteString
         'REWRITE THE SAVE.INI FILE
         GETPATH()
         FILENAME = FILENAME & "Configuration\save.ini"
@@ -510,9 +508,8 @@ WorstHappen:
     End Sub
     Private Sub frmGame_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         PlayClickSound()
-        Dim keyCode As Integer = Convert.ToInt32(e.KeyCode)
         ' The click sound plays for every key, but only KeyCANCEL closes the screen.
-        If keyCode = KeyCANCEL Then
+        If Convert.ToInt32(e.KeyCode) = KeyCANCEL Then
             Me.Dispose()
         End If
 

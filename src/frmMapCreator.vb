@@ -124,15 +124,15 @@ Public Class frmMapCreator
     ''' </summary>
     Private Sub drawChest()
         If mapTiles(MapX + PageX * 20, MapY + PageY * 15, MapLayer, 1) <> 0 Then
-            Dim TileImage As Bitmap
-            TileImage = New Bitmap(GraphicsForm.ImageTiles.Images.Item(81))
+            Dim chestImage As Bitmap
+            chestImage = New Bitmap(GraphicsForm.ImageTiles.Images.Item(81))
 
-            TileImage.MakeTransparent(Color.Black)
+            chestImage.MakeTransparent(Color.Black)
 
             Dim cellGraphics As Graphics = Map.CreateGraphics
-            cellGraphics.DrawImage(TileImage, MapX * 36, MapY * 36, 36, 36)
+            cellGraphics.DrawImage(chestImage, MapX * 36, MapY * 36, 36, 36)
             cellGraphics.Dispose()
-            TileImage.Dispose()
+            chestImage.Dispose()
         End If
     End Sub
 
@@ -148,14 +148,13 @@ Public Class frmMapCreator
     Private Sub picSaveMap_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles picSaveMap.Click
 
 
-        Dim mapvar As Short
-        Dim TMapvar As Short
+        Dim column As Short
+        Dim row As Short
         Dim v As Byte
         Dim x1 As Integer
 
         x1 = MsgBox("You are about to overwrite the entire map file with the current map, are you sure you want to save and overwrite the entire map?", MsgBoxStyle.OkCancel)
-        ' MsgBox returns 2 when Cancel is chosen.
-        If x1 = 2 Then
+        If x1 = MsgBoxResult.Cancel Then
             Exit Sub
         End If
 
@@ -174,13 +173,13 @@ Public Class frmMapCreator
         ' The nesting order (column, row, layer, then tile line before chest line) is the file
         ' layout. Anything that reads map.data must follow it exactly. 400 * 300 * 4 * 2 gives
         ' 960,000 lines.
-        For mapvar = 0 To 399
+        For column = 0 To 399
 
-            For TMapvar = 0 To 299
+            For row = 0 To 299
 
                 For v = 0 To 3
-                    file1.WriteLine(mapTiles(mapvar, TMapvar, v, 0))
-                    file1.WriteLine(mapTiles(mapvar, TMapvar, v, 1))
+                    file1.WriteLine(mapTiles(column, row, v, 0))
+                    file1.WriteLine(mapTiles(column, row, v, 1))
                 Next
             Next
         Next
@@ -194,7 +193,7 @@ Public Class frmMapCreator
         Dim x As Integer
         Dim y As Integer
         Dim ImageNumber As Integer
-        Dim TileImage As Bitmap
+        Dim chestImage As Bitmap
 
         For x = 0 To 19
             For y = 0 To 14
@@ -202,12 +201,12 @@ Public Class frmMapCreator
                 e.Graphics.DrawImage(GraphicsForm.ImageTiles.Images.Item(ImageNumber), x * 36, y * 36, 36, 36)
 
                 If mapTiles(x + PageX * 20, y + PageY * 15, MapLayer, 1) <> 0 Then
-                    TileImage = New Bitmap(GraphicsForm.ImageTiles.Images.Item(81))
+                    chestImage = New Bitmap(GraphicsForm.ImageTiles.Images.Item(81))
 
-                    TileImage.MakeTransparent(Color.Black)
+                    chestImage.MakeTransparent(Color.Black)
 
-                    e.Graphics.DrawImage(TileImage, x * 36, y * 36, 36, 36)
-                    TileImage.Dispose()
+                    e.Graphics.DrawImage(chestImage, x * 36, y * 36, 36, 36)
+                    chestImage.Dispose()
                 End If
             Next
         Next
@@ -558,7 +557,7 @@ Public Class frmMapCreator
 
         Dim x1 As Integer
         x1 = MsgBox("You will lose all changes since your last save, are you sure you want to reload the entire map?", MsgBoxStyle.OkCancel)
-        If x1 = 2 Then
+        If x1 = MsgBoxResult.Cancel Then
             Exit Sub
         End If
 

@@ -296,12 +296,9 @@ Public Class frmSelectArea
         ' The click sound plays for every key pressed, even when the key does nothing.
         Call PlayClickSound()
 
-        Dim keyascii As Integer
-        keyascii = Convert.ToInt32(e.KeyCode)
-
         ' KeyCANCEL closes the form without changing the destination, map or music, just like the
         ' Cancel label.
-        If keyascii = KeyCANCEL Then
+        If Convert.ToInt32(e.KeyCode) = KeyCANCEL Then
             Me.Dispose()
         End If
     End Sub

@@ -132,9 +132,9 @@ Public Class frmStatusScreen
         'Compute the number of chests found
         Dim X, Y, TotalChests As Integer
         Dim Z As Byte
-        ' The count starts at the total of 350 and drops by one for each cell in map layer 1 that
-        ' still holds a value above zero, across 400 x 300 cells on each of 4 levels. For example,
-        ' 12 such cells remaining gives "338 out of 350".
+        ' The count starts at the total of 350 and drops by one for each cell whose chest value
+        ' (index 1 of the last dimension) is still above zero, across 400 x 300 cells on each of 4
+        ' layers. For example, 12 such cells remaining gives "338 out of 350".
         TotalChests = 350
         Z = 0
         Do
@@ -143,7 +143,7 @@ Public Class frmStatusScreen
                 Y = 0
                 Do
                     ' mapTiles must have at least 400 x 300 x 4 cells in the first three
-                    ' dimensions and at least 2 layers, or this throws.
+                    ' dimensions and at least 2 in the last, or this throws.
                     If mapTiles(X, Y, Z, 1) > 0 Then
                         TotalChests -= 1
                     End If
@@ -296,7 +296,7 @@ Public Class frmStatusScreen
         tw.WriteLine("<b>Chickens Owned</b>")
         tw.WriteLine("</br>")
 
-        Dim I As Integer = 0
+        Dim I As Integer
         ' Only slots 0 through getChickenCount() - 1 are written. With a count of 0 the loop body
         ' never runs.
         For I = 0 To getChickenCount() - 1
