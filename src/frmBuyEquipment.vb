@@ -476,15 +476,13 @@ Public Class frmBuyEquipment
     End Sub
 
     Private Sub frmBuyEquipment_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        PlayClickSound()
-        Dim KeyValue As Integer
         ' Every key press plays the click sound, not only Escape.
-        KeyValue = Convert.ToInt32(e.KeyCode)
+        PlayClickSound()
 
         '======================================================
         'ESCAPE KEY CLOSES FORM
         '======================================================
-        If KeyValue = KeyCANCEL Then
+        If Convert.ToInt32(e.KeyCode) = KeyCANCEL Then
             Me.Dispose()
         End If
     End Sub

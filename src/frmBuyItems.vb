@@ -48,8 +48,8 @@ Partial Public Class frmBuyItems
 
         Dim AnswerVal As Integer = MsgBox("Buy a Seed?", MsgBoxStyle.OkCancel)
 
-        ' 2 is MsgBoxResult.Cancel; OK goes on to the cash check.
-        If AnswerVal = 2 Then
+        ' OK goes on to the cash check.
+        If AnswerVal = MsgBoxResult.Cancel Then
             Exit Sub
 
         End If
@@ -77,7 +77,7 @@ Partial Public Class frmBuyItems
 
         Dim AnswerVal As Integer = MsgBox("Buy a Prozac?", MsgBoxStyle.OkCancel)
 
-        If AnswerVal = 2 Then
+        If AnswerVal = MsgBoxResult.Cancel Then
             Exit Sub
         End If
 
@@ -103,7 +103,7 @@ Partial Public Class frmBuyItems
 
         Dim AnswerVal As Integer = MsgBox("Buy a Berry?", MsgBoxStyle.OkCancel)
 
-        If AnswerVal = 2 Then
+        If AnswerVal = MsgBoxResult.Cancel Then
             Exit Sub
         End If
 
@@ -126,12 +126,7 @@ Partial Public Class frmBuyItems
         ' Every key plays the click sound, not only the one that closes the form.
         PlayClickSound()
 
-        Dim KeyVal As Integer
-
-        KeyVal = Convert.ToInt32(e.KeyCode)
-
-
-        Select Case KeyVal
+        Select Case Convert.ToInt32(e.KeyCode)
             Case Is = KeyCANCEL
                 Me.Dispose()
 

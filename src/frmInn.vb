@@ -106,7 +106,7 @@ Public Class frmInn
 
         Dim HP As Byte
         Dim MP As Byte
-        Dim NEW_HP As Integer
+        Dim COST As Integer
         Dim RESPONSE As Integer = MsgBox("Heal this chicken?", MsgBoxStyle.OkCancel)
         If RESPONSE = MsgBoxResult.Cancel Then : Exit Sub : End If
         Dim obj As Label = DirectCast(sender, Label)
@@ -116,17 +116,17 @@ Public Class frmInn
         Select Case obj.Name
 
             Case "lblShower"
-                NEW_HP = CInt(Int(0.3 * ChickenRank(CHICKEN))) + 1
+                COST = CInt(Int(0.3 * ChickenRank(CHICKEN))) + 1
                 HP = 10
                 MP = 0
 
             Case "lblBath"
-                NEW_HP = CInt(Int(1.4 * ChickenRank(CHICKEN))) + 1
+                COST = CInt(Int(1.4 * ChickenRank(CHICKEN))) + 1
                 HP = 50
                 MP = 50
 
             Case "lblMassage"
-                NEW_HP = CInt(Int(2.9 * ChickenRank(CHICKEN))) + 1
+                COST = CInt(Int(2.9 * ChickenRank(CHICKEN))) + 1
                 ' 255 is the largest Byte value. The clamp below then caps HP and MP at each
                 ' chicken's maximum.
                 HP = 255
@@ -135,13 +135,13 @@ Public Class frmInn
         End Select
 
         ' TEST FOR CASH
-        If NEW_HP > CASH Then
+        If COST > CASH Then
             MsgBox("You dont have enough rubies!")
             Exit Sub
         End If
 
         ' MINUS COST OF HEAL FROM CASH
-        CASH -= NEW_HP
+        CASH -= COST
 
         ChickenHp(CHICKEN) += HP : If ChickenHp(CHICKEN) > ChickenHpMax(CHICKEN) Then : ChickenHp(CHICKEN) = ChickenHpMax(CHICKEN) : End If
         ChickenMp(CHICKEN) += MP : If ChickenMp(CHICKEN) > ChickenMpMax(CHICKEN) Then : ChickenMp(CHICKEN) = ChickenMpMax(CHICKEN) : End If
@@ -151,8 +151,7 @@ Public Class frmInn
 
         PlayClickSound()
 
-        Dim KeyPressed As Integer = Convert.ToInt32(e.KeyCode)
-        If KeyPressed = KeyCANCEL Then : Dispose() : End If
+        If Convert.ToInt32(e.KeyCode) = KeyCANCEL Then : Dispose() : End If
 
     End Sub
 

@@ -48,7 +48,7 @@ Partial Public Class frmTutorial
         PictureBox17.Image = GraphicsForm.ImageChicken.Images(7)
 
 
-        ' Helmet, claw and armor boxes are numbered to match their image index minus one, so each
+        ' Helmet, claw and armor boxes are numbered one above their image index, so each
         ' list needs at least four images.
         picHelmet1.Image = GraphicsForm.ImageHelmet.Images(0)
         picHelmet2.Image = GraphicsForm.ImageHelmet.Images(1)
@@ -95,12 +95,9 @@ Partial Public Class frmTutorial
         PlayClickSound() 'play sound for keypress
 
         ' KeyCode drops modifier flags, so the cancel key still matches while Shift, Ctrl or Alt
-        ' is held.
-        Dim intKey As Integer = CInt(e.KeyCode) 'get the value of the key pressed
-
-        ' KeyCANCEL must hold the integer value of a Keys member for this comparison to ever
-        ' match.
-        If intKey = KeyCANCEL Then 'exit screen
+        ' is held. KeyCANCEL must hold the integer value of a Keys member for this comparison to
+        ' ever match.
+        If CInt(e.KeyCode) = KeyCANCEL Then 'exit screen
             Me.Dispose()
         End If
     End Sub

@@ -39,27 +39,27 @@ Public Class frmZooMenu
     Private Sub MyButtonEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblReturn.Click, lblStore.Click, lblBreed.Click, lblRecords.Click, lblSlaughter.Click, lblHospital.Click
         Dim LBL As Label = CType(sender, Label)
         Dim result As System.Int32
-        Dim result2 As String
+        Dim newName As String
         Select Case LBL.Name
             Case "lblRecords"
                 If ChickenRank(CHICKENSELECTED) = 0 Then Exit Sub
-                result2 = InputBox("What new name would you like to give this chicken?  You may only use characters in the name and it must be no more than 10 characters in length.", "Rename Chicken", ChickenName(CHICKENSELECTED))
-                If result2 = "" Then Exit Sub
+                newName = InputBox("What new name would you like to give this chicken?  You may only use characters in the name and it must be no more than 10 characters in length.", "Rename Chicken", ChickenName(CHICKENSELECTED))
+                If newName = "" Then Exit Sub
                 ' An answer of only spaces gets past the empty check but trims to "", which the
                 ' regex below rejects because "+" needs at least one letter.
-                result2 = Trim(result2)
+                newName = Trim(newName)
                 ' Only ASCII letters pass, so digits, inner spaces and accented letters are
                 ' refused.
-                If (Not System.Text.RegularExpressions.Regex.IsMatch(result2, "^[A-Za-z]+$")) Then
+                If (Not System.Text.RegularExpressions.Regex.IsMatch(newName, "^[A-Za-z]+$")) Then
                     MsgBox("You may only use characters in the name!")
                     Exit Sub
                 End If
                 ' Length is measured after trimming, so "  Henrietta  " passes with 9 letters.
-                If result2.Length > 10 Then
+                If newName.Length > 10 Then
                     MsgBox("It must be 10 characters or less!")
                     Exit Sub
                 End If
-                ChickenName(CHICKENSELECTED) = result2
+                ChickenName(CHICKENSELECTED) = newName
                 doCaptions()
             Case "lblReturn"
                 Me.Dispose()
