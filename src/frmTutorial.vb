@@ -1,141 +1,106 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Option Explicit On
+
 Partial Public Class frmTutorial
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-    Private components As System.ComponentModel.IContainer
+    Private Sub frmTutorial_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' AllPaintingInWmPaint and OptimizedDoubleBuffer only take effect when UserPaint is on, so
+        ' this style must stay set alongside them.
+        Me.SetStyle(ControlStyles.UserPaint, True)
 
-    ''' <summary>
-    ''' WithEvents lets handlers bind to these fields through Handles clauses. Assigning a new
-    ''' object to a WithEvents field moves those handlers off the old object and onto the new one.
-    ''' Assigning Nothing unhooks them, and events from that control are then ignored without error.
-    ''' Friend makes each control reachable from any code in the same assembly, not only this form.
-    ''' </summary>
-    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
-    ''' <summary>
-    ''' The order of these declarations has no effect on the order of the pages on screen. The
-    ''' TabControl shows pages in the order they sit in its TabPages collection, so a page declared
-    ''' here but never added to that collection never appears.
-    ''' </summary>
-    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
-    Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox9 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
-    Friend WithEvents lblRed As System.Windows.Forms.Label
-    Friend WithEvents lblGreen As System.Windows.Forms.Label
-    Friend WithEvents lblPurple As System.Windows.Forms.Label
-    Friend WithEvents lblYellow As System.Windows.Forms.Label
-    Friend WithEvents lblBerry As System.Windows.Forms.Label
-    Friend WithEvents lblBlue As System.Windows.Forms.Label
-    Friend WithEvents lblSeed As System.Windows.Forms.Label
-    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
-    Friend WithEvents pic2 As System.Windows.Forms.PictureBox
-    Friend WithEvents lblProzac As System.Windows.Forms.Label
-    Friend WithEvents lblOK As System.Windows.Forms.Label
-    Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
-    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
-    Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents picMedal3 As System.Windows.Forms.PictureBox
-    Friend WithEvents picMedal2 As System.Windows.Forms.PictureBox
-    Friend WithEvents picMedal1 As System.Windows.Forms.PictureBox
-    Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents Label8 As System.Windows.Forms.Label
-    Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents Label13 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox10 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
-    Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
-    Friend WithEvents Label14 As System.Windows.Forms.Label
-    Friend WithEvents Label15 As System.Windows.Forms.Label
-    Friend WithEvents Label16 As System.Windows.Forms.Label
-    Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents Label18 As System.Windows.Forms.Label
-    Friend WithEvents Label19 As System.Windows.Forms.Label
-    Friend WithEvents Label20 As System.Windows.Forms.Label
-    Friend WithEvents Label21 As System.Windows.Forms.Label
-    Friend WithEvents Label22 As System.Windows.Forms.Label
-    Friend WithEvents PictureBox17 As System.Windows.Forms.PictureBox
-    Friend WithEvents Label25 As System.Windows.Forms.Label
-    Friend WithEvents Label28 As System.Windows.Forms.Label
-    Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents Label30 As System.Windows.Forms.Label
-    Friend WithEvents Label24 As System.Windows.Forms.Label
-    Friend WithEvents Label31 As System.Windows.Forms.Label
-    Friend WithEvents Label32 As System.Windows.Forms.Label
-    Friend WithEvents Label23 As System.Windows.Forms.Label
-    Friend WithEvents Label26 As System.Windows.Forms.Label
-    Friend WithEvents Label33 As System.Windows.Forms.Label
-    Friend WithEvents Label34 As System.Windows.Forms.Label
-    Friend WithEvents Label35 As System.Windows.Forms.Label
-    Friend WithEvents Label36 As System.Windows.Forms.Label
-    Friend WithEvents Label37 As System.Windows.Forms.Label
-    Friend WithEvents Label38 As System.Windows.Forms.Label
-    Friend WithEvents Label39 As System.Windows.Forms.Label
-    Friend WithEvents Label40 As System.Windows.Forms.Label
-    Friend WithEvents Label41 As System.Windows.Forms.Label
-    Friend WithEvents Label42 As System.Windows.Forms.Label
-    Friend WithEvents picClaw4 As System.Windows.Forms.PictureBox
-    Friend WithEvents picClaw3 As System.Windows.Forms.PictureBox
-    Friend WithEvents picClaw2 As System.Windows.Forms.PictureBox
-    Friend WithEvents picClaw1 As System.Windows.Forms.PictureBox
-    Friend WithEvents lblClaw4 As System.Windows.Forms.Label
-    Friend WithEvents lblClaw3 As System.Windows.Forms.Label
-    Friend WithEvents lblClaw2 As System.Windows.Forms.Label
-    Friend WithEvents lblClaw1 As System.Windows.Forms.Label
-    Friend WithEvents Label43 As System.Windows.Forms.Label
-    Friend WithEvents Label44 As System.Windows.Forms.Label
+        'reduce flickering
+        Me.SetStyle(ControlStyles.AllPaintingInWmPaint, True)
+        Me.SetStyle(ControlStyles.OptimizedDoubleBuffer, True)
+        Me.SetStyle(ControlStyles.CacheText, True)
 
-    ''' <summary>
-    ''' Every control field in this class starts as Nothing. InitializeComponent has to run first in
-    ''' the constructor, before any other code reads a field, or that read throws a
-    ''' NullReferenceException.
-    ''' </summary>
-    Public Sub New()
-        InitializeComponent()
+        'need to call to make changes active
+        Me.UpdateStyles()
+
+        'load background image
+        Me.BackgroundImage = New Bitmap("background.jpg")
+        AddHandler Disposed, AddressOf Me.BackgroundImage.Dispose
+
+        ' Every index below must exist in its GraphicsForm image list, or loading the form throws.
+        ' The index, not the line order, picks the picture, so reordering an image list changes
+        ' what each box shows.
+        PictureBox1.Image = GraphicsForm.ImageItems.Images(0)
+        PictureBox3.Image = GraphicsForm.ImageItems.Images(1)
+        PictureBox4.Image = GraphicsForm.ImageItems.Images(7)
+        PictureBox6.Image = GraphicsForm.ImageItems.Images(8)
+        PictureBox7.Image = GraphicsForm.ImageItems.Images(6)
+        PictureBox8.Image = GraphicsForm.ImageItems.Images(9)
+        PictureBox9.Image = GraphicsForm.ImageItems.Images(10)
+
+        ' Tile indices are far from zero, so adding or removing tiles earlier in ImageTiles shifts
+        ' which tiles appear here.
+        PictureBox2.Image = GraphicsForm.ImageTiles.Images(121)
+        PictureBox5.Image = GraphicsForm.ImageTiles.Images(26)
+
+        pic2.Image = GraphicsForm.ImageItems.Images(2)
+
+        PictureBox10.Image = GraphicsForm.ImageChicken.Images(0)
+        PictureBox11.Image = GraphicsForm.ImageChicken.Images(1)
+        PictureBox12.Image = GraphicsForm.ImageChicken.Images(2)
+        PictureBox13.Image = GraphicsForm.ImageChicken.Images(3)
+        PictureBox14.Image = GraphicsForm.ImageChicken.Images(4)
+        PictureBox15.Image = GraphicsForm.ImageChicken.Images(5)
+        PictureBox16.Image = GraphicsForm.ImageChicken.Images(6)
+        PictureBox17.Image = GraphicsForm.ImageChicken.Images(7)
+
+
+        ' Helmet, claw and armor boxes are numbered one above their image index, so each
+        ' list needs at least four images.
+        picHelmet1.Image = GraphicsForm.ImageHelmet.Images(0)
+        picHelmet2.Image = GraphicsForm.ImageHelmet.Images(1)
+        picHelmet3.Image = GraphicsForm.ImageHelmet.Images(2)
+        picHelmet4.Image = GraphicsForm.ImageHelmet.Images(3)
+
+        picClaw1.Image = GraphicsForm.ImageClaw.Images(0)
+        picClaw2.Image = GraphicsForm.ImageClaw.Images(1)
+        picClaw3.Image = GraphicsForm.ImageClaw.Images(2)
+        picClaw4.Image = GraphicsForm.ImageClaw.Images(3)
+
+        picArmor1.Image = GraphicsForm.ImageArmor.Images(0)
+        picArmor2.Image = GraphicsForm.ImageArmor.Images(1)
+        picArmor3.Image = GraphicsForm.ImageArmor.Images(2)
+        picArmor4.Image = GraphicsForm.ImageArmor.Images(3)
+
+        PictureBox18.Image = GraphicsForm.ImageTiles.Images(77)
+        PictureBox19.Image = GraphicsForm.ImageTiles.Images(119)
+
+        ' The hero face boxes are not filled in name order; keep each box paired with its face
+        ' index when editing the layout.
+        PictureBox25.Image = GraphicsForm.ImageHeroFaces.Images(0)
+        PictureBox24.Image = GraphicsForm.ImageHeroFaces.Images(1)
+        PictureBox23.Image = GraphicsForm.ImageHeroFaces.Images(2)
+        PictureBox26.Image = GraphicsForm.ImageHeroFaces.Images(3)
+        PictureBox22.Image = GraphicsForm.ImageHeroFaces.Images(4)
+        PictureBox21.Image = GraphicsForm.ImageHeroFaces.Images(5)
+        PictureBox20.Image = GraphicsForm.ImageHeroFaces.Images(6)
+        PictureBox27.Image = GraphicsForm.ImageTiles.Images(116)
+        PictureBox28.Image = GraphicsForm.ImageTiles.Images(122)
     End Sub
 
-    'Form overrides dispose to clean up the component list.
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' components is only created when the form holds a non-visual component such as a timer or
-        ' tool tip, so it can be Nothing here; the check keeps Dispose from throwing on a form
-        ' that has none. Disposal runs only when disposing is True. A False call comes from the
-        ' finalizer, and by then the container and its contents may already have been finalized
-        ' and must not be touched.
-        If disposing AndAlso components IsNot Nothing Then
-            ' Disposing the container also disposes every component registered with it. Those
-            ' components are not in the Controls collection, so the base class call below would
-            ' not reach them.
-            components.Dispose()
+    Private Sub lblOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblOK.Click
+        ' Disposing closes the window and releases its controls, so a disposed form cannot be
+        ' shown again and a new instance is needed.
+        Me.Dispose()
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+    End Sub
+
+    Private Sub frmTutorial_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        ' The sound plays for every key, including the cancel key, before the form closes.
+        PlayClickSound() 'play sound for keypress
+
+        ' KeyCode drops modifier flags, so the cancel key still matches while Shift, Ctrl or Alt
+        ' is held. KeyCANCEL must hold the integer value of a Keys member for this comparison to
+        ' ever match.
+        If CInt(e.KeyCode) = KeyCANCEL Then 'exit screen
+            Me.Dispose()
         End If
-        ' This must run on both paths and should stay last. The base Form disposes its child
-        ' controls, including every tab page, label and picture box below, and releases the window
-        ' handle. Skipping it leaks those handles and any images the picture boxes hold.
-        MyBase.Dispose(disposing)
     End Sub
+
+
 End Class

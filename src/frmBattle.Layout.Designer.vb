@@ -1,6 +1,7 @@
 Partial Class frmBattle
     Inherits System.Windows.Forms.Form
 
+#Region " Windows Form Designer generated code "
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -2394,4 +2395,6 @@ Partial Class frmBattle
         Me.PerformLayout()
 
     End Sub
+#End Region
+
 End Class

@@ -1,4 +1,0 @@
-Partial Class frmBattle
-    Inherits System.Windows.Forms.Form
-
-End Class
