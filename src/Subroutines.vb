@@ -1377,6 +1377,22 @@ errs:
 
     End Sub
     ''' <summary>
+    ''' Reads what has arrived and splits it at "^" into messages (element 0, the text before the
+    ''' first caret, is never one). Bytes above 127 decode as "?". The message kept from the last
+    ''' read is finished by this one, and this read's last message, which may still be cut off, is
+    ''' left out and kept for the next.
+    ''' </summary>
+    Public Function receiveMessages(ByRef kept As String) As String()
+        ' A VB array declared with upper bound n has n + 1 elements.
+        Dim bytes(tcpClient.ReceiveBufferSize) As Byte
+        Dim count As Integer
+        If networkStream.DataAvailable Then count = networkStream.Read(bytes, 0, tcpClient.ReceiveBufferSize)
+        Dim messages() As String = Split(kept & System.Text.Encoding.ASCII.GetString(bytes, 0, count), "^")
+        kept = ""
+        If count > 0 Then kept = "^" & messages(messages.Length - 1) : messages(messages.Length - 1) = ""
+        Return messages
+    End Function
+    ''' <summary>
     ''' Sends theData as ASCII, so any character outside ASCII goes out as '?'. Returns at once when
     ''' not connected.
     ''' </summary>

@@ -397,19 +397,7 @@ Partial Public Class frmBattle
 
         On Error GoTo TheError
 
-        Dim bytes(tcpClient.ReceiveBufferSize) As Byte
-        Dim count As Integer
-        If networkStream.DataAvailable Then count = networkStream.Read(bytes, 0, tcpClient.ReceiveBufferSize)
-
-        Dim returnData As String
-        Dim arrInformation() As String
-
-        ' A message kept from the last read is finished by this one.
-        returnData = lastMessage & System.Text.Encoding.ASCII.GetString(bytes, 0, count)
-        lastMessage = ""
-        arrInformation = Split(returnData, "^", , CompareMethod.Binary)
-        ' The last message of a read may still be cut off, so it is run on the next tick instead.
-        If count > 0 Then lastMessage = "^" & arrInformation(arrInformation.Length - 1) : arrInformation(arrInformation.Length - 1) = ""
+        Dim arrInformation() As String = receiveMessages(lastMessage)
 
         Dim X As Integer
         Dim damage As Integer

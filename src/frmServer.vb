@@ -292,23 +292,7 @@ Done:
 
         If networkStream.DataAvailable = False AndAlso lastMessage = "" Then Exit Sub
 
-        ' A VB array declared with upper bound n has n + 1 elements.
-        Dim buff(tcpClient.ReceiveBufferSize) As Byte
-        Dim count As Integer
-
-        If networkStream.DataAvailable Then count = networkStream.Read(buff, 0, tcpClient.ReceiveBufferSize)
-
-        Dim s As String
-
-        ' Bytes above 127 decode as "?". A message kept from the last read is finished by this one.
-        s = lastMessage & System.Text.Encoding.ASCII.GetString(buff, 0, count)
-        lastMessage = ""
-
-        Dim sc() As String
-
-        sc = Split(s, "^")
-        ' The last message of a read may still be cut off, so it is run on the next tick instead.
-        If count > 0 Then lastMessage = "^" & sc(sc.Length - 1) : sc(sc.Length - 1) = ""
+        Dim sc() As String = receiveMessages(lastMessage)
 
         Dim loop1 As Integer
         Dim index As Integer
